@@ -1,0 +1,591 @@
+''' <summary>
+''' Shared helpers; the open-screen list below is keyed by form Name, not by form instance.
+''' </summary>
+Module Common
+
+    Public objManageForms As ManageForms
+
+    ''' <summary>
+    ''' Created on the first AddForm call; until then FormLoaded returns False and RemoveForm does
+    ''' nothing.
+    ''' </summary>
+    Private mFormsCollection As ManageForms.Forms
+
+    ''' <summary>
+    ''' Returns True if any entry has this form's Name, so two instances with the same Name count as
+    ''' one; otherwise the default False is returned.
+    ''' </summary>
+    Public Function FormLoaded(ByVal frm As Windows.Forms.Form) As Boolean
+
+        Try
+
+            If Not IsNothing(mFormsCollection) Then
+
+                For Each objSingleForm As ManageForms.SingleForm In mFormsCollection
+
+                    If frm.Name = objSingleForm.FormName Then
+                        FormLoaded = True
+                        Exit Function
+                    End If
+
+                Next
+
+            End If
+
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Adds an entry without checking for the name, so adding twice leaves two entries, and
+    ''' RemoveForm clears only one per call.
+    ''' </summary>
+    Public Function AddForm(ByVal frm As Windows.Forms.Form)
+
+        Try
+            If IsNothing(mFormsCollection) Then
+                mFormsCollection = New ManageForms.Forms
+            End If
+
+            Dim objSingleForm As New ManageForms.SingleForm
+            objSingleForm.FormName = frm.Name.ToString
+            mFormsCollection.Add(objSingleForm)
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    Public Function RemoveForm(ByVal frm As Windows.Forms.Form)
+
+        Try
+            If Not IsNothing(mFormsCollection) Then
+
+                For Each objSingleForm As ManageForms.SingleForm In mFormsCollection
+
+                    If frm.Name = objSingleForm.FormName Then
+                        ' Leaving straight after Remove keeps the loop from continuing over the
+                        ' collection it has just changed.
+                        mFormsCollection.Remove(objSingleForm)
+                        Exit Function
+                    End If
+
+                Next
+
+            End If
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' intAscii is a Windows key code, not a character code. Shift only changes the result for the
+    ''' 1 key and for letters; other digits and punctuation always come back unshifted.
+    ''' </summary>
+    Public Function TranslateKeyToCharacter(ByVal intAscii As Integer, ByVal ShiftKey As Boolean) As String
+
+        Try
+
+            Select Case intAscii
+
+                Case 9
+                    Return "TAB"
+
+                Case 13
+                    Return "Enter"
+
+                Case 16
+                    Return "Shift"
+
+                Case 17
+                    Return "Control"
+
+                Case 18
+                    Return "Alt"
+
+                Case 20
+                    Return "Caps Lock"
+
+                Case 32
+                    Return "Space Bar"
+
+                Case 48 To 57
+
+                    If intAscii = 49 Then 'One
+
+                        If ShiftKey = True Then
+
+                            Return "!"
+
+                        Else
+
+                            Return "1"
+
+                        End If
+
+                    ElseIf intAscii = 50 Then 'Two
+
+                        Return "2"
+
+                    ElseIf intAscii = 51 Then 'Three
+
+                        Return "3"
+
+                    ElseIf intAscii = 52 Then 'Four
+
+                        Return "4"
+
+                    ElseIf intAscii = 53 Then 'Five
+
+                        Return "5"
+
+                    ElseIf intAscii = 54 Then 'Six
+
+                        Return "6"
+
+                    ElseIf intAscii = 55 Then 'Seven
+
+                        Return "7"
+
+                    ElseIf intAscii = 56 Then 'Eight
+
+                        Return "8"
+
+                    ElseIf intAscii = 57 Then 'Nine
+
+                        Return "9"
+
+                    ElseIf intAscii = 48 Then 'Zero
+
+                        Return "0"
+
+                    End If
+
+
+                Case 186
+
+                    Return ";" ' semi-colon
+
+                Case 187
+
+                    Return "=" ' equal sign
+
+                Case 189
+
+                    Return "-" ' hyphen
+
+                Case 192
+
+                    Return "`" ' grave accent
+
+                Case 219
+
+                    Return "[" ' Open Bracket
+
+                Case 221
+
+                    Return "]" 'close bracket
+
+                Case 222
+
+                    Return "'" 'Single Quote
+
+                Case 191
+
+                    Return "/" ' Forward slash
+
+                Case 220
+
+                    Return "\" ' Back Slash
+
+                Case 190
+
+                    Return "." ' period
+
+                Case 188
+
+                    Return "," 'comma
+
+                ' Letter key codes equal the upper-case character codes, so adding 32 gives lower
+                ' case: 65 gives "A" with Shift and "a" (97) without.
+                Case Else
+
+                    If ShiftKey Then
+
+                        Return CStr(Chr(intAscii))
+
+                    Else
+
+                        Return CStr(Chr(intAscii + 32))
+
+                    End If
+
+            End Select
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Reads the configuration file again on every call. If the file is missing, a message is shown
+    ''' and the picture is left as it was.
+    ''' </summary>
+    Public Sub Set_FingerPosition(ByRef pFingerPos As Windows.Forms.PictureBox, ByVal pImageList As Windows.Forms.ImageList, ByVal pAsciiValue As String)
+
+        Dim objFingerPostions As FingerPositions
+        Dim objFingerPositionsRow As FingerPositions.FingerPositionsRow
+
+        Dim drFingerRows() As DataRow
+
+        Try
+
+            If System.IO.File.Exists(Application.StartupPath & "\Configuration\Config.xml") Then
+
+                objFingerPostions = New FingerPositions
+
+                objFingerPostions.ReadXml(Application.StartupPath & "\Configuration\Config.xml")
+
+                ' Doubling single quotes keeps the value inside the quoted filter literal; a key
+                ' of ' is sent as Key=''''.
+                drFingerRows = objFingerPostions.i.Select("Key='" & Replace(pAsciiValue, "'", "''") & "'")
+
+                Dim strFingerPosition As String = ""
+
+                ' With no matching row, or a Finger value not listed below, the image is left
+                ' unchanged; when several rows match, the last recognised one wins.
+                For Each objFingerPositionsRow In drFingerRows
+
+                    strFingerPosition = objFingerPositionsRow.Finger
+
+                    ' The image list must hold at least 13 images in this order: Left1-5 at 0-4,
+                    ' Right1-5 at 5-9, Left1Right5 at 10, Left5Right1 at 11, Left2Right4 at 12.
+                    Select Case strFingerPosition
+
+                        Case "Left1"
+
+                            pFingerPos.Image = pImageList.Images(0)
+
+                        Case "Left2"
+
+                            pFingerPos.Image = pImageList.Images(1)
+
+                        Case "Left3"
+
+                            pFingerPos.Image = pImageList.Images(2)
+
+                        Case "Left4"
+
+                            pFingerPos.Image = pImageList.Images(3)
+
+                        Case "Left5"
+
+                            pFingerPos.Image = pImageList.Images(4)
+
+                        Case "Left5Right1"
+
+                            pFingerPos.Image = pImageList.Images(11)
+
+                        Case "Right1"
+
+                            pFingerPos.Image = pImageList.Images(5)
+
+                        Case "Right2"
+
+                            pFingerPos.Image = pImageList.Images(6)
+
+                        Case "Right3"
+
+                            pFingerPos.Image = pImageList.Images(7)
+
+                        Case "Right4"
+
+                            pFingerPos.Image = pImageList.Images(8)
+
+                        Case "Right5"
+
+                            pFingerPos.Image = pImageList.Images(9)
+
+                        Case "Left1Right5"
+
+                            pFingerPos.Image = pImageList.Images(10)
+
+                        Case "Left2Right4"
+
+                            pFingerPos.Image = pImageList.Images(12)
+
+                    End Select
+
+                Next
+
+            Else
+
+                MsgBox("Finger Positioning XML file is missing.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
+
+            End If
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Sub
+
+    Public Sub Enable_Disable_Textbox(ByVal txt As Windows.Forms.TextBox, ByVal Enabled As Boolean)
+
+        Try
+
+            If Enabled = True Then
+
+                txt.Enabled = True
+                txt.BackColor = Color.White
+
+            Else
+
+                txt.Enabled = False
+                txt.BackColor = Color.Gainsboro
+
+            End If
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' A style is added only when none with this mapping name exists yet; an existing style is left
+    ''' exactly as it is.
+    ''' </summary>
+    Public Sub FormatWordSummaryGrid(ByRef pDatagrid As Windows.Forms.DataGrid, ByVal MappingTableName As String, Optional ByVal blnFromPracticeScreen As Boolean = False)
+
+        Dim objDatagridGridTableStyle, objDatagridGridTableStyleTemp As Windows.Forms.DataGridTableStyle
+        Dim blnTableStyle As Boolean
+
+        Try
+
+            objDatagridGridTableStyleTemp = New Windows.Forms.DataGridTableStyle
+
+            For Each objDatagridGridTableStyle In pDatagrid.TableStyles
+
+                If objDatagridGridTableStyle.MappingName = MappingTableName Then
+                    blnTableStyle = True
+                End If
+
+            Next
+
+            If blnTableStyle = False Then
+
+                objDatagridGridTableStyleTemp.MappingName = MappingTableName
+
+                pDatagrid.TableStyles.Add(objDatagridGridTableStyleTemp)
+
+                objDatagridGridTableStyleTemp.SelectionBackColor = System.Drawing.Color.Yellow
+                objDatagridGridTableStyleTemp.SelectionForeColor = System.Drawing.Color.Black
+                objDatagridGridTableStyleTemp.AlternatingBackColor = System.Drawing.Color.LightYellow
+                objDatagridGridTableStyleTemp.ReadOnly = True
+
+                ' On the practice screen the Word column is 85 wide, one pixel narrower than
+                ' elsewhere.
+                If blnFromPracticeScreen = False Then
+
+                    ' Columns 0 and 1 are read only after the style has been added, so by then it
+                    ' must hold at least two column styles or the indexing throws.
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).HeaderText = "Word"
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).Width = 86
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).Alignment = Windows.Forms.HorizontalAlignment.Left
+
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).HeaderText = "Result"
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).Width = 44
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).Alignment = Windows.Forms.HorizontalAlignment.Center
+
+                Else
+
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).HeaderText = "Word"
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).Width = 85
+                    objDatagridGridTableStyleTemp.GridColumnStyles(0).Alignment = Windows.Forms.HorizontalAlignment.Left
+
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).HeaderText = "Result"
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).Width = 44
+                    objDatagridGridTableStyleTemp.GridColumnStyles(1).Alignment = Windows.Forms.HorizontalAlignment.Center
+
+                End If
+
+
+            End If
+
+
+        Catch ex As Exception
+            Throw ex
+        Finally
+
+            If Not IsNothing(objDatagridGridTableStyleTemp) Then
+                objDatagridGridTableStyleTemp.Dispose()
+            End If
+
+        End Try
+
+    End Sub
+
+    Public Sub FormatParagraphWordSummaryGrid(ByRef pDatagrid As Windows.Forms.DataGrid, ByVal MappingTableName As String, Optional ByVal blnFromPracticeScreen As Boolean = False)
+
+        Dim objDatagridGridTableStyle, objDatagridGridTableStyleTemp As Windows.Forms.DataGridTableStyle
+        Dim blnTableStyle As Boolean
+
+        Try
+
+            objDatagridGridTableStyleTemp = New Windows.Forms.DataGridTableStyle
+
+            For Each objDatagridGridTableStyle In pDatagrid.TableStyles
+
+                If objDatagridGridTableStyle.MappingName = MappingTableName Then
+                    blnTableStyle = True
+                End If
+
+            Next
+
+            If blnTableStyle = False Then
+
+                objDatagridGridTableStyleTemp.MappingName = MappingTableName
+
+                pDatagrid.TableStyles.Add(objDatagridGridTableStyleTemp)
+
+                objDatagridGridTableStyleTemp.SelectionBackColor = System.Drawing.Color.Yellow
+                objDatagridGridTableStyleTemp.SelectionForeColor = System.Drawing.Color.Black
+                objDatagridGridTableStyleTemp.AlternatingBackColor = System.Drawing.Color.LightYellow
+                objDatagridGridTableStyleTemp.ReadOnly = True
+
+                objDatagridGridTableStyleTemp.GridColumnStyles(0).HeaderText = "Word"
+                objDatagridGridTableStyleTemp.GridColumnStyles(0).Width = 82
+                objDatagridGridTableStyleTemp.GridColumnStyles(0).Alignment = Windows.Forms.HorizontalAlignment.Left
+
+                objDatagridGridTableStyleTemp.GridColumnStyles(1).HeaderText = "Result"
+                objDatagridGridTableStyleTemp.GridColumnStyles(1).Width = 44
+                objDatagridGridTableStyleTemp.GridColumnStyles(1).Alignment = Windows.Forms.HorizontalAlignment.Center
+
+            End If
+
+
+        Catch ex As Exception
+            Throw ex
+        Finally
+
+            If Not IsNothing(objDatagridGridTableStyleTemp) Then
+                objDatagridGridTableStyleTemp.Dispose()
+            End If
+
+        End Try
+
+    End Sub
+
+    Public Function Calculate_SkillLevel()
+
+        Try
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+    Public Function Calculate_WPM(ByVal intExpectedCharLength As Integer, ByVal intErrorCount As Integer, ByVal dblSentenceTime As Double) As Integer
+        ' Description: To calculate the words per minute for a sentence
+        Try
+
+            ' One word counts as five characters, and each error removes a whole word. With 50
+            ' characters, 2 errors and 30 seconds: (10 - 2) * (60 / 30) = 16. A time of 0 makes
+            ' the Double infinite and CInt throws; more errors than words gives a negative result.
+            ' CInt rounds halves to even, so 12.5 becomes 12.
+            Return CInt((((intExpectedCharLength / 5) - intErrorCount) * (60 / dblSentenceTime)))
+
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Function
+
+
+    Public Sub SetToolTip(ByVal objControl As Windows.Forms.Control, ByVal strToolTip As String)
+
+        Try
+            Dim ttpToolTip As New Windows.Forms.ToolTip
+            ttpToolTip.SetToolTip(objControl, strToolTip)
+        Catch ex As Exception
+            Throw ex
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Builds a region from every pixel that differs from bg_color, one pixel-high run per row; a
+    ''' bitmap with no such pixels gives an empty region.
+    ''' </summary>
+    Public Function GetRegion(ByVal bm As Bitmap, ByVal bg_color As Color) As Region
+
+        Dim reg As New Region
+        ' A new Region covers everything, so it is emptied first; otherwise the unions would add
+        ' nothing visible.
+        reg.MakeEmpty()
+
+        Dim bg_rect As New Rectangle
+        Dim in_bg As Boolean = False
+        Dim x As Integer
+        Dim y As Integer
+
+        For y = 0 To bm.Height - 1
+
+            For x = 0 To bm.Width - 1
+
+                ' in_bg is True while scanning a run of pixels that differ from bg_color.
+                If Not in_bg Then
+
+                    If Not bm.GetPixel(x, y).Equals(bg_color) Then
+
+                        in_bg = True
+
+                        bg_rect.X = x
+                        bg_rect.Y = y
+                        bg_rect.Height = 1
+
+                    End If
+
+                Else
+
+                    If bm.GetPixel(x, y).Equals(bg_color) Then
+
+                        in_bg = False
+
+                        ' The run ends just before x: a run starting at 3 that meets background at
+                        ' 7 is 4 wide, covering pixels 3 to 6.
+                        bg_rect.Width = x - bg_rect.X
+                        reg.Union(bg_rect)
+
+                    End If
+
+                End If
+
+            Next x
+
+            ' A run that reaches the right edge is closed here, and the flag is reset so the next
+            ' row starts outside a run.
+            If in_bg Then
+
+                in_bg = False
+                bg_rect.Width = bm.Width - bg_rect.X
+                reg.Union(bg_rect)
+
+            End If
+
+        Next y
+
+        Return reg
+
+    End Function
+
+End Module
