@@ -36,6 +36,8 @@ Public Class frmMain
     Friend WithEvents mnuSeparator1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
@@ -51,6 +53,8 @@ Public Class frmMain
         Me.mnuSeparator1 = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuLessons = New System.Windows.Forms.MenuItem
+        Me.mnuResults = New System.Windows.Forms.MenuItem
+        Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
@@ -62,7 +66,7 @@ Public Class frmMain
         '
         'mnuMain
         '
-        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuLessons, Me.mnuTools, Me.mnuWindow})
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuLessons, Me.mnuResults, Me.mnuGames, Me.mnuTools, Me.mnuWindow})
         '
         'mnuFile
         '
@@ -90,14 +94,24 @@ Public Class frmMain
         Me.mnuLessons.Index = 1
         Me.mnuLessons.Text = "&Lessons"
         '
+        'mnuResults
+        '
+        Me.mnuResults.Index = 2
+        Me.mnuResults.Text = "&Results"
+        '
+        'mnuGames
+        '
+        Me.mnuGames.Index = 3
+        Me.mnuGames.Text = "&Games"
+        '
         'mnuTools
         '
-        Me.mnuTools.Index = 2
+        Me.mnuTools.Index = 4
         Me.mnuTools.Text = "&Tools"
         '
         'mnuWindow
         '
-        Me.mnuWindow.Index = 3
+        Me.mnuWindow.Index = 5
         Me.mnuWindow.MdiList = True
         Me.mnuWindow.Text = "&Window"
         '
