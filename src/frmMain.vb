@@ -40,6 +40,7 @@ Public Class frmMain
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSavedPracticeResults As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
     Friend WithEvents sbpProgress As System.Windows.Forms.StatusBarPanel
     Friend WithEvents sbpProfile As System.Windows.Forms.StatusBarPanel
@@ -57,6 +58,7 @@ Public Class frmMain
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
+        Me.mnuSavedPracticeResults = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
         Me.sbpProgress = New System.Windows.Forms.StatusBarPanel
         Me.sbpProfile = New System.Windows.Forms.StatusBarPanel
@@ -97,7 +99,13 @@ Public Class frmMain
         'mnuResults
         '
         Me.mnuResults.Index = 2
+        Me.mnuResults.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSavedPracticeResults})
         Me.mnuResults.Text = "&Results"
+        '
+        'mnuSavedPracticeResults
+        '
+        Me.mnuSavedPracticeResults.Index = 0
+        Me.mnuSavedPracticeResults.Text = "&Saved Practice Results"
         '
         'mnuGames
         '
@@ -192,6 +200,10 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuSavedPracticeResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSavedPracticeResults.Click
+        OpenChild(New frmSavedPracticeResults)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click

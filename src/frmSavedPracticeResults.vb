@@ -3179,8 +3179,8 @@ Partial Public Class frmSavedPracticeResults
 
     ''' <summary>
     ''' Shows the selected home-row session from dgSavedPractices in the labels and loads its key
-    ''' results. The grid's columns are read by position: 0 total time, 1 focus, 2 total keystrokes,
-    ''' 3 correct, 4 incorrect.
+    ''' results. The grid's columns are read by position: 1 focus, 2 total time, 3 total keystrokes; the
+    ''' correct and incorrect counts come from the practice's key entries (LoadKeyResults).
     ''' </summary>
     Private Sub SelectPractice()
 
@@ -3207,11 +3207,9 @@ Partial Public Class frmSavedPracticeResults
 
                     ' CStr fails on a DBNull cell. The error is reported in the message box, and
                     ' any labels already filled keep their new text.
-                    Me.lblTotalTime.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 0))
+                    Me.lblTotalTime.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 2))
                     Me.lblFocus.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 1))
-                    Me.lblTotal.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 2))
-                    Me.lblCorrect.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 3))
-                    Me.lblIncorrect.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 4))
+                    Me.lblTotal.Text = CStr(dgSavedPractices(dgSavedPractices.CurrentRowIndex, 3))
 
                     'Populate the character results grid with the key results 
                     'for this totaltime.
@@ -3267,13 +3265,11 @@ Partial Public Class frmSavedPracticeResults
                     AndAlso _
                     dgRandomSavedPractices.CurrentRowIndex < CType(dgRandomSavedPractices.DataSource, SavedPracticeDisplay.SavedPracticeDataTable).Rows.Count Then
 
-                    Me.lblTotalTime_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 0))
+                    Me.lblTotalTime_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 2))
                     ' Focus is written to lblFocus, the same label SelectPractice fills, so it
                     ' shows whichever session was picked last.
                     Me.lblFocus.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 1))
-                    Me.lblTotal_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 2))
-                    Me.lblCorrect_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 3))
-                    Me.lblIncorrect_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 4))
+                    Me.lblTotal_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 3))
 
                     'Populate the character results grid with the key results 
                     'for this totaltime.
@@ -3339,8 +3335,8 @@ Partial Public Class frmSavedPracticeResults
                         lblTotalTime_Sentence.Text = dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 1)
                         lblCorrectWords.Text = dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 2)
                         lblIncorrectWords.Text = dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3)
-                        lblCorrectWordPercent.Text = Format(dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3) / (dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3) + dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 4)), "##0.00%")
-                        lblIncorrectWordPercent.Text = Format(dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 4) / (dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3) + dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 4)), "##0.00%")
+                        lblCorrectWordPercent.Text = Format(dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 2) / (dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 2) + dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3)), "##0.00%")
+                        lblIncorrectWordPercent.Text = Format(dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3) / (dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 2) + dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 3)), "##0.00%")
 
                         ' The first sentence of the selected session is loaded. Column 0 holds the
                         ' practice time text that LoadSentence matches on.
@@ -4034,16 +4030,16 @@ Partial Public Class frmSavedPracticeResults
                 If dt.Rows.Count > 0 Then
                     If dgSavedParagraphs.CurrentRowIndex < CType(dgSavedParagraphs.DataSource, TypingTutor.SavedParagraphPracticeDisplay.SavedParagraphPracticeDisplayDataTable).Rows.Count Then
                         ' Cell indexes assume the display table's column order: 0 is the practice
-                        ' time, 1 the total time, 3 correct words, 4 incorrect words and 5 the
+                        ' time, 1 the total time, 2 correct words, 3 incorrect words and 5 the
                         ' WPM.
                         lblPracticeTime_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 0), String)
                         lblTotalTime_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 1), String)
-                        lblCorrectWords_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3), String)
-                        lblIncorrectWords_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 4), String)
+                        lblCorrectWords_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 2), String)
+                        lblIncorrectWords_Paragraph.Text = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3), String)
                         ' The percentage is correct over correct plus incorrect, e.g. 45 correct
                         ' and 5 incorrect show 90.00%.
-                        lblCorrectWordPercent_Paragraph.Text = Format(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3) / (dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3) + dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 4)), "##0.00%")
-                        lblIncorrectWordPercent_Paragraph.Text = Format(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 4) / (dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3) + dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 4)), "##0.00%")
+                        lblCorrectWordPercent_Paragraph.Text = Format(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 2) / (dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 2) + dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3)), "##0.00%")
+                        lblIncorrectWordPercent_Paragraph.Text = Format(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3) / (dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 2) + dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 3)), "##0.00%")
 
                         intWPM = CType(dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 5), Integer)
                         lblWPM_Paragraph.Text = intWPM.ToString & " WPM"
@@ -4164,10 +4160,10 @@ Partial Public Class frmSavedPracticeResults
 
                                     ' The word summary is created once per practice, so words from
                                     ' every paragraph accumulate in one list.
-                                    drNew = ws.a.NewWordSummaryRow
+                                    drNew = ws.WordSummaryTable.NewWordSummaryRow
                                     drNew.Word = WordDr.ExpectedWord
                                     drNew.Result = WordDr.Correct
-                                    ws.a.AddWordSummaryRow(drNew)
+                                    ws.WordSummaryTable.AddWordSummaryRow(drNew)
 
                                     If WordDr.Correct Then
                                         intCorrect += 1
@@ -4176,9 +4172,9 @@ Partial Public Class frmSavedPracticeResults
                                     End If
                                 Next
 
-                                dgWordSummary_Paragraph.DataSource = ws.a
+                                dgWordSummary_Paragraph.DataSource = ws.WordSummaryTable
 
-                                Common.FormatParagraphWordSummaryGrid(dgWordSummary_Paragraph, ws.a.TableName, False)
+                                Common.FormatParagraphWordSummaryGrid(dgWordSummary_Paragraph, ws.WordSummaryTable.TableName, False)
                             Next
                         End If
                     Next
