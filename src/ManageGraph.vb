@@ -7,7 +7,7 @@ Public Module ManageGraph
     Public Sub WriteGraphData(ByVal pic As PictureBox, ByVal Width As Integer, ByVal Height As Integer, ByVal GridPen As Pen, ByVal LinePen As Pen, ByVal Table As SavedPracticeDisplay.SavedPracticeDataTable)
         Dim values As New ArrayList
         For Each r As SavedPracticeDisplay.SavedPracticeRow In Table.Rows
-            values.Add(Val(r.Accuracy))                 'Val reads "94.00%" as 94
+            values.Add(Val(Replace(r.Accuracy, "%", "")))  '"94.00%" is 94
         Next
         DrawGraph(pic, Width, Height, GridPen, LinePen, values, 100, "%")
     End Sub

@@ -1,0 +1,177 @@
+''' <summary>
+''' The Saved Practice Results screen, opened from the main window's menu over result files that the
+''' tests write through the datasets' own WriteXml.
+''' </summary>
+Public Class SavedPracticeResultsTests
+
+    Private Shared Sub WriteResultFiles()
+        Dim ds As New SavedResults
+        Dim ann As SavedResults.ProfileRow = AddRow(ds.Profile, Nothing, "ProfileName", "Ann")
+        Dim bob As SavedResults.ProfileRow = AddRow(ds.Profile, Nothing, "ProfileName", "Bob")
+        AddKeyPractice(ds, ann, "Home Row Lesson", "Home Row", #3/5/2024 2:15:30 PM#, "00:01:00", "a=a", "s=s", "Space Bar=Space Bar", "d=f")
+        AddKeyPractice(ds, ann, "Home Row Lesson", "Home Row", #3/6/2024 9:00:00 AM#, "00:00:20", "j=j", "k=k")
+        AddKeyPractice(ds, ann, "Random Key Lesson", "Letters", #3/7/2024 10:00:00 AM#, "00:02:00", ".=.", "q=w", "e=e")
+        AddKeyPractice(ds, bob, "Home Row Lesson", "Home Row", #3/7/2024 11:00:00 AM#, "00:03:00", "a=a")
+        ds.WriteXml(DataPath("Results\TutorResults.xml"))
+
+        Dim dsS As New SaveResults_Sentence
+        Dim pS As Data.DataRow = AddRow(dsS.Practice, AddRow(dsS.Profile, Nothing, "ProfileName", "Ann"), "PracticeDateTime", #3/8/2024 11:00:00 AM#, "TotalTime", "00:00:30", "CorrectWordCount", 3, "IncorrectWordCount", 1, "WPM", 40)
+        Dim s As Data.DataRow = AddRow(dsS.Sentences, pS, "ExpectedSentence", "the cat sat down", "EnteredSentence", "the cat sat dwn", "SentenceTime", "00:00:05", "TotalSeconds", 5.0)
+        For Each w As String In "the cat sat".Split(" "c)
+            AddRow(dsS.Words, s, "ExpectedWord", w, "Correct", True)
+        Next
+        AddRow(dsS.Words, s, "ExpectedWord", "down", "Correct", False)
+        dsS.WriteXml(DataPath("Results\TutorResults_Sentence.xml"))
+
+        Dim dsP As New SavedResults_Paragraph
+        Dim pP As Data.DataRow = AddRow(dsP.Practice, AddRow(dsP.Profile, Nothing, "ProfileName", "Ann"), "PracticeDateTime", #3/9/2024 12:00:00 PM#, "TotalTime", "00:01:10", "CorrectWordCount", 5, "IncorrectWordCount", 1, "WPM", "30")
+        Dim para As Data.DataRow = AddRow(dsP.Paragraphs, pP, "ExpectedParagraph", "one two three four five six", "EnteredParagraph", "one two three four five sx", "ParagraphTime", "00:01:10", "ParagraphTotalSeconds", "70")
+        For Each w As String In "one two three four five six".Split(" "c)
+            AddRow(dsP.Words, para, "ExpectedWord", w, "Correct", w <> "six")
+        Next
+        dsP.WriteXml(DataPath("Results\TutorResults_Paragraph.xml"))
+    End Sub
+
+    Private Shared Function AddRow(ByVal t As Data.DataTable, ByVal parent As Data.DataRow, ByVal ParamArray values() As Object) As Data.DataRow
+        Dim r As Data.DataRow = t.NewRow
+        For i As Integer = 0 To values.Length - 1 Step 2
+            r(CStr(values(i))) = values(i + 1)
+        Next
+        t.Rows.Add(r)
+        If parent IsNot Nothing Then r.SetParentRow(parent)
+        Return r
+    End Function
+
+    ''' <summary>Each entry is "entered=expected".</summary>
+    Private Shared Function AddKeyPractice(ByVal ds As SavedResults, ByVal profile As Data.DataRow, ByVal type As String, ByVal focus As String, ByVal at As Date, ByVal time As String, ByVal ParamArray entries() As String) As Data.DataRow
+        Dim correct As Integer
+        For Each e As String In entries
+            If e.Split("="c)(0) = e.Split("="c)(1) Then correct += 1
+        Next
+        Dim p As Data.DataRow = AddRow(ds.Practice, profile, "Type", type, "Focus", focus, "PracticeDateTime", at, "TotalTime", time, "TotalKeys", entries.Length, _
+            "CorrectCount", correct, "IncorrectCount", entries.Length - correct, "CorrectPercent", Format(correct / entries.Length, "##0.00%"), "IncorrectPercent", Format(1 - correct / entries.Length, "##0.00%"))
+        For Each e As String In entries
+            AddRow(ds.CharacterEntries, p, "EnteredChar", e.Split("="c)(0), "ExpectedChar", e.Split("="c)(1), "Result", CStr(e.Split("="c)(0) = e.Split("="c)(1)))
+        Next
+        Return p
+    End Function
+
+    ''' <summary>Opens the screen from the main window's Results menu for the profile.</summary>
+    Private Shared Function OpenResults(ByVal main As frmMain) As Form
+        main.Menu.MenuItems(2).MenuItems(0).PerformClick()
+        Pump(100)
+        Return main.MdiChildren(0)
+    End Function
+
+    Private Shared Function Find(ByVal frm As Form, ByVal name As String) As Control
+        Return frm.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Function Rows(ByVal frm As Form, ByVal grid As String) As Integer
+        Return CType(CType(Find(frm, grid), DataGrid).DataSource, Data.DataTable).Rows.Count
+    End Function
+
+    <Fact()>
+    Public Sub ListsEachKindOfSavedPracticeForTheProfile()
+        WriteResultFiles()
+        Dim main As frmMain = NewMainWindow("Ann")
+        Try
+            Dim frm As Form = OpenResults(main)
+            Dim tabs As TabControl = CType(Find(frm, "TabControl"), TabControl)
+            Assert.Equal("Saved Practice Results - For Ann", frm.Text)
+            For i As Integer = 0 To 3
+                Assert.True(tabs.TabPages(i).Enabled)
+            Next
+            Assert.Equal(2, Rows(frm, "dgSavedPractices"))          'Bob's practice is not listed
+            Assert.NotNull(CType(Find(frm, "picGraph"), PictureBox).Image)
+            tabs.SelectedIndex = 1
+            Assert.Equal(1, Rows(frm, "dgRandomSavedPractices"))
+            Assert.Equal("Letters", Find(frm, "lblFocus").Text)
+            tabs.SelectedIndex = 2
+            Assert.Equal(1, Rows(frm, "dgSentenceSavedPractices"))
+            Assert.Equal(4, CType(CType(Find(frm, "dgWordSummary"), DataGrid).DataSource, Data.DataTable).Rows.Count)
+            tabs.SelectedIndex = 3
+            Assert.Equal(1, Rows(frm, "dgSavedParagraphs"))
+            Assert.Equal("30 WPM", Find(frm, "lblWPM_Paragraph").Text)
+            Assert.Contains("sx", CType(Find(frm, "rtfEnteredResults_Paragraph"), RichTextBox).Text)
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The totals of the selected practice come from the grid columns that hold them: total time and
+    ''' keys for the key lessons, correct and incorrect words for sentences and paragraphs.
+    ''' </summary>
+    <Fact()>
+    Public Sub SelectedPracticeShowsItsSavedTotals()
+        WriteResultFiles()
+        Dim main As frmMain = NewMainWindow("Ann")
+        Try
+            Dim frm As Form = OpenResults(main)
+            Dim tabs As TabControl = CType(Find(frm, "TabControl"), TabControl)
+            Dim grid As DataGrid = CType(Find(frm, "dgSavedPractices"), DataGrid)
+            grid.CurrentRowIndex = 1
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
+            Assert.Equal("00:00:20", Find(frm, "lblTotalTime").Text)
+            Assert.Equal("2", Find(frm, "lblTotal").Text)
+            tabs.SelectedIndex = 1
+            Assert.Equal("00:02:00", Find(frm, "lblTotalTime_Random").Text)
+            Assert.Equal("2", Find(frm, "lblCorrect_Random").Text)
+            Assert.Equal("66.67%", Find(frm, "lblPercentageCorrect_Random").Text)
+            tabs.SelectedIndex = 2
+            Assert.Equal("75.00%", Find(frm, "lblCorrectWordPercent").Text)
+            Assert.Equal("25.00%", Find(frm, "lblIncorrectWordPercent").Text)
+            tabs.SelectedIndex = 3
+            Assert.Equal("5", Find(frm, "lblCorrectWords_Paragraph").Text)
+            Assert.Equal("1", Find(frm, "lblIncorrectWords_Paragraph").Text)
+            Assert.Equal("83.33%", Find(frm, "lblCorrectWordPercent_Paragraph").Text)
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
+    <Fact()>
+    Public Sub ProfileWithoutSavedPracticesHasEveryTabDisabled()
+        WriteResultFiles()
+        Dim main As frmMain = NewMainWindow("Cy")
+        Try
+            Dim tabs As TabControl = CType(Find(OpenResults(main), "TabControl"), TabControl)
+            For i As Integer = 0 To 3
+                Assert.False(tabs.TabPages(i).Enabled)
+            Next
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Accuracy rising from 0% to 100% draws a red line from the bottom left to the top right.
+    ''' </summary>
+    <Fact()>
+    Public Sub GraphDrawsTheValuesInPracticeOrder()
+        Dim ds As New SavedPracticeDisplay
+        For Each a As String In New String() {"0.00%", "100.00%"}
+            Dim r As SavedPracticeDisplay.SavedPracticeRow = ds.SavedPractice.NewSavedPracticeRow
+            r.Accuracy = a
+            ds.SavedPractice.AddSavedPracticeRow(r)
+        Next
+        Dim pic As New PictureBox
+        pic.Size = New Drawing.Size(288, 160)
+        ManageGraph.WriteGraphData(pic, 328, 160, Drawing.Pens.Gray, Drawing.Pens.Red, ds.SavedPractice)
+        Dim bmp As Drawing.Bitmap = CType(pic.Image, Drawing.Bitmap)
+        Assert.True(IsRedIn(bmp, 0, bmp.Height * 3 \ 4, bmp.Width \ 4, bmp.Height))
+        Assert.True(IsRedIn(bmp, bmp.Width * 3 \ 4, 0, bmp.Width, bmp.Height \ 4))
+        Assert.False(IsRedIn(bmp, 0, 0, bmp.Width \ 4, bmp.Height \ 4))
+    End Sub
+
+    Private Shared Function IsRedIn(ByVal bmp As Drawing.Bitmap, ByVal x0 As Integer, ByVal y0 As Integer, ByVal x1 As Integer, ByVal y1 As Integer) As Boolean
+        For x As Integer = x0 To x1 - 1
+            For y As Integer = y0 To y1 - 1
+                If bmp.GetPixel(x, y).ToArgb = Drawing.Color.Red.ToArgb Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+End Class
