@@ -68,9 +68,9 @@ Public Class frmChangeSentences
             If System.IO.File.Exists(strPath) Then
                 dsSentence.ReadXml(strPath)
                 If IsNothing(dsSentence) = False Then
-                    dgEditSentence.DataSource = dsSentence.d
-                    FormatSentenceGrid(dsSentence.d.TableName)
-                    If dsSentence.d.Rows.Count > 0 Then
+                    dgEditSentence.DataSource = dsSentence.Sentences
+                    FormatSentenceGrid(dsSentence.Sentences.TableName)
+                    If dsSentence.Sentences.Rows.Count > 0 Then
                         cmdNewSentence.Enabled = True
                         cmdDelete.Enabled = True
                     Else
@@ -83,8 +83,8 @@ Public Class frmChangeSentences
             Else
                 ' With no file, the grid is still bound to an empty table so the user can type the
                 ' first rows and Save them.
-                dgEditSentence.DataSource = dsSentence.d
-                FormatSentenceGrid(dsSentence.d.TableName)
+                dgEditSentence.DataSource = dsSentence.Sentences
+                FormatSentenceGrid(dsSentence.Sentences.TableName)
                 If IsNothing(dsSentence) = False Then
                     dsSentence.Dispose()
                 End If

@@ -40,6 +40,8 @@ Public Class frmMain
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSentencePractice As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuEditSentences As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
     Friend WithEvents sbpProgress As System.Windows.Forms.StatusBarPanel
     Friend WithEvents sbpProfile As System.Windows.Forms.StatusBarPanel
@@ -57,6 +59,8 @@ Public Class frmMain
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
+        Me.mnuSentencePractice = New System.Windows.Forms.MenuItem
+        Me.mnuEditSentences = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
         Me.sbpProgress = New System.Windows.Forms.StatusBarPanel
         Me.sbpProfile = New System.Windows.Forms.StatusBarPanel
@@ -92,7 +96,13 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice})
         Me.mnuLessons.Text = "&Lessons"
+        '
+        'mnuSentencePractice
+        '
+        Me.mnuSentencePractice.Index = 0
+        Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
         '
         'mnuResults
         '
@@ -107,7 +117,13 @@ Public Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 4
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences})
         Me.mnuTools.Text = "&Tools"
+        '
+        'mnuEditSentences
+        '
+        Me.mnuEditSentences.Index = 0
+        Me.mnuEditSentences.Text = "Edit Sentences"
         '
         'mnuWindow
         '
@@ -192,6 +208,16 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuSentencePractice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSentencePractice.Click
+        OpenChild(New frmSentencePractice)
+    End Sub
+
+    Private Sub mnuEditSentences_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditSentences.Click
+        Dim frm As New frmChangeSentences
+        frm.FromMDI = True
+        OpenChild(frm)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click

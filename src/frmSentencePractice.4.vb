@@ -596,6 +596,7 @@ Partial Public Class frmSentencePractice
             rtfSentence.SelectAll()
             rtfSentence.SelectionColor = Color.Black
             rtfSentence.SelectionFont = objCurrentFont
+            mCurrentSentence = rtfSentence.Rtf
             rtfSentence.SelectionLength = 0
             rtfSentence.Select()
 
@@ -682,10 +683,10 @@ Partial Public Class frmSentencePractice
                     ' Every word becomes one row of the summary grid and adds to either the
                     ' correct or the incorrect count.
                     For Each objWords In mWords
-                        objWordSummaryRow = objWordSummary.WordSummary.NewWordSummaryRow
+                        objWordSummaryRow = objWordSummary.WordSummaryTable.NewWordSummaryRow
                         objWordSummaryRow.Word = objWords.Word
                         objWordSummaryRow.Result = objWords.Correct
-                        objWordSummary.WordSummary.AddWordSummaryRow(objWordSummaryRow)
+                        objWordSummary.WordSummaryTable.AddWordSummaryRow(objWordSummaryRow)
                         If objWords.Correct = True Then
                             intCorrectWords = intCorrectWords + 1
                         Else
@@ -700,8 +701,8 @@ Partial Public Class frmSentencePractice
                     Me.lblIncorrectWordPercent.Text = Format(intIncorrectWords / (intCorrectWords + intIncorrectWords), "##0.00%")
 
                     If Not IsNothing(objWordSummary) Then
-                        Me.dgWordSummary.DataSource = objWordSummary.WordSummary
-                        Common.FormatWordSummaryGrid(Me.dgWordSummary, objWordSummary.WordSummary.TableName, True)
+                        Me.dgWordSummary.DataSource = objWordSummary.WordSummaryTable
+                        Common.FormatWordSummaryGrid(Me.dgWordSummary, objWordSummary.WordSummaryTable.TableName, True)
                     End If
                 End If
 

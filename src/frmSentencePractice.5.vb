@@ -11,8 +11,6 @@ Partial Public Class frmSentencePractice
     Inherits System.Windows.Forms.Form
 
 #Region "Properties"
-    Public Property SentenceResults() As SentenceTutorResults.SentenceResults
-    Public Property TotalTime() As String
 
     Private Sub DisplaySentenceResults()
         Dim dblCorrectWords, dblIncorrectWords As Double
@@ -202,7 +200,7 @@ Partial Public Class frmSentencePractice
                             newRow_Words = dataset_SaveResults.Words.NewWordsRow
 
                             With newRow_Words
-                                .ExpectedWord = Word.ExpectedWord
+                                .ExpectedWord = Word.Word
                                 .Correct = Word.Correct
                                 .SetParentRow(newRow_Sentence)
                             End With
