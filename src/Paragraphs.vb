@@ -16,17 +16,16 @@ Public Class Paragraphs
     End Property
 
     ''' <summary>
-    ''' Returns the entered paragraph as RTF in the given font, each word (split on spaces) compared with
-    ''' the expected word at the same place: right words green, wrong ones red. From the practice screen
-    ''' the expected paragraph is RTF, from the saved results plain text. Sets WPM by Calculate_WPM from
-    ''' the entered characters, one word off per wrong word, over the seconds taken.
+    ''' Returns the entered paragraph as RTF in the given font, each word (split on spaces) blue when it
+    ''' is the expected word at the same place and red when not, as Sentences.MarkSentence does. From the
+    ''' practice screen the expected paragraph is RTF, from the saved results plain text. Sets WPM by
+    ''' Calculate_WPM from the characters typed, those that differ from the expected ones and the seconds.
     ''' </summary>
     Public Function MarkParagraph(ByVal strEntered As String, ByVal strExpected As String, ByVal fntText As Font, ByVal dblSeconds As Double, ByVal blnFromPracticeScreen As Boolean) As String
         Dim rtfMarked As New RichTextBox
         Dim astrExpected() As String
         Dim astrEntered() As String
-        Dim intPos, intWrong As Integer
-        Dim blnRight As Boolean
+        Dim intPos, intErrors As Integer
 
         Try
             If blnFromPracticeScreen Then
@@ -35,7 +34,8 @@ Public Class Paragraphs
             End If
             ' The rich text box keeps line ends as a single LF, so the positions below count the same.
             strEntered = Replace(CStr(strEntered), vbCrLf, vbLf)
-            astrExpected = Split(Replace(CStr(strExpected), vbCrLf, vbLf), " ")
+            strExpected = Replace(CStr(strExpected), vbCrLf, vbLf)
+            astrExpected = Split(strExpected, " ")
             astrEntered = Split(strEntered, " ")
 
             rtfMarked.Text = strEntered
@@ -43,15 +43,20 @@ Public Class Paragraphs
             rtfMarked.SelectionFont = fntText
 
             For i As Integer = 0 To UBound(astrEntered)
-                blnRight = i <= UBound(astrExpected) AndAlso astrEntered(i) = astrExpected(i)
-                If Not blnRight Then intWrong += 1
                 rtfMarked.Select(intPos, astrEntered(i).Length)
-                rtfMarked.SelectionColor = If(blnRight, Color.Green, Color.Red)
+                If i <= UBound(astrExpected) AndAlso astrEntered(i) = astrExpected(i) Then
+                    rtfMarked.SelectionColor = Color.FromArgb(0, 0, 192)
+                Else
+                    rtfMarked.SelectionColor = Color.FromArgb(192, 0, 0)
+                End If
                 intPos += astrEntered(i).Length + 1
             Next
 
+            For i As Integer = 0 To strEntered.Length - 1
+                If i >= strExpected.Length OrElse strEntered.Chars(i) <> strExpected.Chars(i) Then intErrors += 1
+            Next
             If dblSeconds > 0 Then
-                mWPM = Calculate_WPM(Len(strEntered), intWrong, dblSeconds)
+                mWPM = Calculate_WPM(strEntered.Length, intErrors, dblSeconds)
             Else
                 mWPM = 0
             End If
@@ -65,8 +70,8 @@ Public Class Paragraphs
 
     ''' <summary>
     ''' Rates a paragraph by the share of its characters that are not lower-case letters (capitals,
-    ''' digits, punctuation) and by its average word length: Easy up to 5% and 5 characters a word, Hard
-    ''' over 10% or over 6 characters a word, otherwise Medium.
+    ''' digits, punctuation) and by its average word length: Easy up to 8% and 4.5 characters a word,
+    ''' Hard over 12% or over 6 characters a word, otherwise Medium.
     ''' </summary>
     Public Function CalculateDifficulty(ByVal strParagraph As String) As String
         Dim intChars, intSpecial As Integer
@@ -83,9 +88,9 @@ Public Class Paragraphs
 
         dblSpecial = intSpecial / intChars
         dblWordLength = intChars / intWords
-        If dblSpecial > 0.1 Or dblWordLength > 6 Then
+        If dblSpecial > 0.12 Or dblWordLength > 6 Then
             Return CONST_PARAGRAPH_HARD
-        ElseIf dblSpecial <= 0.05 And dblWordLength <= 5 Then
+        ElseIf dblSpecial <= 0.08 And dblWordLength <= 4.5 Then
             Return CONST_PARAGRAPH_EASY
         Else
             Return CONST_PARAGRAPH_MEDIUM

@@ -42,6 +42,8 @@ Public Class frmMain
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
     Friend WithEvents mnuSentencePractice As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEditSentences As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuParagraphLesson As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuManageParagraphs As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
     Friend WithEvents sbpProgress As System.Windows.Forms.StatusBarPanel
     Friend WithEvents sbpProfile As System.Windows.Forms.StatusBarPanel
@@ -61,6 +63,8 @@ Public Class frmMain
         Me.mnuWindow = New System.Windows.Forms.MenuItem
         Me.mnuSentencePractice = New System.Windows.Forms.MenuItem
         Me.mnuEditSentences = New System.Windows.Forms.MenuItem
+        Me.mnuParagraphLesson = New System.Windows.Forms.MenuItem
+        Me.mnuManageParagraphs = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
         Me.sbpProgress = New System.Windows.Forms.StatusBarPanel
         Me.sbpProfile = New System.Windows.Forms.StatusBarPanel
@@ -96,13 +100,18 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice, Me.mnuParagraphLesson})
         Me.mnuLessons.Text = "&Lessons"
         '
         'mnuSentencePractice
         '
         Me.mnuSentencePractice.Index = 0
         Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
+        '
+        'mnuParagraphLesson
+        '
+        Me.mnuParagraphLesson.Index = 1
+        Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
         '
         'mnuResults
         '
@@ -117,13 +126,18 @@ Public Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 4
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences, Me.mnuManageParagraphs})
         Me.mnuTools.Text = "&Tools"
         '
         'mnuEditSentences
         '
         Me.mnuEditSentences.Index = 0
         Me.mnuEditSentences.Text = "Edit Sentences"
+        '
+        'mnuManageParagraphs
+        '
+        Me.mnuManageParagraphs.Index = 1
+        Me.mnuManageParagraphs.Text = "Manage Paragraphs"
         '
         'mnuWindow
         '
@@ -216,6 +230,16 @@ Public Class frmMain
 
     Private Sub mnuEditSentences_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditSentences.Click
         Dim frm As New frmChangeSentences
+        frm.FromMDI = True
+        OpenChild(frm)
+    End Sub
+
+    Private Sub mnuParagraphLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuParagraphLesson.Click
+        OpenChild(New frmParagraphLesson)
+    End Sub
+
+    Private Sub mnuManageParagraphs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuManageParagraphs.Click
+        Dim frm As New frmChangeParagraphs
         frm.FromMDI = True
         OpenChild(frm)
     End Sub

@@ -161,12 +161,12 @@ Public Class frmParagraphLesson
                 'Check to see if dataset contains data
                 If Not IsNothing(mobjParagraphs) Then
 
-                    If mobjParagraphs.ParagraphCollection.Rows.Count > 0 Then
+                    If mobjParagraphs.g.Rows.Count > 0 Then
                         udParagraphNumber.Enabled = True
                         ' Minimum is 1, so value n shows row n - 1. Example: 4 paragraphs give
                         ' values 1 to 4 and rows 0 to 3.
-                        udParagraphNumber.Maximum = CType(mobjParagraphs.ParagraphCollection.Rows.Count, Decimal)
-                        objParagraph = CType(mobjParagraphs.ParagraphCollection.Rows(0), ParagraphCollection.ParagraphCollectionRow)
+                        udParagraphNumber.Maximum = CType(mobjParagraphs.g.Rows.Count, Decimal)
+                        objParagraph = CType(mobjParagraphs.g.Rows(udParagraphNumber.Value - 1), ParagraphCollection.ParagraphCollectionRow)
                         rtfParagraph.Text = objParagraph.Paragraph
                         cmdStart.Enabled = True
 
@@ -212,9 +212,9 @@ Public Class frmParagraphLesson
             If Not IsNothing(mobjParagraphs) Then
 
                 'Make sure we have enough paragraphs
-                If udParagraphNumber.Value <= mobjParagraphs.ParagraphCollection.Rows.Count Then
+                If udParagraphNumber.Value <= mobjParagraphs.g.Rows.Count Then
                     ' Value is a 1-based Decimal, hence the minus one.
-                    rtfParagraph.Text = mobjParagraphs.ParagraphCollection.Rows(udParagraphNumber.Value - 1).Item("Paragraph").ToString
+                    rtfParagraph.Text = mobjParagraphs.g.Rows(udParagraphNumber.Value - 1).Item("Paragraph").ToString
 
                     'If the user scrolls past the last paragraph we get an IndexOutOfBoundsException when
                     'the cursor tries to select text that doesn't exist.
@@ -830,11 +830,11 @@ Public Class frmParagraphLesson
                         'Loop through each word for display
                         For Each objWord In mWords
 
-                            objNewRow = objSummary.WordSummary.NewWordSummaryRow
+                            objNewRow = objSummary.WordSummaryTable.NewWordSummaryRow
                             objNewRow.Word = objWord.Word
                             objNewRow.Result = objWord.Correct
 
-                            objSummary.WordSummary.AddWordSummaryRow(objNewRow)
+                            objSummary.WordSummaryTable.AddWordSummaryRow(objNewRow)
 
                             'Increment counters
                             If objWord.Correct Then
@@ -862,10 +862,10 @@ Public Class frmParagraphLesson
                         .lblIncorrectWordPercent.Text = Format(intIncorrect / (intCorrect + intIncorrect), "##0.00%")
 
                         If Not IsNothing(objSummary) Then
-                            .dgWordSummary.DataSource = objSummary.WordSummary
+                            .dgWordSummary.DataSource = objSummary.WordSummaryTable
 
                             'Format the data grid
-                            FormatWordSummaryGrid(.dgWordSummary, objSummary.WordSummary.TableName, True)
+                            FormatWordSummaryGrid(.dgWordSummary, objSummary.WordSummaryTable.TableName, True)
                         End If
 
                     End If
@@ -987,12 +987,12 @@ Public Class frmParagraphLesson
 
                     If strHours = "00" Then
                         If strMinutes = "00" Then
-                            lblTotalTime.Text = strSeconds & "." & CInt(Mid(strMilliseconds, 1, 3)).ToString & " seconds"
+                            lblTotalTime.Text = strSeconds & "." & Format(CInt(strMilliseconds), "000") & " seconds"
                         Else
-                            lblTotalTime.Text = strMinutes & ":" & strSeconds & "." & CInt(Mid(strMilliseconds, 1, 3)).ToString & " minutes"
+                            lblTotalTime.Text = strMinutes & ":" & strSeconds & "." & Format(CInt(strMilliseconds), "000") & " minutes"
                         End If
                     Else
-                        lblTotalTime.Text = strHours & ":" & strMinutes & ":" & strSeconds & "." & CInt(Mid(strMilliseconds, 1, 3)).ToString & " hours"
+                        lblTotalTime.Text = strHours & ":" & strMinutes & ":" & strSeconds & "." & Format(CInt(strMilliseconds), "000") & " hours"
                     End If
 
                 End If
