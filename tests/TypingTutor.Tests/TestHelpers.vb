@@ -36,3 +36,36 @@ Public Module TestHelpers
     End Function
 
 End Module
+
+''' <summary>
+''' Answers each message box that the program shows while it is alive, as a user would: the text is kept in
+''' Messages and the box is closed with the given answer.
+''' </summary>
+Public Class MessageBoxAnswerer
+    Implements IDisposable
+
+    Public ReadOnly Messages As New Collections.Generic.List(Of String)
+    Private WithEvents mTimer As New Timer
+    Private mAnswer As DialogResult
+
+    Public Sub New(ByVal answer As DialogResult)
+        mAnswer = answer
+        mTimer.Interval = 50
+        mTimer.Start()
+    End Sub
+
+    Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
+        For Each frm As Form In Application.OpenForms
+            If frm.GetType.Name = "MessageBoxForm" Then
+                Messages.Add(CStr(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)))
+                frm.DialogResult = mAnswer
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        mTimer.Dispose()
+    End Sub
+
+End Class
