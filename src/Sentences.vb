@@ -27,6 +27,8 @@ Public Class Sentences
                 rtfMarked.Rtf = ExpectedSentence
                 ExpectedSentence = rtfMarked.Text
             End If
+            ' Under Mono the text read back from RTF ends in a line feed.
+            ExpectedSentence = ExpectedSentence.TrimEnd(ControlChars.Cr, ControlChars.Lf)
             Dim intErrors As Integer
             For intPos As Integer = 0 To EnteredSentence.Length - 1
                 If intPos >= ExpectedSentence.Length OrElse EnteredSentence.Chars(intPos) <> ExpectedSentence.Chars(intPos) Then intErrors += 1

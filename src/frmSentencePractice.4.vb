@@ -210,7 +210,8 @@ Partial Public Class frmSentencePractice
             objTempRichBox = New System.Windows.Forms.RichTextBox
             objTempRichBox.Rtf = strExpectedSentence
             strExpectedText = objTempRichBox.Text
-            intCharCount = strExpectedText.Length
+            ' Under Mono the text read back from RTF ends in a line feed, which is no part of the last word.
+            intCharCount = strExpectedText.TrimEnd(ControlChars.Cr, ControlChars.Lf).Length
             ' Splits the plain text on single spaces. A word counts as correct if it appears
             ' anywhere in the entered sentence, not only at the same position. For example, with
             ' expected "the cat sat" and entered "sat the cat", all three words are marked
