@@ -33,8 +33,9 @@ Public Class Paragraphs
                 strExpected = rtfMarked.Text
             End If
             ' The rich text box keeps line ends as a single LF, so the positions below count the same.
+            ' Under Mono the text read back from RTF also ends in a line feed.
             strEntered = Replace(CStr(strEntered), vbCrLf, vbLf)
-            strExpected = Replace(CStr(strExpected), vbCrLf, vbLf)
+            strExpected = Replace(CStr(strExpected), vbCrLf, vbLf).TrimEnd(ControlChars.Lf)
             astrExpected = Split(strExpected, " ")
             astrEntered = Split(strEntered, " ")
 

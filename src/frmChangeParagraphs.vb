@@ -150,8 +150,8 @@ Public Class frmChangeParagraphs
 
     Private Sub frmChangeParagraphs_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
-            ' Closing is cancelled and the form is disposed directly instead.
-            e.Cancel = True
+            ' The form is disposed directly. Cancelling the close as well left the lesson behind the
+            ' dialog disabled under Mono.
             RemoveForm(Me)
             Me.Dispose()
 

@@ -1063,7 +1063,8 @@ Public Class frmParagraphLesson
             'Get the string
             strEnteredText = objTempParagraph.Text
 
-            intLen = Len(strEnteredText)
+            ' Under Mono the text read back from RTF ends in a line feed, which is no part of the last word.
+            intLen = Len(strEnteredText.TrimEnd(ControlChars.Cr, ControlChars.Lf))
 
             i = 1
 
