@@ -930,7 +930,7 @@ Partial Class frmSentencePractice
 		Me.Label13.ForeColor = System.Drawing.Color.White
 		Me.Label13.Location = New System.Drawing.Point(450, 4)
 		Me.Label13.Name = "Label13"
-		Me.Label13.Size = New System.Drawing.Size(173, 16)
+		Me.Label13.Size = New System.Drawing.Size(173, 17)
 		Me.Label13.TabIndex = 128
 		Me.Label13.Text = "Status"
 		Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -942,7 +942,7 @@ Partial Class frmSentencePractice
 		Me.Label1.ForeColor = System.Drawing.Color.White
 		Me.Label1.Location = New System.Drawing.Point(4, 4)
 		Me.Label1.Name = "Label1"
-		Me.Label1.Size = New System.Drawing.Size(438, 16)
+		Me.Label1.Size = New System.Drawing.Size(438, 17)
 		Me.Label1.TabIndex = 127
 		Me.Label1.Text = "Practice Options"
 		Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -955,7 +955,7 @@ Partial Class frmSentencePractice
 		Me.Label12.ForeColor = System.Drawing.Color.White
 		Me.Label12.Location = New System.Drawing.Point(4, 230)
 		Me.Label12.Name = "Label12"
-		Me.Label12.Size = New System.Drawing.Size(438, 16)
+		Me.Label12.Size = New System.Drawing.Size(438, 19)
 		Me.Label12.TabIndex = 125
 		Me.Label12.Text = "Practice Area"
 		Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1122,7 +1122,7 @@ Partial Class frmSentencePractice
 		Me.lblElapsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblElapsed.Location = New System.Drawing.Point(450, 230)
 		Me.lblElapsed.Name = "lblElapsed"
-		Me.lblElapsed.Size = New System.Drawing.Size(88, 16)
+		Me.lblElapsed.Size = New System.Drawing.Size(110, 18)
 		Me.lblElapsed.TabIndex = 91
 		Me.lblElapsed.Text = "Elapsed Time:"
 		Me.lblElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1385,7 +1385,7 @@ Partial Class frmSentencePractice
 		Me.lblWPM.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblWPM.Location = New System.Drawing.Point(354, 163)
 		Me.lblWPM.Name = "lblWPM"
-		Me.lblWPM.Size = New System.Drawing.Size(64, 17)
+		Me.lblWPM.Size = New System.Drawing.Size(64, 20)
 		Me.lblWPM.TabIndex = 122
 		'
 		'Label15
@@ -1405,7 +1405,7 @@ Partial Class frmSentencePractice
 		Me.lblSentenceTime.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblSentenceTime.Location = New System.Drawing.Point(269, 59)
 		Me.lblSentenceTime.Name = "lblSentenceTime"
-		Me.lblSentenceTime.Size = New System.Drawing.Size(149, 16)
+		Me.lblSentenceTime.Size = New System.Drawing.Size(149, 20)
 		Me.lblSentenceTime.TabIndex = 117
 		Me.lblSentenceTime.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 		'
@@ -1525,7 +1525,7 @@ Partial Class frmSentencePractice
 		Me.Label4.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Label4.Location = New System.Drawing.Point(7, 58)
 		Me.Label4.Name = "Label4"
-		Me.Label4.Size = New System.Drawing.Size(146, 17)
+		Me.Label4.Size = New System.Drawing.Size(160, 20)
 		Me.Label4.TabIndex = 115
 		Me.Label4.Text = "Expected Sentence"
 		'
@@ -1534,7 +1534,7 @@ Partial Class frmSentencePractice
 		Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Label3.Location = New System.Drawing.Point(172, 58)
 		Me.Label3.Name = "Label3"
-		Me.Label3.Size = New System.Drawing.Size(98, 16)
+		Me.Label3.Size = New System.Drawing.Size(98, 18)
 		Me.Label3.TabIndex = 118
 		Me.Label3.Text = "Sentence Time:"
 		'
@@ -1544,7 +1544,7 @@ Partial Class frmSentencePractice
 		Me.lblPracticeSaved.ForeColor = System.Drawing.Color.Red
 		Me.lblPracticeSaved.Location = New System.Drawing.Point(343, 374)
 		Me.lblPracticeSaved.Name = "lblPracticeSaved"
-		Me.lblPracticeSaved.Size = New System.Drawing.Size(112, 16)
+		Me.lblPracticeSaved.Size = New System.Drawing.Size(125, 18)
 		Me.lblPracticeSaved.TabIndex = 102
 		Me.lblPracticeSaved.Text = "Practice Saved!"
 		Me.lblPracticeSaved.TextAlign = System.Drawing.ContentAlignment.MiddleRight
