@@ -14,72 +14,78 @@ Public Class SentencePracticeTests
             "<SentenceCollection><Sentence>The quick brown fox jumps over the lazy dog.</Sentence></SentenceCollection>" &
             "<SentenceCollection><Sentence>" & Sentence2 & "</Sentence></SentenceCollection></SentenceCollection>")
         ResetFile("Results\TutorResults_Sentence.xml")
-        mMain = NewMainWindow("Ann")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         gintTargetWPM = 0
-        mMain.Close()
-        mMain.Dispose()
+        If mMain IsNot Nothing Then mMain.Close()
     End Sub
 
-    Private Function OpenLesson() As Form
-        mMain.Menu.MenuItems(1).MenuItems(0).PerformClick()
+    ''' <summary>
+    ''' Opens the lesson from the menu; an error shown in a message box while it loads fails the test.
+    ''' </summary>
+    Private Function OpenLesson(ByVal userName As String) As frmSentencePractice
+        If mMain Is Nothing Then mMain = NewMainWindow(userName)
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            mMain.mnuSentencePractice.PerformClick()
+            Assert.Empty(objAnswer.Messages)
+        End Using
         Return mMain.ActiveMdiChild
     End Function
 
     ''' <summary>
-    ''' Picks the sentence, starts, waits out the countdown and types the text one character at a time.
+    ''' Picks the sentence, starts, waits out the countdown and types the text one character at a time;
+    ''' the question at the end is answered Yes (see the results).
     ''' </summary>
-    Private Sub TypeSentence(ByVal frm As Form, ByVal number As Integer, ByVal typed As String)
-        CType(Ctl(frm, "udNumberofSentences"), NumericUpDown).Value = number
-        CType(Ctl(frm, "cmdStart"), Button).PerformClick()
+    Private Function TypeSentence(ByVal frm As frmSentencePractice, ByVal number As Integer, ByVal typed As String) As MessageBoxAnswerer
+        frm.udNumberofSentences.Value = number
+        frm.cmdStart.PerformClick()
         Pump(3300)
-        Dim txt As TextBox = Ctl(frm, "txtEnteredSentence")
-        Assert.True(txt.Enabled)
+        Assert.True(frm.txtEnteredSentence.Enabled)
+        Dim objAnswer As New MessageBoxAnswerer(DialogResult.Yes)
         For Each c As Char In typed
-            txt.AppendText(c)
+            frm.txtEnteredSentence.AppendText(c)
             Pump(15)
         Next
-    End Sub
+        Return objAnswer
+    End Function
 
     <Fact()>
     Public Sub SentenceTwoWithOneWrongWord_ShowsCountsWpmAndMarkedSentence()
         gintTargetWPM = 25
-        Dim frm As Form = OpenLesson()
-        Assert.Equal("The quick brown fox jumps over the lazy dog.", Ctl(frm, "rtfSentence").Text)
-        Dim tmr As Timer = AnswerMessageBoxes("Yes")
-        TypeSentence(frm, 2, "Practice a littel every day and your speed will grow.")
-        tmr.Stop()
+        Dim frm As frmSentencePractice = OpenLesson("Ann")
+        Assert.Equal("The quick brown fox jumps over the lazy dog.", frm.rtfSentence.Text)
+        Using objAnswer As MessageBoxAnswerer = TypeSentence(frm, 2, "Practice a littel every day and your speed will grow.")
+            Assert.EndsWith("Would you like to see your results?", objAnswer.Messages.Single)
+        End Using
 
-        Assert.Equal(1, CType(Ctl(frm, "tbSentencePractice"), TabControl).SelectedIndex)
-        Assert.Equal("9", Ctl(frm, "lblCorrectWords").Text)
-        Assert.Equal("1", Ctl(frm, "lblIncorrectWords").Text)
-        Assert.Equal("90.00%", Ctl(frm, "lblCorrectWordPercent").Text)
-        Assert.Equal("9", Ctl(frm, "lblSentenceCorrectWords").Text)
-        Assert.True(CInt(Ctl(frm, "lblWPM").Text) > 25)
-        Assert.True(Ctl(frm, "picAchievedWPM").Visible)
-        Assert.StartsWith(Sentence2, Ctl(frm, "rtfExpected").Text)
-        Dim rtfEntered As RichTextBox = Ctl(frm, "rtfEntered")
-        rtfEntered.Select(11, 6)
-        Assert.Equal("littel", rtfEntered.SelectedText)
-        Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb, rtfEntered.SelectionColor.ToArgb)
-        Dim dt As DataTable = CType(Ctl(frm, "dgWordSummary"), DataGrid).DataSource
-        Assert.Equal(10, dt.Rows.Count)
-        Assert.True(CType(Ctl(frm, "cmdSave"), Button).Enabled)
+        Assert.Equal(1, frm.tbSentencePractice.SelectedIndex)
+        Assert.Equal("9", frm.lblCorrectWords.Text)
+        Assert.Equal("1", frm.lblIncorrectWords.Text)
+        Assert.Equal("90.00%", frm.lblCorrectWordPercent.Text)
+        Assert.Equal("9", frm.lblSentenceCorrectWords.Text)
+        Assert.True(CInt(frm.lblWPM.Text) > 25)
+        Assert.True(frm.picAchievedWPM.Visible)
+        Assert.StartsWith(Sentence2, frm.rtfExpected.Text)
+        frm.rtfEntered.Select(11, 6)
+        Assert.Equal("littel", frm.rtfEntered.SelectedText)
+        Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb, frm.rtfEntered.SelectionColor.ToArgb)
+        Dim rows As WordSummary.WordSummaryDataTable = frm.dgWordSummary.DataSource
+        Assert.Equal(10, rows.Rows.Count)
+        Assert.False(CType(rows.Rows(2), WordSummary.WordSummaryRow).Result)
+        Assert.True(frm.cmdSave.Enabled)
     End Sub
 
     <Fact()>
     Public Sub StopPartWay_CountsTheExpectedSentenceAgainstWhatWasTyped()
-        Dim frm As Form = OpenLesson()
-        Dim tmr As Timer = AnswerMessageBoxes("Yes")
-        TypeSentence(frm, 2, "Practice a")
-        CType(Ctl(frm, "cmdStop"), Button).PerformClick()
-        tmr.Stop()
+        Dim frm As frmSentencePractice = OpenLesson("Ann")
+        Using TypeSentence(frm, 2, "Practice a")
+            frm.cmdStop.PerformClick()
+        End Using
 
-        Assert.StartsWith(Sentence2, Ctl(frm, "rtfExpected").Text)
-        Assert.Equal("1", Ctl(frm, "lblCorrectWords").Text)
-        Assert.Equal("9", Ctl(frm, "lblIncorrectWords").Text)
+        Assert.StartsWith(Sentence2, frm.rtfExpected.Text)
+        Assert.Equal("1", frm.lblCorrectWords.Text)
+        Assert.Equal("9", frm.lblIncorrectWords.Text)
     End Sub
 
     <Fact()>
@@ -98,61 +104,81 @@ Public Class SentencePracticeTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' With no profile chosen, Save asks for one through the profile dialog, then adds the practice to
+    ''' the saved ones.
+    ''' </summary>
     <Fact()>
-    Public Sub Save_AppendsThePracticeUnderTheProfile()
+    Public Sub Save_AsksForProfileThenAddsThePractice()
+        ResetFile("Users\UserProfiles.xml")
         Dim dsEarlier As New SaveResults_Sentence
         Dim rowProfile As SaveResults_Sentence.ProfileRow = dsEarlier.Profile.NewProfileRow
         rowProfile.ProfileName = "Bob"
         dsEarlier.Profile.AddProfileRow(rowProfile)
         dsEarlier.WriteXml(DataPath("Results\TutorResults_Sentence.xml"))
-        Dim frm As Form = OpenLesson()
-        Dim tmr As Timer = AnswerMessageBoxes("Yes")
-        TypeSentence(frm, 2, "Practice a littel every day and your speed will grow.")
-        CType(Ctl(frm, "cmdSave"), Button).PerformClick()
-        tmr.Stop()
+        Dim frm As frmSentencePractice = OpenLesson("")
+        TypeSentence(frm, 2, "Practice a littel every day and your speed will grow.").Dispose()
 
-        Assert.True(Ctl(frm, "lblPracticeSaved").Visible)
-        Assert.False(CType(Ctl(frm, "cmdSave"), Button).Enabled)
+        Dim tmrProfile As New Timer With {.Interval = 100}
+        AddHandler tmrProfile.Tick, Sub()
+                                        For Each dlg As Form In Application.OpenForms
+                                            If TypeOf dlg Is frmProfile Then
+                                                CType(dlg, frmProfile).txtProfileName.Text = "Ann"
+                                                CType(dlg, frmProfile).cmdOK.PerformClick()
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+        tmrProfile.Start()
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            frm.cmdSave.PerformClick()
+            Assert.StartsWith("You have not set a profile", objAnswer.Messages.First)
+            Assert.Equal("Results saved successfully!", objAnswer.Messages.Last)
+        End Using
+        tmrProfile.Dispose()
+
+        Assert.True(frm.lblPracticeSaved.Visible)
+        Assert.False(frm.cmdSave.Enabled)
         Dim ds As SaveResults_Sentence = New Sentences().Load_SavedProfileSentences()
-        Dim rows As DataRow() = ds.Profile.Select("ProfileName='Ann'")
         Assert.Equal(2, ds.Profile.Rows.Count)
-        Assert.Single(rows)
-        Dim rowPractice As SaveResults_Sentence.PracticeRow = rows(0).GetChildRows("Profile_Practice")(0)
+        Dim rowPractice As SaveResults_Sentence.PracticeRow = ds.Profile.Select("ProfileName='Ann'").Single.GetChildRows("Profile_Practice").Single
         Assert.Equal(9, rowPractice.CorrectWordCount)
         Assert.Equal(1, rowPractice.IncorrectWordCount)
-        Assert.True(rowPractice.WPM > 0)
-        Dim rowSentence As SaveResults_Sentence.SentencesRow = rowPractice.GetChildRows("Practice_Sentences")(0)
+        Assert.Equal(CLng(frm.lblWPM.Text), rowPractice.WPM)
+        Dim rowSentence As SaveResults_Sentence.SentencesRow = rowPractice.GetChildRows("Practice_Sentences").Single
         Assert.StartsWith(Sentence2, rowSentence.ExpectedSentence)
-        Dim words As DataRow() = rowSentence.GetChildRows("Sentences_Words")
+        Dim words As SaveResults_Sentence.WordsRow() = rowSentence.GetChildRows("Sentences_Words").Cast(Of SaveResults_Sentence.WordsRow).ToArray
         Assert.Equal(10, words.Length)
-        Assert.Equal("little", CType(words(2), SaveResults_Sentence.WordsRow).ExpectedWord)
-        Assert.False(CType(words(2), SaveResults_Sentence.WordsRow).Correct)
+        Assert.Equal("little", words(2).ExpectedWord)
+        Assert.False(words(2).Correct)
     End Sub
 
     <Fact()>
     Public Sub Editor_SentenceAddedIsOfferedAndOneDeletedIsGone()
-        mMain.Menu.MenuItems(4).MenuItems(0).PerformClick()
-        Dim frmEdit As Form = mMain.ActiveMdiChild
+        mMain = NewMainWindow("Ann")
+        mMain.mnuEditSentences.PerformClick()
+        Dim frmEdit As frmChangeSentences = mMain.ActiveMdiChild
         Assert.Equal(New Drawing.Point(0, 0), frmEdit.Location)
-        Dim dg As DataGrid = Ctl(frmEdit, "dgEditSentence")
-        Dim tmr As Timer = AnswerMessageBoxes("Yes")
-        CType(Ctl(frmEdit, "cmdNewSentence"), Button).PerformClick()
-        Assert.Equal(2, dg.CurrentCell.RowNumber)
-        ' A sentence typed into the new row, and the edit ended as when the grid loses the focus.
-        dg(dg.CurrentCell) = "Home row keys are where your fingers rest."
-        dg.BindingContext(dg.DataSource).EndCurrentEdit()
-        CType(Ctl(frmEdit, "cmdSave"), Button).PerformClick()
-        dg.CurrentCell = New DataGridCell(0, 0)
-        CType(Ctl(frmEdit, "cmdDelete"), Button).PerformClick()
-        tmr.Stop()
+        Dim dg As DataGrid = frmEdit.dgEditSentence
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.Yes)
+            frmEdit.cmdNewSentence.PerformClick()
+            Assert.Equal(2, dg.CurrentCell.RowNumber)
+            ' A sentence typed into the new row, and the edit ended as when the grid loses the focus.
+            dg(dg.CurrentCell) = "Home row keys are where your fingers rest."
+            dg.BindingContext(dg.DataSource).EndCurrentEdit()
+            frmEdit.cmdSave.PerformClick()
+            dg.CurrentCell = New DataGridCell(0, 0)
+            frmEdit.cmdDelete.PerformClick()
+            Assert.Equal({"Changes saved!", "Are you sure you want to delete the following sentence?" & vbCrLf & vbCrLf &
+                          "The quick brown fox jumps over the lazy dog.", "Sentence deleted!"}, objAnswer.Messages)
+        End Using
         frmEdit.Close()
 
-        Dim frm As Form = OpenLesson()
-        Dim ud As NumericUpDown = Ctl(frm, "udNumberofSentences")
-        Assert.Equal(2, ud.Maximum)
-        Assert.Equal(Sentence2, Ctl(frm, "rtfSentence").Text)
-        ud.Value = 2
-        Assert.Equal("Home row keys are where your fingers rest.", Ctl(frm, "rtfSentence").Text)
+        Dim frm As frmSentencePractice = OpenLesson("Ann")
+        Assert.Equal(2, frm.udNumberofSentences.Maximum)
+        Assert.Equal(Sentence2, frm.rtfSentence.Text)
+        frm.udNumberofSentences.Value = 2
+        Assert.Equal("Home row keys are where your fingers rest.", frm.rtfSentence.Text)
     End Sub
 
 End Class

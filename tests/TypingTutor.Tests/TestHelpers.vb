@@ -35,37 +35,6 @@ Public Module TestHelpers
         Return frm
     End Function
 
-    ''' <summary>
-    ''' A control of the form by its Name (the forms' control fields are Friend).
-    ''' </summary>
-    Public Function Ctl(ByVal frm As Form, ByVal name As String) As Control
-        Return frm.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>
-    ''' While the returned timer runs, each message box shown is answered with its button of the given
-    ''' text ("Yes", "No"), or its first button when it has none such (OK). Stop the timer when done.
-    ''' </summary>
-    Public Function AnswerMessageBoxes(ByVal answer As String) As Timer
-        Dim tmr As New Timer
-        tmr.Interval = 100
-        AddHandler tmr.Tick, Sub()
-                                 Dim boxes As New Collections.Generic.List(Of Form)
-                                 For Each frm As Form In Application.OpenForms
-                                     If frm.GetType.Name.Contains("MessageBox") Then boxes.Add(frm)
-                                 Next
-                                 For Each frm As Form In boxes
-                                     Dim btnAnswer As Button = Nothing
-                                     For Each ctl As Control In frm.Controls
-                                         If TypeOf ctl Is Button AndAlso (btnAnswer Is Nothing OrElse ctl.Text.Replace("&", "") = answer) Then btnAnswer = ctl
-                                     Next
-                                     btnAnswer.PerformClick()
-                                 Next
-                             End Sub
-        tmr.Start()
-        Return tmr
-    End Function
-
 End Module
 
 ''' <summary>
