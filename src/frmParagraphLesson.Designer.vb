@@ -298,16 +298,16 @@ Partial Class frmParagraphLesson
         Me.lblTimeElapsed.ForeColor = System.Drawing.Color.Navy
         Me.lblTimeElapsed.Location = New System.Drawing.Point(288, 312)
         Me.lblTimeElapsed.Name = "lblTimeElapsed"
-        Me.lblTimeElapsed.Size = New System.Drawing.Size(180, 16)
+        Me.lblTimeElapsed.Size = New System.Drawing.Size(180, 20)
         Me.lblTimeElapsed.TabIndex = 127
         Me.lblTimeElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblElapsed
         '
         Me.lblElapsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblElapsed.Location = New System.Drawing.Point(199, 312)
+        Me.lblElapsed.Location = New System.Drawing.Point(179, 312)
         Me.lblElapsed.Name = "lblElapsed"
-        Me.lblElapsed.Size = New System.Drawing.Size(88, 16)
+        Me.lblElapsed.Size = New System.Drawing.Size(108, 20)
         Me.lblElapsed.TabIndex = 128
         Me.lblElapsed.Text = "Elapsed Time:"
         Me.lblElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -564,7 +564,7 @@ Partial Class frmParagraphLesson
         Me.lblTotalTime.ForeColor = System.Drawing.Color.Black
         Me.lblTotalTime.Location = New System.Drawing.Point(141, 45)
         Me.lblTotalTime.Name = "lblTotalTime"
-        Me.lblTotalTime.Size = New System.Drawing.Size(230, 16)
+        Me.lblTotalTime.Size = New System.Drawing.Size(230, 19)
         Me.lblTotalTime.TabIndex = 114
         '
         'Label5
@@ -598,7 +598,7 @@ Partial Class frmParagraphLesson
         Me.lblWPM.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.lblWPM.Location = New System.Drawing.Point(391, 209)
         Me.lblWPM.Name = "lblWPM"
-        Me.lblWPM.Size = New System.Drawing.Size(55, 16)
+        Me.lblWPM.Size = New System.Drawing.Size(55, 20)
         Me.lblWPM.TabIndex = 5
         Me.lblWPM.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -662,7 +662,7 @@ Partial Class frmParagraphLesson
         Me.lblPracticeSaved.ForeColor = System.Drawing.Color.Red
         Me.lblPracticeSaved.Location = New System.Drawing.Point(358, 383)
         Me.lblPracticeSaved.Name = "lblPracticeSaved"
-        Me.lblPracticeSaved.Size = New System.Drawing.Size(112, 16)
+        Me.lblPracticeSaved.Size = New System.Drawing.Size(124, 20)
         Me.lblPracticeSaved.TabIndex = 103
         Me.lblPracticeSaved.Text = "Practice Saved!"
         Me.lblPracticeSaved.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
