@@ -36,6 +36,7 @@ Public Class frmMain
     Friend WithEvents mnuSeparator1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReviewFingerPositions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
@@ -58,6 +59,7 @@ Public Class frmMain
         Me.mnuSeparator1 = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuLessons = New System.Windows.Forms.MenuItem
+        Me.mnuReviewFingerPositions = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
@@ -102,7 +104,7 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice, Me.mnuParagraphLesson})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
         '
         'mnuSentencePractice
@@ -114,6 +116,11 @@ Public Class frmMain
         '
         Me.mnuParagraphLesson.Index = 1
         Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
+        '
+        'mnuReviewFingerPositions
+        '
+        Me.mnuReviewFingerPositions.Index = 2
+        Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
         '
@@ -254,6 +261,10 @@ Public Class frmMain
         Dim frm As New frmChangeParagraphs
         frm.FromMDI = True
         OpenChild(frm)
+    End Sub
+
+    Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
+        OpenChild(New frmReviewFingerPositions)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
