@@ -56,19 +56,20 @@ Public Class SavedPracticeResultsTests
         Return p
     End Function
 
-    ''' <summary>Opens the screen from the main window's Results menu for the profile.</summary>
-    Private Shared Function OpenResults(ByVal main As frmMain) As Form
-        main.Menu.MenuItems(2).MenuItems(0).PerformClick()
-        Pump(100)
-        Return main.MdiChildren(0)
+    ''' <summary>
+    ''' Opens the screen from the main window's Results menu; a message box (an error) fails the test.
+    ''' </summary>
+    Private Shared Function OpenResults(ByVal main As frmMain) As frmSavedPracticeResults
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            main.mnuSavedPracticeResults.PerformClick()
+            Pump(200)
+            Assert.Empty(objAnswer.Messages)
+        End Using
+        Return CType(main.MdiChildren(0), frmSavedPracticeResults)
     End Function
 
-    Private Shared Function Find(ByVal frm As Form, ByVal name As String) As Control
-        Return frm.Controls.Find(name, True)(0)
-    End Function
-
-    Private Shared Function Rows(ByVal frm As Form, ByVal grid As String) As Integer
-        Return CType(CType(Find(frm, grid), DataGrid).DataSource, Data.DataTable).Rows.Count
+    Private Shared Function Rows(ByVal grid As DataGrid) As Integer
+        Return CType(grid.DataSource, Data.DataTable).Rows.Count
     End Function
 
     <Fact()>
@@ -76,24 +77,24 @@ Public Class SavedPracticeResultsTests
         WriteResultFiles()
         Dim main As frmMain = NewMainWindow("Ann")
         Try
-            Dim frm As Form = OpenResults(main)
-            Dim tabs As TabControl = CType(Find(frm, "TabControl"), TabControl)
+            Dim frm As frmSavedPracticeResults = OpenResults(main)
             Assert.Equal("Saved Practice Results - For Ann", frm.Text)
             For i As Integer = 0 To 3
-                Assert.True(tabs.TabPages(i).Enabled)
+                Assert.True(frm.TabControl.TabPages(i).Enabled)
             Next
-            Assert.Equal(2, Rows(frm, "dgSavedPractices"))          'Bob's practice is not listed
-            Assert.NotNull(CType(Find(frm, "picGraph"), PictureBox).Image)
-            tabs.SelectedIndex = 1
-            Assert.Equal(1, Rows(frm, "dgRandomSavedPractices"))
-            Assert.Equal("Letters", Find(frm, "lblFocus").Text)
-            tabs.SelectedIndex = 2
-            Assert.Equal(1, Rows(frm, "dgSentenceSavedPractices"))
-            Assert.Equal(4, CType(CType(Find(frm, "dgWordSummary"), DataGrid).DataSource, Data.DataTable).Rows.Count)
-            tabs.SelectedIndex = 3
-            Assert.Equal(1, Rows(frm, "dgSavedParagraphs"))
-            Assert.Equal("30 WPM", Find(frm, "lblWPM_Paragraph").Text)
-            Assert.Contains("sx", CType(Find(frm, "rtfEnteredResults_Paragraph"), RichTextBox).Text)
+            Assert.Equal(2, Rows(frm.dgSavedPractices))            'Bob's practice is not listed
+            Assert.NotNull(frm.picGraph.Image)
+            frm.TabControl.SelectedIndex = 1
+            Assert.Equal(1, Rows(frm.dgRandomSavedPractices))
+            Assert.Equal("Letters", frm.lblFocus.Text)
+            frm.TabControl.SelectedIndex = 2
+            Assert.Equal(1, Rows(frm.dgSentenceSavedPractices))
+            Assert.Equal(4, Rows(frm.dgWordSummary))
+            Assert.Equal("the cat sat down", frm.rtfExpected.Text)
+            frm.TabControl.SelectedIndex = 3
+            Assert.Equal(1, Rows(frm.dgSavedParagraphs))
+            Assert.Equal("30 WPM", frm.lblWPM_Paragraph.Text)
+            Assert.Contains("sx", frm.rtfEnteredResults_Paragraph.Text)
         Finally
             main.Close()
         End Try
@@ -108,24 +109,22 @@ Public Class SavedPracticeResultsTests
         WriteResultFiles()
         Dim main As frmMain = NewMainWindow("Ann")
         Try
-            Dim frm As Form = OpenResults(main)
-            Dim tabs As TabControl = CType(Find(frm, "TabControl"), TabControl)
-            Dim grid As DataGrid = CType(Find(frm, "dgSavedPractices"), DataGrid)
-            grid.CurrentRowIndex = 1
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
-            Assert.Equal("00:00:20", Find(frm, "lblTotalTime").Text)
-            Assert.Equal("2", Find(frm, "lblTotal").Text)
-            tabs.SelectedIndex = 1
-            Assert.Equal("00:02:00", Find(frm, "lblTotalTime_Random").Text)
-            Assert.Equal("2", Find(frm, "lblCorrect_Random").Text)
-            Assert.Equal("66.67%", Find(frm, "lblPercentageCorrect_Random").Text)
-            tabs.SelectedIndex = 2
-            Assert.Equal("75.00%", Find(frm, "lblCorrectWordPercent").Text)
-            Assert.Equal("25.00%", Find(frm, "lblIncorrectWordPercent").Text)
-            tabs.SelectedIndex = 3
-            Assert.Equal("5", Find(frm, "lblCorrectWords_Paragraph").Text)
-            Assert.Equal("1", Find(frm, "lblIncorrectWords_Paragraph").Text)
-            Assert.Equal("83.33%", Find(frm, "lblCorrectWordPercent_Paragraph").Text)
+            Dim frm As frmSavedPracticeResults = OpenResults(main)
+            frm.dgSavedPractices.CurrentRowIndex = 1
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgSavedPractices, New Object() {EventArgs.Empty})
+            Assert.Equal("00:00:20", frm.lblTotalTime.Text)
+            Assert.Equal("2", frm.lblTotal.Text)
+            frm.TabControl.SelectedIndex = 1
+            Assert.Equal("00:02:00", frm.lblTotalTime_Random.Text)
+            Assert.Equal("2", frm.lblCorrect_Random.Text)
+            Assert.Equal("66.67%", frm.lblPercentageCorrect_Random.Text)
+            frm.TabControl.SelectedIndex = 2
+            Assert.Equal("75.00%", frm.lblCorrectWordPercent.Text)
+            Assert.Equal("25.00%", frm.lblIncorrectWordPercent.Text)
+            frm.TabControl.SelectedIndex = 3
+            Assert.Equal("5", frm.lblCorrectWords_Paragraph.Text)
+            Assert.Equal("1", frm.lblIncorrectWords_Paragraph.Text)
+            Assert.Equal("83.33%", frm.lblCorrectWordPercent_Paragraph.Text)
         Finally
             main.Close()
         End Try
@@ -136,9 +135,9 @@ Public Class SavedPracticeResultsTests
         WriteResultFiles()
         Dim main As frmMain = NewMainWindow("Cy")
         Try
-            Dim tabs As TabControl = CType(Find(OpenResults(main), "TabControl"), TabControl)
+            Dim frm As frmSavedPracticeResults = OpenResults(main)
             For i As Integer = 0 To 3
-                Assert.False(tabs.TabPages(i).Enabled)
+                Assert.False(frm.TabControl.TabPages(i).Enabled)
             Next
         Finally
             main.Close()
