@@ -2812,7 +2812,7 @@ Partial Public Class frmSavedPracticeResults
                         mobjCharPercentages.Two_Correct += 1
                     End If
 
-                Case "1"
+                Case "!"
 
                     mobjCharPercentages.One_Count += 1
 
@@ -2825,12 +2825,11 @@ Partial Public Class frmSavedPracticeResults
                     mobjCharPercentages.LeftApostrophe_Count += 1
 
                     If Correct = True Then
-                        mobjCharPercentages.LeftApostrophe_Count += 1
+                        mobjCharPercentages.LeftApostrophe_Correct += 1
                     End If
 
-                ' Named keys are matched by word, not by the character they type. An expected " "
-                ' does not match "SPACE" and is not counted.
-                Case "SPACE"
+                ' Named keys are matched by the name TranslateKeyToCharacter gives them.
+                Case "SPACE BAR"
 
                     mobjCharPercentages.Space_Count += 1
 
@@ -2864,10 +2863,7 @@ Partial Public Class frmSavedPracticeResults
                     End If
 
 
-                ' Period and comma are matched as the words "PERIOD" and "COMMA", while "/", ";",
-                ' "'" and the brackets are matched as the characters themselves. An expected "."
-                ' or "," is not counted.
-                Case "PERIOD"
+                Case "."
 
                     mobjCharPercentages.Period_Count += 1
 
@@ -2876,7 +2872,7 @@ Partial Public Class frmSavedPracticeResults
                     End If
 
 
-                Case "COMMA"
+                Case ","
 
                     mobjCharPercentages.Comma_Count += 1
 
