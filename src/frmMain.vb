@@ -36,6 +36,7 @@ Public Class frmMain
     Friend WithEvents mnuSeparator1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRandomKeyLesson As System.Windows.Forms.MenuItem
     Friend WithEvents mnuReviewFingerPositions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
@@ -54,6 +55,7 @@ Public Class frmMain
         Me.mnuSeparator1 = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuLessons = New System.Windows.Forms.MenuItem
+        Me.mnuRandomKeyLesson = New System.Windows.Forms.MenuItem
         Me.mnuReviewFingerPositions = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
@@ -94,12 +96,17 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuReviewFingerPositions})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRandomKeyLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
+        '
+        'mnuRandomKeyLesson
+        '
+        Me.mnuRandomKeyLesson.Index = 0
+        Me.mnuRandomKeyLesson.Text = "Lesson 2 - Random Keys"
         '
         'mnuReviewFingerPositions
         '
-        Me.mnuReviewFingerPositions.Index = 0
+        Me.mnuReviewFingerPositions.Index = 1
         Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
@@ -200,6 +207,10 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuRandomKeyLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuRandomKeyLesson.Click
+        OpenChild(New frmRandomKeyLesson)
     End Sub
 
     Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
