@@ -10,7 +10,7 @@ Public Class SavedPracticeResultsTests
         Dim bob As SavedResults.ProfileRow = AddRow(ds.Profile, Nothing, "ProfileName", "Bob")
         AddKeyPractice(ds, ann, "Home Row Lesson", "Home Row", #3/5/2024 2:15:30 PM#, "00:01:00", "a=a", "s=s", "Space Bar=Space Bar", "d=f")
         AddKeyPractice(ds, ann, "Home Row Lesson", "Home Row", #3/6/2024 9:00:00 AM#, "00:00:20", "j=j", "k=k")
-        AddKeyPractice(ds, ann, "Random Key Lesson", "Letters", #3/7/2024 10:00:00 AM#, "00:02:00", ".=.", "q=w", "e=e")
+        AddKeyPractice(ds, ann, "Random Key Lesson", "Letters", #3/7/2024 10:00:00 AM#, "00:02:00", ".=.", "q=w", "e=e", "`=`", "!=!")
         AddKeyPractice(ds, bob, "Home Row Lesson", "Home Row", #3/7/2024 11:00:00 AM#, "00:03:00", "a=a")
         ds.WriteXml(DataPath("Results\TutorResults.xml"))
 
@@ -116,8 +116,8 @@ Public Class SavedPracticeResultsTests
             Assert.Equal("2", frm.lblTotal.Text)
             frm.TabControl.SelectedIndex = 1
             Assert.Equal("00:02:00", frm.lblTotalTime_Random.Text)
-            Assert.Equal("2", frm.lblCorrect_Random.Text)
-            Assert.Equal("66.67%", frm.lblPercentageCorrect_Random.Text)
+            Assert.Equal("4", frm.lblCorrect_Random.Text)
+            Assert.Equal("80.00%", frm.lblPercentageCorrect_Random.Text)
             frm.TabControl.SelectedIndex = 2
             Assert.Equal("75.00%", frm.lblCorrectWordPercent.Text)
             Assert.Equal("25.00%", frm.lblIncorrectWordPercent.Text)
@@ -125,6 +125,26 @@ Public Class SavedPracticeResultsTests
             Assert.Equal("5", frm.lblCorrectWords_Paragraph.Text)
             Assert.Equal("1", frm.lblIncorrectWords_Paragraph.Text)
             Assert.Equal("83.33%", frm.lblCorrectWordPercent_Paragraph.Text)
+        Finally
+            main.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The key statistics count each expected key under the name the lessons save it with.
+    ''' </summary>
+    <Fact()>
+    Public Sub KeyStatisticsCountSpacePeriodOneAndBackQuote()
+        WriteResultFiles()
+        Dim main As frmMain = NewMainWindow("Ann")
+        Try
+            Dim frm As frmSavedPracticeResults = OpenResults(main)
+            Dim keys As CharacterPercentages = frm.ucKeyStatisticDisplay.Character_Percentages
+            Assert.Equal(New Long() {1, 1, 1, 0}, New Long() {keys.Space_Count, keys.Space_Correct, keys.F_Count, keys.F_Correct})
+            frm.TabControl.SelectedIndex = 1
+            keys = frm.ucRandomKeyStatisticDisplay.Character_Percentages
+            Assert.Equal(New Long() {1, 1, 1, 1, 1, 1, 1, 0}, New Long() {keys.Period_Count, keys.Period_Correct, keys.One_Count, keys.One_Correct, _
+                keys.LeftApostrophe_Count, keys.LeftApostrophe_Correct, keys.W_Count, keys.W_Correct})
         Finally
             main.Close()
         End Try
