@@ -1310,7 +1310,7 @@ Partial Public Class frmSavedPracticeResults
         Me.lblSentenceTime.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSentenceTime.Location = New System.Drawing.Point(302, 60)
         Me.lblSentenceTime.Name = "lblSentenceTime"
-        Me.lblSentenceTime.Size = New System.Drawing.Size(92, 16)
+        Me.lblSentenceTime.Size = New System.Drawing.Size(92, 20)
         Me.lblSentenceTime.TabIndex = 117
         '
         'rtfEntered
@@ -1424,7 +1424,7 @@ Partial Public Class frmSavedPracticeResults
         Me.Label29.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label29.Location = New System.Drawing.Point(7, 114)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(145, 17)
+        Me.Label29.Size = New System.Drawing.Size(160, 20)
         Me.Label29.TabIndex = 116
         Me.Label29.Text = "Entered Sentence"
         '
@@ -1433,7 +1433,7 @@ Partial Public Class frmSavedPracticeResults
         Me.Label30.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label30.Location = New System.Drawing.Point(6, 60)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(146, 17)
+        Me.Label30.Size = New System.Drawing.Size(160, 20)
         Me.Label30.TabIndex = 115
         Me.Label30.Text = "Expected Sentence"
         '
@@ -1442,7 +1442,7 @@ Partial Public Class frmSavedPracticeResults
         Me.Label23.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label23.Location = New System.Drawing.Point(164, 60)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(142, 16)
+        Me.Label23.Size = New System.Drawing.Size(142, 18)
         Me.Label23.TabIndex = 118
         Me.Label23.Text = "Time to type sentence:"
         '
@@ -1754,7 +1754,7 @@ Partial Public Class frmSavedPracticeResults
         Me.Label42.ForeColor = System.Drawing.Color.White
         Me.Label42.Location = New System.Drawing.Point(4, 5)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(407, 16)
+        Me.Label42.Size = New System.Drawing.Size(407, 17)
         Me.Label42.TabIndex = 146
         Me.Label42.Text = "Expected Paragraph"
         Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1948,6 +1948,11 @@ Partial Public Class frmSavedPracticeResults
 
             Me.Left = 0
             Me.Top = 0
+
+            ' Under Mono a RichTextBox whose handle is made only when its tab is first shown drops the
+            ' colours set through its Rtf, so the two marked-up boxes get their handles now.
+            Dim hEntered As IntPtr = rtfEntered.Handle
+            hEntered = rtfEnteredResults_Paragraph.Handle
 
             ' This flag stays False until tab setup and the first tab's data have loaded. If
             ' anything here throws, it remains False.

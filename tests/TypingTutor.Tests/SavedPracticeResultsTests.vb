@@ -68,6 +68,12 @@ Public Class SavedPracticeResultsTests
         Return CType(main.MdiChildren(0), frmSavedPracticeResults)
     End Function
 
+    Private Shared Function SelectedColor(ByVal rtf As RichTextBox, ByVal word As String) As Integer
+        Pump(100)
+        rtf.Select(rtf.Text.IndexOf(word), word.Length)
+        Return rtf.SelectionColor.ToArgb
+    End Function
+
     Private Shared Function Rows(ByVal grid As DataGrid) As Integer
         Return CType(grid.DataSource, Data.DataTable).Rows.Count
     End Function
@@ -91,10 +97,13 @@ Public Class SavedPracticeResultsTests
             Assert.Equal(1, Rows(frm.dgSentenceSavedPractices))
             Assert.Equal(4, Rows(frm.dgWordSummary))
             Assert.Equal("the cat sat down", frm.rtfExpected.Text)
+            frm.TabControl3.SelectedIndex = 1                      'the marked-up sentence is shown in red where wrong
+            Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb, SelectedColor(frm.rtfEntered, "dwn"))
             frm.TabControl.SelectedIndex = 3
             Assert.Equal(1, Rows(frm.dgSavedParagraphs))
             Assert.Equal("30 WPM", frm.lblWPM_Paragraph.Text)
-            Assert.Contains("sx", frm.rtfEnteredResults_Paragraph.Text)
+            frm.TabControl4.SelectedIndex = 1
+            Assert.Equal(Drawing.Color.FromArgb(192, 0, 0).ToArgb, SelectedColor(frm.rtfEnteredResults_Paragraph, "sx"))
         Finally
             main.Close()
         End Try
