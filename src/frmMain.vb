@@ -36,6 +36,7 @@ Public Class frmMain
     Friend WithEvents mnuSeparator1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHomeRowLesson As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
@@ -53,6 +54,7 @@ Public Class frmMain
         Me.mnuSeparator1 = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuLessons = New System.Windows.Forms.MenuItem
+        Me.mnuHomeRowLesson = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
@@ -92,7 +94,13 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuHomeRowLesson})
         Me.mnuLessons.Text = "&Lessons"
+        '
+        'mnuHomeRowLesson
+        '
+        Me.mnuHomeRowLesson.Index = 0
+        Me.mnuHomeRowLesson.Text = "Lesson 1 - Home Row"
         '
         'mnuResults
         '
@@ -192,6 +200,10 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuHomeRowLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuHomeRowLesson.Click
+        OpenChild(New frmHomeRowLesson)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
