@@ -987,7 +987,7 @@ Partial Class frmHomeRowLesson
         Me.Label4.ForeColor = System.Drawing.Color.White
         Me.Label4.Location = New System.Drawing.Point(242, 2)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(397, 16)
+        Me.Label4.Size = New System.Drawing.Size(397, 17)
         Me.Label4.TabIndex = 141
         Me.Label4.Text = "Instructions"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1000,7 +1000,7 @@ Partial Class frmHomeRowLesson
         Me.Label3.ForeColor = System.Drawing.Color.White
         Me.Label3.Location = New System.Drawing.Point(4, 2)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(234, 16)
+        Me.Label3.Size = New System.Drawing.Size(234, 17)
         Me.Label3.TabIndex = 139
         Me.Label3.Text = "Options"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1104,9 +1104,9 @@ Partial Class frmHomeRowLesson
         'lblElapsed
         '
         Me.lblElapsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblElapsed.Location = New System.Drawing.Point(192, 293)
+        Me.lblElapsed.Location = New System.Drawing.Point(182, 293)
         Me.lblElapsed.Name = "lblElapsed"
-        Me.lblElapsed.Size = New System.Drawing.Size(88, 16)
+        Me.lblElapsed.Size = New System.Drawing.Size(100, 20)
         Me.lblElapsed.TabIndex = 91
         Me.lblElapsed.Text = "Elapsed Time:"
         Me.lblElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1127,7 +1127,7 @@ Partial Class frmHomeRowLesson
         Me.lblTimeElapsed.ForeColor = System.Drawing.Color.Navy
         Me.lblTimeElapsed.Location = New System.Drawing.Point(282, 293)
         Me.lblTimeElapsed.Name = "lblTimeElapsed"
-        Me.lblTimeElapsed.Size = New System.Drawing.Size(160, 16)
+        Me.lblTimeElapsed.Size = New System.Drawing.Size(160, 20)
         Me.lblTimeElapsed.TabIndex = 89
         Me.lblTimeElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1147,7 +1147,7 @@ Partial Class frmHomeRowLesson
         Me.cboPracticeTime.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboPracticeTime.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboPracticeTime.Items.AddRange(New Object() {"1 Minute", "2 Minutes", "3 Minutes", "4 Minutes", "5 Minutes"})
-        Me.cboPracticeTime.Location = New System.Drawing.Point(102, 14)
+        Me.cboPracticeTime.Location = New System.Drawing.Point(115, 14)
         Me.cboPracticeTime.Name = "cboPracticeTime"
         Me.cboPracticeTime.Size = New System.Drawing.Size(97, 21)
         Me.cboPracticeTime.TabIndex = 6
@@ -1360,7 +1360,7 @@ Partial Class frmHomeRowLesson
         Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(5, 16)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(96, 16)
+        Me.Label1.Size = New System.Drawing.Size(110, 16)
         Me.Label1.TabIndex = 7
         Me.Label1.Text = "Practice Duration:"
         '
@@ -1368,9 +1368,9 @@ Partial Class frmHomeRowLesson
         '
         Me.lblPracticeSaved.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPracticeSaved.ForeColor = System.Drawing.Color.Red
-        Me.lblPracticeSaved.Location = New System.Drawing.Point(346, 380)
+        Me.lblPracticeSaved.Location = New System.Drawing.Point(328, 380)
         Me.lblPracticeSaved.Name = "lblPracticeSaved"
-        Me.lblPracticeSaved.Size = New System.Drawing.Size(112, 16)
+        Me.lblPracticeSaved.Size = New System.Drawing.Size(130, 20)
         Me.lblPracticeSaved.TabIndex = 89
         Me.lblPracticeSaved.Text = "Practice Saved!"
         Me.lblPracticeSaved.TextAlign = System.Drawing.ContentAlignment.MiddleRight
