@@ -334,7 +334,7 @@ Partial Public Class frmHomeRowLesson
     ''' <summary>
     ''' Adds one to the count for the expected key and one to its correct count when Correct is
     ''' True. The input is upper-cased, so "a" and "A" count as the same key. Named keys arrive as
-    ''' words such as "SPACE", "TAB" or "CAPS LOCK". A value that matches no case is ignored, and
+    ''' words such as "SPACE BAR", "TAB" or "CAPS LOCK". A value that matches no case is ignored, and
     ''' Nothing makes ToUpper throw.
     ''' </summary>
     Private Sub UpdateCharacterPercentages(ByVal ExpectedChar As String, ByVal Correct As Boolean)
@@ -401,7 +401,7 @@ Partial Public Class frmHomeRowLesson
                     If Correct Then
                         mobjCharPercentages.Two_Correct = mobjCharPercentages.Two_Correct + 1
                     End If
-                Case "1"
+                Case "!"
                     mobjCharPercentages.One_Count = mobjCharPercentages.One_Count + 1
                     If Correct Then
                         mobjCharPercentages.One_Correct = mobjCharPercentages.One_Correct + 1
@@ -409,9 +409,9 @@ Partial Public Class frmHomeRowLesson
                 Case "`"
                     mobjCharPercentages.LeftApostrophe_Count = mobjCharPercentages.LeftApostrophe_Count + 1
                     If Correct Then
-                        mobjCharPercentages.LeftApostrophe_Count = mobjCharPercentages.LeftApostrophe_Count + 1
+                        mobjCharPercentages.LeftApostrophe_Correct = mobjCharPercentages.LeftApostrophe_Correct + 1
                     End If
-                Case "SPACE"
+                Case "SPACE BAR"
                     mobjCharPercentages.Space_Count = mobjCharPercentages.Space_Count + 1
                     If Correct Then
                         mobjCharPercentages.Space_Correct = mobjCharPercentages.Space_Correct + 1
@@ -431,12 +431,12 @@ Partial Public Class frmHomeRowLesson
                     If Correct Then
                         mobjCharPercentages.ForwardSlash_Correct = mobjCharPercentages.ForwardSlash_Correct + 1
                     End If
-                Case "PERIOD"
+                Case "."
                     mobjCharPercentages.Period_Count = mobjCharPercentages.Period_Count + 1
                     If Correct Then
                         mobjCharPercentages.Period_Correct = mobjCharPercentages.Period_Correct + 1
                     End If
-                Case "COMMA"
+                Case ","
                     mobjCharPercentages.Comma_Count = mobjCharPercentages.Comma_Count + 1
                     If Correct Then
                         mobjCharPercentages.Comma_Correct = mobjCharPercentages.Comma_Correct + 1
