@@ -35,6 +35,13 @@ Public Module TestHelpers
         Return frm
     End Function
 
+    ''' <summary>
+    ''' Raises KeyUp on the control as a key press would (its own handlers run).
+    ''' </summary>
+    Public Sub PressKey(ByVal ctl As Control, ByVal keyData As Keys)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, New Object() {New KeyEventArgs(keyData)})
+    End Sub
+
 End Module
 
 ''' <summary>
