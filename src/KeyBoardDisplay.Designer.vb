@@ -156,7 +156,7 @@ Partial Class KeyBoardDisplay
         Me.lbl187.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl187.Location = New System.Drawing.Point(281, 21)
         Me.lbl187.Name = "lbl187"
-        Me.lbl187.Size = New System.Drawing.Size(17, 18)
+        Me.lbl187.Size = New System.Drawing.Size(17, 19)
         Me.lbl187.TabIndex = 108
         Me.lbl187.Text = "="
         Me.lbl187.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -169,7 +169,7 @@ Partial Class KeyBoardDisplay
         Me.lbl192.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl192.Location = New System.Drawing.Point(10, 21)
         Me.lbl192.Name = "lbl192"
-        Me.lbl192.Size = New System.Drawing.Size(17, 18)
+        Me.lbl192.Size = New System.Drawing.Size(17, 19)
         Me.lbl192.TabIndex = 107
         Me.lbl192.Text = "`"
         Me.lbl192.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -182,7 +182,7 @@ Partial Class KeyBoardDisplay
         Me.lbl189.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl189.Location = New System.Drawing.Point(259, 21)
         Me.lbl189.Name = "lbl189"
-        Me.lbl189.Size = New System.Drawing.Size(17, 18)
+        Me.lbl189.Size = New System.Drawing.Size(17, 19)
         Me.lbl189.TabIndex = 106
         Me.lbl189.Text = "-"
         Me.lbl189.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -195,7 +195,7 @@ Partial Class KeyBoardDisplay
         Me.lbl54.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl54.Location = New System.Drawing.Point(149, 21)
         Me.lbl54.Name = "lbl54"
-        Me.lbl54.Size = New System.Drawing.Size(17, 18)
+        Me.lbl54.Size = New System.Drawing.Size(17, 19)
         Me.lbl54.TabIndex = 105
         Me.lbl54.Text = "6"
         Me.lbl54.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -208,7 +208,7 @@ Partial Class KeyBoardDisplay
         Me.lbl53.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl53.Location = New System.Drawing.Point(127, 21)
         Me.lbl53.Name = "lbl53"
-        Me.lbl53.Size = New System.Drawing.Size(17, 18)
+        Me.lbl53.Size = New System.Drawing.Size(17, 19)
         Me.lbl53.TabIndex = 104
         Me.lbl53.Text = "5"
         Me.lbl53.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -221,7 +221,7 @@ Partial Class KeyBoardDisplay
         Me.lbl56.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl56.Location = New System.Drawing.Point(193, 21)
         Me.lbl56.Name = "lbl56"
-        Me.lbl56.Size = New System.Drawing.Size(17, 18)
+        Me.lbl56.Size = New System.Drawing.Size(17, 19)
         Me.lbl56.TabIndex = 101
         Me.lbl56.Text = "8"
         Me.lbl56.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -234,7 +234,7 @@ Partial Class KeyBoardDisplay
         Me.lbl51.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl51.Location = New System.Drawing.Point(82, 21)
         Me.lbl51.Name = "lbl51"
-        Me.lbl51.Size = New System.Drawing.Size(17, 18)
+        Me.lbl51.Size = New System.Drawing.Size(17, 19)
         Me.lbl51.TabIndex = 100
         Me.lbl51.Text = "3"
         Me.lbl51.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -247,7 +247,7 @@ Partial Class KeyBoardDisplay
         Me.lbl50.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl50.Location = New System.Drawing.Point(59, 21)
         Me.lbl50.Name = "lbl50"
-        Me.lbl50.Size = New System.Drawing.Size(17, 18)
+        Me.lbl50.Size = New System.Drawing.Size(17, 19)
         Me.lbl50.TabIndex = 99
         Me.lbl50.Text = "2"
         Me.lbl50.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -260,7 +260,7 @@ Partial Class KeyBoardDisplay
         Me.lbl55.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl55.Location = New System.Drawing.Point(171, 21)
         Me.lbl55.Name = "lbl55"
-        Me.lbl55.Size = New System.Drawing.Size(17, 18)
+        Me.lbl55.Size = New System.Drawing.Size(17, 19)
         Me.lbl55.TabIndex = 98
         Me.lbl55.Text = "7"
         Me.lbl55.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -273,7 +273,7 @@ Partial Class KeyBoardDisplay
         Me.lbl52.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl52.Location = New System.Drawing.Point(105, 21)
         Me.lbl52.Name = "lbl52"
-        Me.lbl52.Size = New System.Drawing.Size(17, 18)
+        Me.lbl52.Size = New System.Drawing.Size(17, 19)
         Me.lbl52.TabIndex = 97
         Me.lbl52.Text = "4"
         Me.lbl52.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -286,7 +286,7 @@ Partial Class KeyBoardDisplay
         Me.lbl49.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl49.Location = New System.Drawing.Point(35, 21)
         Me.lbl49.Name = "lbl49"
-        Me.lbl49.Size = New System.Drawing.Size(17, 18)
+        Me.lbl49.Size = New System.Drawing.Size(17, 19)
         Me.lbl49.TabIndex = 96
         Me.lbl49.Text = "1"
         Me.lbl49.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -299,7 +299,7 @@ Partial Class KeyBoardDisplay
         Me.lbl57.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl57.Location = New System.Drawing.Point(215, 21)
         Me.lbl57.Name = "lbl57"
-        Me.lbl57.Size = New System.Drawing.Size(17, 18)
+        Me.lbl57.Size = New System.Drawing.Size(17, 19)
         Me.lbl57.TabIndex = 102
         Me.lbl57.Text = "9"
         Me.lbl57.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -312,7 +312,7 @@ Partial Class KeyBoardDisplay
         Me.lbl48.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl48.Location = New System.Drawing.Point(237, 21)
         Me.lbl48.Name = "lbl48"
-        Me.lbl48.Size = New System.Drawing.Size(17, 18)
+        Me.lbl48.Size = New System.Drawing.Size(17, 19)
         Me.lbl48.TabIndex = 103
         Me.lbl48.Text = "0"
         Me.lbl48.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -325,7 +325,7 @@ Partial Class KeyBoardDisplay
         Me.lbl220.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl220.Location = New System.Drawing.Point(311, 43)
         Me.lbl220.Name = "lbl220"
-        Me.lbl220.Size = New System.Drawing.Size(17, 18)
+        Me.lbl220.Size = New System.Drawing.Size(17, 19)
         Me.lbl220.TabIndex = 95
         Me.lbl220.Text = "\"
         Me.lbl220.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -338,7 +338,7 @@ Partial Class KeyBoardDisplay
         Me.lbl221.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl221.Location = New System.Drawing.Point(290, 43)
         Me.lbl221.Name = "lbl221"
-        Me.lbl221.Size = New System.Drawing.Size(17, 18)
+        Me.lbl221.Size = New System.Drawing.Size(17, 19)
         Me.lbl221.TabIndex = 94
         Me.lbl221.Text = "]"
         Me.lbl221.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -351,7 +351,7 @@ Partial Class KeyBoardDisplay
         Me.lbl9.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl9.Location = New System.Drawing.Point(10, 43)
         Me.lbl9.Name = "lbl9"
-        Me.lbl9.Size = New System.Drawing.Size(32, 18)
+        Me.lbl9.Size = New System.Drawing.Size(32, 19)
         Me.lbl9.TabIndex = 93
         Me.lbl9.Text = "Tab"
         Me.lbl9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -364,7 +364,7 @@ Partial Class KeyBoardDisplay
         Me.lbl219.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl219.Location = New System.Drawing.Point(269, 43)
         Me.lbl219.Name = "lbl219"
-        Me.lbl219.Size = New System.Drawing.Size(17, 18)
+        Me.lbl219.Size = New System.Drawing.Size(17, 19)
         Me.lbl219.TabIndex = 92
         Me.lbl219.Text = "["
         Me.lbl219.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -377,7 +377,7 @@ Partial Class KeyBoardDisplay
         Me.lbl89.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl89.Location = New System.Drawing.Point(157, 43)
         Me.lbl89.Name = "lbl89"
-        Me.lbl89.Size = New System.Drawing.Size(17, 18)
+        Me.lbl89.Size = New System.Drawing.Size(17, 19)
         Me.lbl89.TabIndex = 91
         Me.lbl89.Text = "Y"
         Me.lbl89.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -390,7 +390,7 @@ Partial Class KeyBoardDisplay
         Me.lbl84.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl84.Location = New System.Drawing.Point(135, 43)
         Me.lbl84.Name = "lbl84"
-        Me.lbl84.Size = New System.Drawing.Size(17, 18)
+        Me.lbl84.Size = New System.Drawing.Size(17, 19)
         Me.lbl84.TabIndex = 90
         Me.lbl84.Text = "T"
         Me.lbl84.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -403,7 +403,7 @@ Partial Class KeyBoardDisplay
         Me.lbl73.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl73.Location = New System.Drawing.Point(201, 43)
         Me.lbl73.Name = "lbl73"
-        Me.lbl73.Size = New System.Drawing.Size(17, 18)
+        Me.lbl73.Size = New System.Drawing.Size(17, 19)
         Me.lbl73.TabIndex = 87
         Me.lbl73.Text = "I"
         Me.lbl73.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -416,7 +416,7 @@ Partial Class KeyBoardDisplay
         Me.lbl69.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl69.Location = New System.Drawing.Point(91, 43)
         Me.lbl69.Name = "lbl69"
-        Me.lbl69.Size = New System.Drawing.Size(17, 18)
+        Me.lbl69.Size = New System.Drawing.Size(17, 19)
         Me.lbl69.TabIndex = 86
         Me.lbl69.Text = "E"
         Me.lbl69.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -429,7 +429,7 @@ Partial Class KeyBoardDisplay
         Me.lbl87.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl87.Location = New System.Drawing.Point(69, 43)
         Me.lbl87.Name = "lbl87"
-        Me.lbl87.Size = New System.Drawing.Size(17, 18)
+        Me.lbl87.Size = New System.Drawing.Size(17, 19)
         Me.lbl87.TabIndex = 85
         Me.lbl87.Text = "W"
         Me.lbl87.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -442,7 +442,7 @@ Partial Class KeyBoardDisplay
         Me.lbl85.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl85.Location = New System.Drawing.Point(179, 43)
         Me.lbl85.Name = "lbl85"
-        Me.lbl85.Size = New System.Drawing.Size(17, 18)
+        Me.lbl85.Size = New System.Drawing.Size(17, 19)
         Me.lbl85.TabIndex = 84
         Me.lbl85.Text = "U"
         Me.lbl85.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -455,7 +455,7 @@ Partial Class KeyBoardDisplay
         Me.lbl82.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl82.Location = New System.Drawing.Point(113, 43)
         Me.lbl82.Name = "lbl82"
-        Me.lbl82.Size = New System.Drawing.Size(17, 18)
+        Me.lbl82.Size = New System.Drawing.Size(17, 19)
         Me.lbl82.TabIndex = 83
         Me.lbl82.Text = "R"
         Me.lbl82.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -468,7 +468,7 @@ Partial Class KeyBoardDisplay
         Me.lbl81.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl81.Location = New System.Drawing.Point(47, 43)
         Me.lbl81.Name = "lbl81"
-        Me.lbl81.Size = New System.Drawing.Size(17, 18)
+        Me.lbl81.Size = New System.Drawing.Size(17, 19)
         Me.lbl81.TabIndex = 82
         Me.lbl81.Text = "Q"
         Me.lbl81.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -481,7 +481,7 @@ Partial Class KeyBoardDisplay
         Me.lbl79.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl79.Location = New System.Drawing.Point(223, 43)
         Me.lbl79.Name = "lbl79"
-        Me.lbl79.Size = New System.Drawing.Size(17, 18)
+        Me.lbl79.Size = New System.Drawing.Size(17, 19)
         Me.lbl79.TabIndex = 88
         Me.lbl79.Text = "O"
         Me.lbl79.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -494,7 +494,7 @@ Partial Class KeyBoardDisplay
         Me.lbl80.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl80.Location = New System.Drawing.Point(246, 43)
         Me.lbl80.Name = "lbl80"
-        Me.lbl80.Size = New System.Drawing.Size(17, 18)
+        Me.lbl80.Size = New System.Drawing.Size(17, 19)
         Me.lbl80.TabIndex = 89
         Me.lbl80.Text = "P"
         Me.lbl80.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -507,7 +507,7 @@ Partial Class KeyBoardDisplay
         Me.lbl17a.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl17a.Location = New System.Drawing.Point(293, 115)
         Me.lbl17a.Name = "lbl17a"
-        Me.lbl17a.Size = New System.Drawing.Size(35, 18)
+        Me.lbl17a.Size = New System.Drawing.Size(35, 19)
         Me.lbl17a.TabIndex = 81
         Me.lbl17a.Text = "Ctrl"
         Me.lbl17a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -520,7 +520,7 @@ Partial Class KeyBoardDisplay
         Me.lbl17.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl17.Location = New System.Drawing.Point(10, 115)
         Me.lbl17.Name = "lbl17"
-        Me.lbl17.Size = New System.Drawing.Size(40, 18)
+        Me.lbl17.Size = New System.Drawing.Size(40, 19)
         Me.lbl17.TabIndex = 80
         Me.lbl17.Text = "Ctrl"
         Me.lbl17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -533,7 +533,7 @@ Partial Class KeyBoardDisplay
         Me.lbl32.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl32.Location = New System.Drawing.Point(94, 115)
         Me.lbl32.Name = "lbl32"
-        Me.lbl32.Size = New System.Drawing.Size(154, 18)
+        Me.lbl32.Size = New System.Drawing.Size(154, 19)
         Me.lbl32.TabIndex = 71
         Me.lbl32.Text = "Space"
         Me.lbl32.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -546,7 +546,7 @@ Partial Class KeyBoardDisplay
         Me.lbl18.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl18.Location = New System.Drawing.Point(56, 115)
         Me.lbl18.Name = "lbl18"
-        Me.lbl18.Size = New System.Drawing.Size(32, 18)
+        Me.lbl18.Size = New System.Drawing.Size(32, 19)
         Me.lbl18.TabIndex = 70
         Me.lbl18.Text = "Alt"
         Me.lbl18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -559,7 +559,7 @@ Partial Class KeyBoardDisplay
         Me.lbl18a.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl18a.Location = New System.Drawing.Point(254, 115)
         Me.lbl18a.Name = "lbl18a"
-        Me.lbl18a.Size = New System.Drawing.Size(32, 18)
+        Me.lbl18a.Size = New System.Drawing.Size(32, 19)
         Me.lbl18a.TabIndex = 77
         Me.lbl18a.Text = "Alt"
         Me.lbl18a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -572,7 +572,7 @@ Partial Class KeyBoardDisplay
         Me.lbl16a.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl16a.Location = New System.Drawing.Point(285, 91)
         Me.lbl16a.Name = "lbl16a"
-        Me.lbl16a.Size = New System.Drawing.Size(43, 18)
+        Me.lbl16a.Size = New System.Drawing.Size(43, 19)
         Me.lbl16a.TabIndex = 69
         Me.lbl16a.Text = "Shift"
         Me.lbl16a.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -585,7 +585,7 @@ Partial Class KeyBoardDisplay
         Me.lbl16.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl16.Location = New System.Drawing.Point(10, 91)
         Me.lbl16.Name = "lbl16"
-        Me.lbl16.Size = New System.Drawing.Size(48, 18)
+        Me.lbl16.Size = New System.Drawing.Size(48, 19)
         Me.lbl16.TabIndex = 68
         Me.lbl16.Text = "Shift"
         Me.lbl16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -598,7 +598,7 @@ Partial Class KeyBoardDisplay
         Me.lbl78.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl78.Location = New System.Drawing.Point(173, 91)
         Me.lbl78.Name = "lbl78"
-        Me.lbl78.Size = New System.Drawing.Size(17, 18)
+        Me.lbl78.Size = New System.Drawing.Size(17, 19)
         Me.lbl78.TabIndex = 66
         Me.lbl78.Text = "N"
         Me.lbl78.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -611,7 +611,7 @@ Partial Class KeyBoardDisplay
         Me.lbl66.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl66.Location = New System.Drawing.Point(151, 91)
         Me.lbl66.Name = "lbl66"
-        Me.lbl66.Size = New System.Drawing.Size(17, 18)
+        Me.lbl66.Size = New System.Drawing.Size(17, 19)
         Me.lbl66.TabIndex = 65
         Me.lbl66.Text = "B"
         Me.lbl66.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -624,7 +624,7 @@ Partial Class KeyBoardDisplay
         Me.lbl188.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl188.Location = New System.Drawing.Point(217, 91)
         Me.lbl188.Name = "lbl188"
-        Me.lbl188.Size = New System.Drawing.Size(17, 18)
+        Me.lbl188.Size = New System.Drawing.Size(17, 19)
         Me.lbl188.TabIndex = 62
         Me.lbl188.Text = ","
         Me.lbl188.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -637,7 +637,7 @@ Partial Class KeyBoardDisplay
         Me.lbl67.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl67.Location = New System.Drawing.Point(107, 91)
         Me.lbl67.Name = "lbl67"
-        Me.lbl67.Size = New System.Drawing.Size(17, 18)
+        Me.lbl67.Size = New System.Drawing.Size(17, 19)
         Me.lbl67.TabIndex = 61
         Me.lbl67.Text = "C"
         Me.lbl67.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -650,7 +650,7 @@ Partial Class KeyBoardDisplay
         Me.lbl88.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl88.Location = New System.Drawing.Point(85, 91)
         Me.lbl88.Name = "lbl88"
-        Me.lbl88.Size = New System.Drawing.Size(17, 18)
+        Me.lbl88.Size = New System.Drawing.Size(17, 19)
         Me.lbl88.TabIndex = 60
         Me.lbl88.Text = "X"
         Me.lbl88.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -663,7 +663,7 @@ Partial Class KeyBoardDisplay
         Me.lbl77.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl77.Location = New System.Drawing.Point(195, 91)
         Me.lbl77.Name = "lbl77"
-        Me.lbl77.Size = New System.Drawing.Size(17, 18)
+        Me.lbl77.Size = New System.Drawing.Size(17, 19)
         Me.lbl77.TabIndex = 59
         Me.lbl77.Text = "M"
         Me.lbl77.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -676,7 +676,7 @@ Partial Class KeyBoardDisplay
         Me.lbl86.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl86.Location = New System.Drawing.Point(129, 91)
         Me.lbl86.Name = "lbl86"
-        Me.lbl86.Size = New System.Drawing.Size(17, 18)
+        Me.lbl86.Size = New System.Drawing.Size(17, 19)
         Me.lbl86.TabIndex = 58
         Me.lbl86.Text = "V"
         Me.lbl86.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -689,7 +689,7 @@ Partial Class KeyBoardDisplay
         Me.lbl90.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl90.Location = New System.Drawing.Point(63, 91)
         Me.lbl90.Name = "lbl90"
-        Me.lbl90.Size = New System.Drawing.Size(17, 18)
+        Me.lbl90.Size = New System.Drawing.Size(17, 19)
         Me.lbl90.TabIndex = 57
         Me.lbl90.Text = "Z"
         Me.lbl90.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -702,7 +702,7 @@ Partial Class KeyBoardDisplay
         Me.lbl190.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl190.Location = New System.Drawing.Point(239, 91)
         Me.lbl190.Name = "lbl190"
-        Me.lbl190.Size = New System.Drawing.Size(17, 18)
+        Me.lbl190.Size = New System.Drawing.Size(17, 19)
         Me.lbl190.TabIndex = 63
         Me.lbl190.Text = "."
         Me.lbl190.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -715,7 +715,7 @@ Partial Class KeyBoardDisplay
         Me.lbl191.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl191.Location = New System.Drawing.Point(261, 91)
         Me.lbl191.Name = "lbl191"
-        Me.lbl191.Size = New System.Drawing.Size(17, 18)
+        Me.lbl191.Size = New System.Drawing.Size(17, 19)
         Me.lbl191.TabIndex = 64
         Me.lbl191.Text = "/"
         Me.lbl191.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -728,7 +728,7 @@ Partial Class KeyBoardDisplay
         Me.lbl13.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl13.Location = New System.Drawing.Point(285, 67)
         Me.lbl13.Name = "lbl13"
-        Me.lbl13.Size = New System.Drawing.Size(43, 18)
+        Me.lbl13.Size = New System.Drawing.Size(43, 19)
         Me.lbl13.TabIndex = 56
         Me.lbl13.Text = "Enter"
         Me.lbl13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -741,7 +741,7 @@ Partial Class KeyBoardDisplay
         Me.lbl20.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl20.Location = New System.Drawing.Point(10, 67)
         Me.lbl20.Name = "lbl20"
-        Me.lbl20.Size = New System.Drawing.Size(40, 18)
+        Me.lbl20.Size = New System.Drawing.Size(40, 19)
         Me.lbl20.TabIndex = 55
         Me.lbl20.Text = "Caps"
         Me.lbl20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -754,7 +754,7 @@ Partial Class KeyBoardDisplay
         Me.lbl222.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl222.Location = New System.Drawing.Point(264, 67)
         Me.lbl222.Name = "lbl222"
-        Me.lbl222.Size = New System.Drawing.Size(17, 18)
+        Me.lbl222.Size = New System.Drawing.Size(17, 19)
         Me.lbl222.TabIndex = 54
         Me.lbl222.Text = "'"
         Me.lbl222.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -767,7 +767,7 @@ Partial Class KeyBoardDisplay
         Me.lbl72.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl72.Location = New System.Drawing.Point(159, 67)
         Me.lbl72.Name = "lbl72"
-        Me.lbl72.Size = New System.Drawing.Size(17, 18)
+        Me.lbl72.Size = New System.Drawing.Size(17, 19)
         Me.lbl72.TabIndex = 53
         Me.lbl72.Text = "H"
         Me.lbl72.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -780,7 +780,7 @@ Partial Class KeyBoardDisplay
         Me.lbl71.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl71.Location = New System.Drawing.Point(138, 67)
         Me.lbl71.Name = "lbl71"
-        Me.lbl71.Size = New System.Drawing.Size(17, 18)
+        Me.lbl71.Size = New System.Drawing.Size(17, 19)
         Me.lbl71.TabIndex = 52
         Me.lbl71.Text = "G"
         Me.lbl71.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -793,7 +793,7 @@ Partial Class KeyBoardDisplay
         Me.lbl75.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl75.Location = New System.Drawing.Point(201, 67)
         Me.lbl75.Name = "lbl75"
-        Me.lbl75.Size = New System.Drawing.Size(17, 18)
+        Me.lbl75.Size = New System.Drawing.Size(17, 19)
         Me.lbl75.TabIndex = 49
         Me.lbl75.Text = "K"
         Me.lbl75.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -806,7 +806,7 @@ Partial Class KeyBoardDisplay
         Me.lbl68.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl68.Location = New System.Drawing.Point(96, 67)
         Me.lbl68.Name = "lbl68"
-        Me.lbl68.Size = New System.Drawing.Size(17, 18)
+        Me.lbl68.Size = New System.Drawing.Size(17, 19)
         Me.lbl68.TabIndex = 48
         Me.lbl68.Text = "D"
         Me.lbl68.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -819,7 +819,7 @@ Partial Class KeyBoardDisplay
         Me.lbl83.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl83.Location = New System.Drawing.Point(75, 67)
         Me.lbl83.Name = "lbl83"
-        Me.lbl83.Size = New System.Drawing.Size(17, 18)
+        Me.lbl83.Size = New System.Drawing.Size(17, 19)
         Me.lbl83.TabIndex = 47
         Me.lbl83.Text = "S"
         Me.lbl83.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -832,7 +832,7 @@ Partial Class KeyBoardDisplay
         Me.lbl74.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl74.Location = New System.Drawing.Point(180, 67)
         Me.lbl74.Name = "lbl74"
-        Me.lbl74.Size = New System.Drawing.Size(17, 18)
+        Me.lbl74.Size = New System.Drawing.Size(17, 19)
         Me.lbl74.TabIndex = 46
         Me.lbl74.Text = "J"
         Me.lbl74.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -845,7 +845,7 @@ Partial Class KeyBoardDisplay
         Me.lbl70.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl70.Location = New System.Drawing.Point(117, 67)
         Me.lbl70.Name = "lbl70"
-        Me.lbl70.Size = New System.Drawing.Size(17, 18)
+        Me.lbl70.Size = New System.Drawing.Size(17, 19)
         Me.lbl70.TabIndex = 45
         Me.lbl70.Text = "F"
         Me.lbl70.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -858,7 +858,7 @@ Partial Class KeyBoardDisplay
         Me.lbl65.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl65.Location = New System.Drawing.Point(54, 67)
         Me.lbl65.Name = "lbl65"
-        Me.lbl65.Size = New System.Drawing.Size(17, 18)
+        Me.lbl65.Size = New System.Drawing.Size(17, 19)
         Me.lbl65.TabIndex = 44
         Me.lbl65.Text = "A"
         Me.lbl65.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -871,7 +871,7 @@ Partial Class KeyBoardDisplay
         Me.lbl76.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl76.Location = New System.Drawing.Point(222, 67)
         Me.lbl76.Name = "lbl76"
-        Me.lbl76.Size = New System.Drawing.Size(17, 18)
+        Me.lbl76.Size = New System.Drawing.Size(17, 19)
         Me.lbl76.TabIndex = 50
         Me.lbl76.Text = "L"
         Me.lbl76.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -884,7 +884,7 @@ Partial Class KeyBoardDisplay
         Me.lbl186.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl186.Location = New System.Drawing.Point(243, 67)
         Me.lbl186.Name = "lbl186"
-        Me.lbl186.Size = New System.Drawing.Size(17, 18)
+        Me.lbl186.Size = New System.Drawing.Size(17, 19)
         Me.lbl186.TabIndex = 51
         Me.lbl186.Text = ";"
         Me.lbl186.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -184,7 +184,7 @@ Partial Class KeyStatisticDisplay
         Me.lblEqual.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEqual.Location = New System.Drawing.Point(281, 21)
         Me.lblEqual.Name = "lblEqual"
-        Me.lblEqual.Size = New System.Drawing.Size(17, 18)
+        Me.lblEqual.Size = New System.Drawing.Size(17, 19)
         Me.lblEqual.TabIndex = 108
         Me.lblEqual.Text = "="
         Me.lblEqual.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -197,7 +197,7 @@ Partial Class KeyStatisticDisplay
         Me.lblLeftApostrophe.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLeftApostrophe.Location = New System.Drawing.Point(10, 21)
         Me.lblLeftApostrophe.Name = "lblLeftApostrophe"
-        Me.lblLeftApostrophe.Size = New System.Drawing.Size(17, 18)
+        Me.lblLeftApostrophe.Size = New System.Drawing.Size(17, 19)
         Me.lblLeftApostrophe.TabIndex = 107
         Me.lblLeftApostrophe.Text = "`"
         Me.lblLeftApostrophe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -210,7 +210,7 @@ Partial Class KeyStatisticDisplay
         Me.lblDash.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblDash.Location = New System.Drawing.Point(259, 21)
         Me.lblDash.Name = "lblDash"
-        Me.lblDash.Size = New System.Drawing.Size(17, 18)
+        Me.lblDash.Size = New System.Drawing.Size(17, 19)
         Me.lblDash.TabIndex = 106
         Me.lblDash.Text = "-"
         Me.lblDash.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -223,7 +223,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl6.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl6.Location = New System.Drawing.Point(149, 21)
         Me.lbl6.Name = "lbl6"
-        Me.lbl6.Size = New System.Drawing.Size(17, 18)
+        Me.lbl6.Size = New System.Drawing.Size(17, 19)
         Me.lbl6.TabIndex = 105
         Me.lbl6.Text = "6"
         Me.lbl6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -236,7 +236,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl5.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl5.Location = New System.Drawing.Point(127, 21)
         Me.lbl5.Name = "lbl5"
-        Me.lbl5.Size = New System.Drawing.Size(17, 18)
+        Me.lbl5.Size = New System.Drawing.Size(17, 19)
         Me.lbl5.TabIndex = 104
         Me.lbl5.Text = "5"
         Me.lbl5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -249,7 +249,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl8.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl8.Location = New System.Drawing.Point(193, 21)
         Me.lbl8.Name = "lbl8"
-        Me.lbl8.Size = New System.Drawing.Size(17, 18)
+        Me.lbl8.Size = New System.Drawing.Size(17, 19)
         Me.lbl8.TabIndex = 101
         Me.lbl8.Text = "8"
         Me.lbl8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -262,7 +262,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl3.Location = New System.Drawing.Point(82, 21)
         Me.lbl3.Name = "lbl3"
-        Me.lbl3.Size = New System.Drawing.Size(17, 18)
+        Me.lbl3.Size = New System.Drawing.Size(17, 19)
         Me.lbl3.TabIndex = 100
         Me.lbl3.Text = "3"
         Me.lbl3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -275,7 +275,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl2.Location = New System.Drawing.Point(59, 21)
         Me.lbl2.Name = "lbl2"
-        Me.lbl2.Size = New System.Drawing.Size(17, 18)
+        Me.lbl2.Size = New System.Drawing.Size(17, 19)
         Me.lbl2.TabIndex = 99
         Me.lbl2.Text = "2"
         Me.lbl2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -288,7 +288,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl7.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl7.Location = New System.Drawing.Point(171, 21)
         Me.lbl7.Name = "lbl7"
-        Me.lbl7.Size = New System.Drawing.Size(17, 18)
+        Me.lbl7.Size = New System.Drawing.Size(17, 19)
         Me.lbl7.TabIndex = 98
         Me.lbl7.Text = "7"
         Me.lbl7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -301,7 +301,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl4.Location = New System.Drawing.Point(105, 21)
         Me.lbl4.Name = "lbl4"
-        Me.lbl4.Size = New System.Drawing.Size(17, 18)
+        Me.lbl4.Size = New System.Drawing.Size(17, 19)
         Me.lbl4.TabIndex = 97
         Me.lbl4.Text = "4"
         Me.lbl4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -314,7 +314,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl1.Location = New System.Drawing.Point(35, 21)
         Me.lbl1.Name = "lbl1"
-        Me.lbl1.Size = New System.Drawing.Size(17, 18)
+        Me.lbl1.Size = New System.Drawing.Size(17, 19)
         Me.lbl1.TabIndex = 96
         Me.lbl1.Text = "1"
         Me.lbl1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -327,7 +327,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl9.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl9.Location = New System.Drawing.Point(215, 21)
         Me.lbl9.Name = "lbl9"
-        Me.lbl9.Size = New System.Drawing.Size(17, 18)
+        Me.lbl9.Size = New System.Drawing.Size(17, 19)
         Me.lbl9.TabIndex = 102
         Me.lbl9.Text = "9"
         Me.lbl9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -340,7 +340,7 @@ Partial Class KeyStatisticDisplay
         Me.lbl0.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl0.Location = New System.Drawing.Point(237, 21)
         Me.lbl0.Name = "lbl0"
-        Me.lbl0.Size = New System.Drawing.Size(17, 18)
+        Me.lbl0.Size = New System.Drawing.Size(17, 19)
         Me.lbl0.TabIndex = 103
         Me.lbl0.Text = "0"
         Me.lbl0.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -353,7 +353,7 @@ Partial Class KeyStatisticDisplay
         Me.lblBackSlash.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBackSlash.Location = New System.Drawing.Point(311, 43)
         Me.lblBackSlash.Name = "lblBackSlash"
-        Me.lblBackSlash.Size = New System.Drawing.Size(17, 18)
+        Me.lblBackSlash.Size = New System.Drawing.Size(17, 19)
         Me.lblBackSlash.TabIndex = 95
         Me.lblBackSlash.Text = "\"
         Me.lblBackSlash.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -366,7 +366,7 @@ Partial Class KeyStatisticDisplay
         Me.lblRightBracket.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblRightBracket.Location = New System.Drawing.Point(290, 43)
         Me.lblRightBracket.Name = "lblRightBracket"
-        Me.lblRightBracket.Size = New System.Drawing.Size(17, 18)
+        Me.lblRightBracket.Size = New System.Drawing.Size(17, 19)
         Me.lblRightBracket.TabIndex = 94
         Me.lblRightBracket.Text = "]"
         Me.lblRightBracket.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -379,7 +379,7 @@ Partial Class KeyStatisticDisplay
         Me.lblTab.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTab.Location = New System.Drawing.Point(10, 43)
         Me.lblTab.Name = "lblTab"
-        Me.lblTab.Size = New System.Drawing.Size(32, 18)
+        Me.lblTab.Size = New System.Drawing.Size(32, 19)
         Me.lblTab.TabIndex = 93
         Me.lblTab.Text = "Tab"
         Me.lblTab.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -392,7 +392,7 @@ Partial Class KeyStatisticDisplay
         Me.lblLeftBracket.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLeftBracket.Location = New System.Drawing.Point(269, 43)
         Me.lblLeftBracket.Name = "lblLeftBracket"
-        Me.lblLeftBracket.Size = New System.Drawing.Size(17, 18)
+        Me.lblLeftBracket.Size = New System.Drawing.Size(17, 19)
         Me.lblLeftBracket.TabIndex = 92
         Me.lblLeftBracket.Text = "["
         Me.lblLeftBracket.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -405,7 +405,7 @@ Partial Class KeyStatisticDisplay
         Me.lblY.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblY.Location = New System.Drawing.Point(157, 43)
         Me.lblY.Name = "lblY"
-        Me.lblY.Size = New System.Drawing.Size(17, 18)
+        Me.lblY.Size = New System.Drawing.Size(17, 19)
         Me.lblY.TabIndex = 91
         Me.lblY.Text = "Y"
         Me.lblY.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -418,7 +418,7 @@ Partial Class KeyStatisticDisplay
         Me.lblT.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblT.Location = New System.Drawing.Point(135, 43)
         Me.lblT.Name = "lblT"
-        Me.lblT.Size = New System.Drawing.Size(17, 18)
+        Me.lblT.Size = New System.Drawing.Size(17, 19)
         Me.lblT.TabIndex = 90
         Me.lblT.Text = "T"
         Me.lblT.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -431,7 +431,7 @@ Partial Class KeyStatisticDisplay
         Me.lblI.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblI.Location = New System.Drawing.Point(201, 43)
         Me.lblI.Name = "lblI"
-        Me.lblI.Size = New System.Drawing.Size(17, 18)
+        Me.lblI.Size = New System.Drawing.Size(17, 19)
         Me.lblI.TabIndex = 87
         Me.lblI.Text = "I"
         Me.lblI.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -444,7 +444,7 @@ Partial Class KeyStatisticDisplay
         Me.lblE.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblE.Location = New System.Drawing.Point(91, 43)
         Me.lblE.Name = "lblE"
-        Me.lblE.Size = New System.Drawing.Size(17, 18)
+        Me.lblE.Size = New System.Drawing.Size(17, 19)
         Me.lblE.TabIndex = 86
         Me.lblE.Text = "E"
         Me.lblE.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -457,7 +457,7 @@ Partial Class KeyStatisticDisplay
         Me.lblW.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblW.Location = New System.Drawing.Point(69, 43)
         Me.lblW.Name = "lblW"
-        Me.lblW.Size = New System.Drawing.Size(17, 18)
+        Me.lblW.Size = New System.Drawing.Size(17, 19)
         Me.lblW.TabIndex = 85
         Me.lblW.Text = "W"
         Me.lblW.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -470,7 +470,7 @@ Partial Class KeyStatisticDisplay
         Me.lblU.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblU.Location = New System.Drawing.Point(179, 43)
         Me.lblU.Name = "lblU"
-        Me.lblU.Size = New System.Drawing.Size(17, 18)
+        Me.lblU.Size = New System.Drawing.Size(17, 19)
         Me.lblU.TabIndex = 84
         Me.lblU.Text = "U"
         Me.lblU.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -483,7 +483,7 @@ Partial Class KeyStatisticDisplay
         Me.lblR.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblR.Location = New System.Drawing.Point(113, 43)
         Me.lblR.Name = "lblR"
-        Me.lblR.Size = New System.Drawing.Size(17, 18)
+        Me.lblR.Size = New System.Drawing.Size(17, 19)
         Me.lblR.TabIndex = 83
         Me.lblR.Text = "R"
         Me.lblR.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -496,7 +496,7 @@ Partial Class KeyStatisticDisplay
         Me.lblQ.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblQ.Location = New System.Drawing.Point(47, 43)
         Me.lblQ.Name = "lblQ"
-        Me.lblQ.Size = New System.Drawing.Size(17, 18)
+        Me.lblQ.Size = New System.Drawing.Size(17, 19)
         Me.lblQ.TabIndex = 82
         Me.lblQ.Text = "Q"
         Me.lblQ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -509,7 +509,7 @@ Partial Class KeyStatisticDisplay
         Me.lblO.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblO.Location = New System.Drawing.Point(223, 43)
         Me.lblO.Name = "lblO"
-        Me.lblO.Size = New System.Drawing.Size(17, 18)
+        Me.lblO.Size = New System.Drawing.Size(17, 19)
         Me.lblO.TabIndex = 88
         Me.lblO.Text = "O"
         Me.lblO.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -522,7 +522,7 @@ Partial Class KeyStatisticDisplay
         Me.lblP.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblP.Location = New System.Drawing.Point(246, 43)
         Me.lblP.Name = "lblP"
-        Me.lblP.Size = New System.Drawing.Size(17, 18)
+        Me.lblP.Size = New System.Drawing.Size(17, 19)
         Me.lblP.TabIndex = 89
         Me.lblP.Text = "P"
         Me.lblP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -535,7 +535,7 @@ Partial Class KeyStatisticDisplay
         Me.lblControl2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblControl2.Location = New System.Drawing.Point(293, 115)
         Me.lblControl2.Name = "lblControl2"
-        Me.lblControl2.Size = New System.Drawing.Size(35, 18)
+        Me.lblControl2.Size = New System.Drawing.Size(35, 19)
         Me.lblControl2.TabIndex = 81
         Me.lblControl2.Text = "Ctrl"
         Me.lblControl2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -548,7 +548,7 @@ Partial Class KeyStatisticDisplay
         Me.lblControl1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblControl1.Location = New System.Drawing.Point(10, 115)
         Me.lblControl1.Name = "lblControl1"
-        Me.lblControl1.Size = New System.Drawing.Size(40, 18)
+        Me.lblControl1.Size = New System.Drawing.Size(40, 19)
         Me.lblControl1.TabIndex = 80
         Me.lblControl1.Text = "Ctrl"
         Me.lblControl1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -561,7 +561,7 @@ Partial Class KeyStatisticDisplay
         Me.lblSpace.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSpace.Location = New System.Drawing.Point(94, 115)
         Me.lblSpace.Name = "lblSpace"
-        Me.lblSpace.Size = New System.Drawing.Size(154, 18)
+        Me.lblSpace.Size = New System.Drawing.Size(154, 19)
         Me.lblSpace.TabIndex = 71
         Me.lblSpace.Text = "Space"
         Me.lblSpace.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -574,7 +574,7 @@ Partial Class KeyStatisticDisplay
         Me.lblAlt1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAlt1.Location = New System.Drawing.Point(56, 115)
         Me.lblAlt1.Name = "lblAlt1"
-        Me.lblAlt1.Size = New System.Drawing.Size(32, 18)
+        Me.lblAlt1.Size = New System.Drawing.Size(32, 19)
         Me.lblAlt1.TabIndex = 70
         Me.lblAlt1.Text = "Alt"
         Me.lblAlt1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -587,7 +587,7 @@ Partial Class KeyStatisticDisplay
         Me.lblAlt2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAlt2.Location = New System.Drawing.Point(254, 115)
         Me.lblAlt2.Name = "lblAlt2"
-        Me.lblAlt2.Size = New System.Drawing.Size(32, 18)
+        Me.lblAlt2.Size = New System.Drawing.Size(32, 19)
         Me.lblAlt2.TabIndex = 77
         Me.lblAlt2.Text = "Alt"
         Me.lblAlt2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -600,7 +600,7 @@ Partial Class KeyStatisticDisplay
         Me.lblShift2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblShift2.Location = New System.Drawing.Point(285, 91)
         Me.lblShift2.Name = "lblShift2"
-        Me.lblShift2.Size = New System.Drawing.Size(43, 18)
+        Me.lblShift2.Size = New System.Drawing.Size(43, 19)
         Me.lblShift2.TabIndex = 69
         Me.lblShift2.Text = "Shift"
         Me.lblShift2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -613,7 +613,7 @@ Partial Class KeyStatisticDisplay
         Me.lblShift1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblShift1.Location = New System.Drawing.Point(10, 91)
         Me.lblShift1.Name = "lblShift1"
-        Me.lblShift1.Size = New System.Drawing.Size(48, 18)
+        Me.lblShift1.Size = New System.Drawing.Size(48, 19)
         Me.lblShift1.TabIndex = 68
         Me.lblShift1.Text = "Shift"
         Me.lblShift1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -626,7 +626,7 @@ Partial Class KeyStatisticDisplay
         Me.lblN.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblN.Location = New System.Drawing.Point(173, 91)
         Me.lblN.Name = "lblN"
-        Me.lblN.Size = New System.Drawing.Size(17, 18)
+        Me.lblN.Size = New System.Drawing.Size(17, 19)
         Me.lblN.TabIndex = 66
         Me.lblN.Text = "N"
         Me.lblN.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -639,7 +639,7 @@ Partial Class KeyStatisticDisplay
         Me.lblB.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblB.Location = New System.Drawing.Point(151, 91)
         Me.lblB.Name = "lblB"
-        Me.lblB.Size = New System.Drawing.Size(17, 18)
+        Me.lblB.Size = New System.Drawing.Size(17, 19)
         Me.lblB.TabIndex = 65
         Me.lblB.Text = "B"
         Me.lblB.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -652,7 +652,7 @@ Partial Class KeyStatisticDisplay
         Me.lblComma.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblComma.Location = New System.Drawing.Point(217, 91)
         Me.lblComma.Name = "lblComma"
-        Me.lblComma.Size = New System.Drawing.Size(17, 18)
+        Me.lblComma.Size = New System.Drawing.Size(17, 19)
         Me.lblComma.TabIndex = 62
         Me.lblComma.Text = ","
         Me.lblComma.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -665,7 +665,7 @@ Partial Class KeyStatisticDisplay
         Me.lblC.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblC.Location = New System.Drawing.Point(107, 91)
         Me.lblC.Name = "lblC"
-        Me.lblC.Size = New System.Drawing.Size(17, 18)
+        Me.lblC.Size = New System.Drawing.Size(17, 19)
         Me.lblC.TabIndex = 61
         Me.lblC.Text = "C"
         Me.lblC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -678,7 +678,7 @@ Partial Class KeyStatisticDisplay
         Me.lblX.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblX.Location = New System.Drawing.Point(85, 91)
         Me.lblX.Name = "lblX"
-        Me.lblX.Size = New System.Drawing.Size(17, 18)
+        Me.lblX.Size = New System.Drawing.Size(17, 19)
         Me.lblX.TabIndex = 60
         Me.lblX.Text = "X"
         Me.lblX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -691,7 +691,7 @@ Partial Class KeyStatisticDisplay
         Me.lblM.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblM.Location = New System.Drawing.Point(195, 91)
         Me.lblM.Name = "lblM"
-        Me.lblM.Size = New System.Drawing.Size(17, 18)
+        Me.lblM.Size = New System.Drawing.Size(17, 19)
         Me.lblM.TabIndex = 59
         Me.lblM.Text = "M"
         Me.lblM.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -704,7 +704,7 @@ Partial Class KeyStatisticDisplay
         Me.lblV.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblV.Location = New System.Drawing.Point(129, 91)
         Me.lblV.Name = "lblV"
-        Me.lblV.Size = New System.Drawing.Size(17, 18)
+        Me.lblV.Size = New System.Drawing.Size(17, 19)
         Me.lblV.TabIndex = 58
         Me.lblV.Text = "V"
         Me.lblV.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -717,7 +717,7 @@ Partial Class KeyStatisticDisplay
         Me.lblZ.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblZ.Location = New System.Drawing.Point(63, 91)
         Me.lblZ.Name = "lblZ"
-        Me.lblZ.Size = New System.Drawing.Size(17, 18)
+        Me.lblZ.Size = New System.Drawing.Size(17, 19)
         Me.lblZ.TabIndex = 57
         Me.lblZ.Text = "Z"
         Me.lblZ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -730,7 +730,7 @@ Partial Class KeyStatisticDisplay
         Me.lblPeriod.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblPeriod.Location = New System.Drawing.Point(239, 91)
         Me.lblPeriod.Name = "lblPeriod"
-        Me.lblPeriod.Size = New System.Drawing.Size(17, 18)
+        Me.lblPeriod.Size = New System.Drawing.Size(17, 19)
         Me.lblPeriod.TabIndex = 63
         Me.lblPeriod.Text = "."
         Me.lblPeriod.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -743,7 +743,7 @@ Partial Class KeyStatisticDisplay
         Me.lblForwardSlash.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblForwardSlash.Location = New System.Drawing.Point(261, 91)
         Me.lblForwardSlash.Name = "lblForwardSlash"
-        Me.lblForwardSlash.Size = New System.Drawing.Size(17, 18)
+        Me.lblForwardSlash.Size = New System.Drawing.Size(17, 19)
         Me.lblForwardSlash.TabIndex = 64
         Me.lblForwardSlash.Text = "/"
         Me.lblForwardSlash.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -756,7 +756,7 @@ Partial Class KeyStatisticDisplay
         Me.lblEnter.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEnter.Location = New System.Drawing.Point(285, 67)
         Me.lblEnter.Name = "lblEnter"
-        Me.lblEnter.Size = New System.Drawing.Size(43, 18)
+        Me.lblEnter.Size = New System.Drawing.Size(43, 19)
         Me.lblEnter.TabIndex = 56
         Me.lblEnter.Text = "Enter"
         Me.lblEnter.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -769,7 +769,7 @@ Partial Class KeyStatisticDisplay
         Me.lblCaps.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCaps.Location = New System.Drawing.Point(10, 67)
         Me.lblCaps.Name = "lblCaps"
-        Me.lblCaps.Size = New System.Drawing.Size(40, 18)
+        Me.lblCaps.Size = New System.Drawing.Size(40, 19)
         Me.lblCaps.TabIndex = 55
         Me.lblCaps.Text = "Caps"
         Me.lblCaps.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -782,7 +782,7 @@ Partial Class KeyStatisticDisplay
         Me.lblApostrophe.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblApostrophe.Location = New System.Drawing.Point(264, 67)
         Me.lblApostrophe.Name = "lblApostrophe"
-        Me.lblApostrophe.Size = New System.Drawing.Size(17, 18)
+        Me.lblApostrophe.Size = New System.Drawing.Size(17, 19)
         Me.lblApostrophe.TabIndex = 54
         Me.lblApostrophe.Text = "'"
         Me.lblApostrophe.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -795,7 +795,7 @@ Partial Class KeyStatisticDisplay
         Me.lblH.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblH.Location = New System.Drawing.Point(159, 67)
         Me.lblH.Name = "lblH"
-        Me.lblH.Size = New System.Drawing.Size(17, 18)
+        Me.lblH.Size = New System.Drawing.Size(17, 19)
         Me.lblH.TabIndex = 53
         Me.lblH.Text = "H"
         Me.lblH.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -808,7 +808,7 @@ Partial Class KeyStatisticDisplay
         Me.lblG.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblG.Location = New System.Drawing.Point(138, 67)
         Me.lblG.Name = "lblG"
-        Me.lblG.Size = New System.Drawing.Size(17, 18)
+        Me.lblG.Size = New System.Drawing.Size(17, 19)
         Me.lblG.TabIndex = 52
         Me.lblG.Text = "G"
         Me.lblG.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -821,7 +821,7 @@ Partial Class KeyStatisticDisplay
         Me.lblK.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblK.Location = New System.Drawing.Point(201, 67)
         Me.lblK.Name = "lblK"
-        Me.lblK.Size = New System.Drawing.Size(17, 18)
+        Me.lblK.Size = New System.Drawing.Size(17, 19)
         Me.lblK.TabIndex = 49
         Me.lblK.Text = "K"
         Me.lblK.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -834,7 +834,7 @@ Partial Class KeyStatisticDisplay
         Me.lblD.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblD.Location = New System.Drawing.Point(96, 67)
         Me.lblD.Name = "lblD"
-        Me.lblD.Size = New System.Drawing.Size(17, 18)
+        Me.lblD.Size = New System.Drawing.Size(17, 19)
         Me.lblD.TabIndex = 48
         Me.lblD.Text = "D"
         Me.lblD.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -847,7 +847,7 @@ Partial Class KeyStatisticDisplay
         Me.lblS.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblS.Location = New System.Drawing.Point(75, 67)
         Me.lblS.Name = "lblS"
-        Me.lblS.Size = New System.Drawing.Size(17, 18)
+        Me.lblS.Size = New System.Drawing.Size(17, 19)
         Me.lblS.TabIndex = 47
         Me.lblS.Text = "S"
         Me.lblS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -860,7 +860,7 @@ Partial Class KeyStatisticDisplay
         Me.lblJ.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblJ.Location = New System.Drawing.Point(180, 67)
         Me.lblJ.Name = "lblJ"
-        Me.lblJ.Size = New System.Drawing.Size(17, 18)
+        Me.lblJ.Size = New System.Drawing.Size(17, 19)
         Me.lblJ.TabIndex = 46
         Me.lblJ.Text = "J"
         Me.lblJ.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -873,7 +873,7 @@ Partial Class KeyStatisticDisplay
         Me.lblF.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblF.Location = New System.Drawing.Point(117, 67)
         Me.lblF.Name = "lblF"
-        Me.lblF.Size = New System.Drawing.Size(17, 18)
+        Me.lblF.Size = New System.Drawing.Size(17, 19)
         Me.lblF.TabIndex = 45
         Me.lblF.Text = "F"
         Me.lblF.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -886,7 +886,7 @@ Partial Class KeyStatisticDisplay
         Me.lblA.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblA.Location = New System.Drawing.Point(54, 67)
         Me.lblA.Name = "lblA"
-        Me.lblA.Size = New System.Drawing.Size(17, 18)
+        Me.lblA.Size = New System.Drawing.Size(17, 19)
         Me.lblA.TabIndex = 44
         Me.lblA.Text = "A"
         Me.lblA.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -899,7 +899,7 @@ Partial Class KeyStatisticDisplay
         Me.lblL.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblL.Location = New System.Drawing.Point(222, 67)
         Me.lblL.Name = "lblL"
-        Me.lblL.Size = New System.Drawing.Size(17, 18)
+        Me.lblL.Size = New System.Drawing.Size(17, 19)
         Me.lblL.TabIndex = 50
         Me.lblL.Text = "L"
         Me.lblL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -912,7 +912,7 @@ Partial Class KeyStatisticDisplay
         Me.lblSemiColon.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSemiColon.Location = New System.Drawing.Point(243, 67)
         Me.lblSemiColon.Name = "lblSemiColon"
-        Me.lblSemiColon.Size = New System.Drawing.Size(17, 18)
+        Me.lblSemiColon.Size = New System.Drawing.Size(17, 19)
         Me.lblSemiColon.TabIndex = 51
         Me.lblSemiColon.Text = ";"
         Me.lblSemiColon.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
