@@ -45,13 +45,10 @@ Public Class StartupTests
     End Class
 
     Private Function RunProgram(ByVal waitForSplash As Boolean) As RunResult
+        ' The domain is left loaded: unloading one that ran Windows Forms can crash Mono later on.
         Dim objDomain As AppDomain = AppDomain.CreateDomain("run", Nothing, AppDomain.CurrentDomain.SetupInformation)
-        Try
-            Dim objRun As ProgramRun = DirectCast(objDomain.CreateInstanceAndUnwrap(GetType(ProgramRun).Assembly.FullName, GetType(ProgramRun).FullName), ProgramRun)
-            Return objRun.Run(waitForSplash)
-        Finally
-            AppDomain.Unload(objDomain)
-        End Try
+        Dim objRun As ProgramRun = DirectCast(objDomain.CreateInstanceAndUnwrap(GetType(ProgramRun).Assembly.FullName, GetType(ProgramRun).FullName), ProgramRun)
+        Return objRun.Run(waitForSplash)
     End Function
 
     ''' <summary>
