@@ -36,6 +36,8 @@ Public Class frmMain
     Friend WithEvents mnuSeparator1 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuRandomKeyLesson As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuReviewFingerPositions As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
@@ -57,6 +59,8 @@ Public Class frmMain
         Me.mnuSeparator1 = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuLessons = New System.Windows.Forms.MenuItem
+        Me.mnuRandomKeyLesson = New System.Windows.Forms.MenuItem
+        Me.mnuReviewFingerPositions = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
@@ -100,18 +104,28 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSentencePractice, Me.mnuParagraphLesson})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
+        '
+        'mnuRandomKeyLesson
+        '
+        Me.mnuRandomKeyLesson.Index = 0
+        Me.mnuRandomKeyLesson.Text = "Lesson 2 - Random Keys"
         '
         'mnuSentencePractice
         '
-        Me.mnuSentencePractice.Index = 0
+        Me.mnuSentencePractice.Index = 1
         Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
         '
         'mnuParagraphLesson
         '
-        Me.mnuParagraphLesson.Index = 1
+        Me.mnuParagraphLesson.Index = 2
         Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
+        '
+        'mnuReviewFingerPositions
+        '
+        Me.mnuReviewFingerPositions.Index = 3
+        Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
         '
@@ -222,6 +236,14 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuRandomKeyLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuRandomKeyLesson.Click
+        OpenChild(New frmRandomKeyLesson)
+    End Sub
+
+    Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
+        OpenChild(New frmReviewFingerPositions)
     End Sub
 
     Private Sub mnuSentencePractice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSentencePractice.Click
