@@ -44,6 +44,8 @@ Public Class frmMain
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
     Friend WithEvents mnuSentencePractice As System.Windows.Forms.MenuItem
     Friend WithEvents mnuEditSentences As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuParagraphLesson As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuManageParagraphs As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
     Friend WithEvents sbpProgress As System.Windows.Forms.StatusBarPanel
     Friend WithEvents sbpProfile As System.Windows.Forms.StatusBarPanel
@@ -65,6 +67,8 @@ Public Class frmMain
         Me.mnuWindow = New System.Windows.Forms.MenuItem
         Me.mnuSentencePractice = New System.Windows.Forms.MenuItem
         Me.mnuEditSentences = New System.Windows.Forms.MenuItem
+        Me.mnuParagraphLesson = New System.Windows.Forms.MenuItem
+        Me.mnuManageParagraphs = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
         Me.sbpProgress = New System.Windows.Forms.StatusBarPanel
         Me.sbpProfile = New System.Windows.Forms.StatusBarPanel
@@ -100,7 +104,7 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuReviewFingerPositions})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
         '
         'mnuRandomKeyLesson
@@ -113,9 +117,14 @@ Public Class frmMain
         Me.mnuSentencePractice.Index = 1
         Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
         '
+        'mnuParagraphLesson
+        '
+        Me.mnuParagraphLesson.Index = 2
+        Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
+        '
         'mnuReviewFingerPositions
         '
-        Me.mnuReviewFingerPositions.Index = 2
+        Me.mnuReviewFingerPositions.Index = 3
         Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
@@ -131,13 +140,18 @@ Public Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 4
-        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences})
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences, Me.mnuManageParagraphs})
         Me.mnuTools.Text = "&Tools"
         '
         'mnuEditSentences
         '
         Me.mnuEditSentences.Index = 0
         Me.mnuEditSentences.Text = "Edit Sentences"
+        '
+        'mnuManageParagraphs
+        '
+        Me.mnuManageParagraphs.Index = 1
+        Me.mnuManageParagraphs.Text = "Manage Paragraphs"
         '
         'mnuWindow
         '
@@ -238,6 +252,16 @@ Public Class frmMain
 
     Private Sub mnuEditSentences_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditSentences.Click
         Dim frm As New frmChangeSentences
+        frm.FromMDI = True
+        OpenChild(frm)
+    End Sub
+
+    Private Sub mnuParagraphLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuParagraphLesson.Click
+        OpenChild(New frmParagraphLesson)
+    End Sub
+
+    Private Sub mnuManageParagraphs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuManageParagraphs.Click
+        Dim frm As New frmChangeParagraphs
         frm.FromMDI = True
         OpenChild(frm)
     End Sub
