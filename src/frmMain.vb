@@ -43,6 +43,10 @@ Public Class frmMain
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSentencePractice As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuEditSentences As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuParagraphLesson As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuManageParagraphs As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
     Friend WithEvents sbpProgress As System.Windows.Forms.StatusBarPanel
     Friend WithEvents sbpProfile As System.Windows.Forms.StatusBarPanel
@@ -63,6 +67,10 @@ Public Class frmMain
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
+        Me.mnuSentencePractice = New System.Windows.Forms.MenuItem
+        Me.mnuEditSentences = New System.Windows.Forms.MenuItem
+        Me.mnuParagraphLesson = New System.Windows.Forms.MenuItem
+        Me.mnuManageParagraphs = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
         Me.sbpProgress = New System.Windows.Forms.StatusBarPanel
         Me.sbpProfile = New System.Windows.Forms.StatusBarPanel
@@ -98,7 +106,7 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuHomeRowLesson, Me.mnuRandomKeyLesson, Me.mnuReviewFingerPositions})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuHomeRowLesson, Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
         '
         'mnuHomeRowLesson
@@ -111,9 +119,19 @@ Public Class frmMain
         Me.mnuRandomKeyLesson.Index = 1
         Me.mnuRandomKeyLesson.Text = "Lesson 2 - Random Keys"
         '
+        'mnuSentencePractice
+        '
+        Me.mnuSentencePractice.Index = 2
+        Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
+        '
+        'mnuParagraphLesson
+        '
+        Me.mnuParagraphLesson.Index = 3
+        Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
+        '
         'mnuReviewFingerPositions
         '
-        Me.mnuReviewFingerPositions.Index = 2
+        Me.mnuReviewFingerPositions.Index = 4
         Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
@@ -129,7 +147,18 @@ Public Class frmMain
         'mnuTools
         '
         Me.mnuTools.Index = 4
+        Me.mnuTools.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuEditSentences, Me.mnuManageParagraphs})
         Me.mnuTools.Text = "&Tools"
+        '
+        'mnuEditSentences
+        '
+        Me.mnuEditSentences.Index = 0
+        Me.mnuEditSentences.Text = "Edit Sentences"
+        '
+        'mnuManageParagraphs
+        '
+        Me.mnuManageParagraphs.Index = 1
+        Me.mnuManageParagraphs.Text = "Manage Paragraphs"
         '
         'mnuWindow
         '
@@ -222,6 +251,26 @@ Public Class frmMain
 
     Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
         OpenChild(New frmReviewFingerPositions)
+    End Sub
+
+    Private Sub mnuSentencePractice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSentencePractice.Click
+        OpenChild(New frmSentencePractice)
+    End Sub
+
+    Private Sub mnuEditSentences_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditSentences.Click
+        Dim frm As New frmChangeSentences
+        frm.FromMDI = True
+        OpenChild(frm)
+    End Sub
+
+    Private Sub mnuParagraphLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuParagraphLesson.Click
+        OpenChild(New frmParagraphLesson)
+    End Sub
+
+    Private Sub mnuManageParagraphs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuManageParagraphs.Click
+        Dim frm As New frmChangeParagraphs
+        frm.FromMDI = True
+        OpenChild(frm)
     End Sub
 
     Private Sub mnuHomeRowLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuHomeRowLesson.Click

@@ -210,7 +210,8 @@ Partial Public Class frmSentencePractice
             objTempRichBox = New System.Windows.Forms.RichTextBox
             objTempRichBox.Rtf = strExpectedSentence
             strExpectedText = objTempRichBox.Text
-            intCharCount = strExpectedText.Length
+            ' Under Mono the text read back from RTF ends in a line feed, which is no part of the last word.
+            intCharCount = strExpectedText.TrimEnd(ControlChars.Cr, ControlChars.Lf).Length
             ' Splits the plain text on single spaces. A word counts as correct if it appears
             ' anywhere in the entered sentence, not only at the same position. For example, with
             ' expected "the cat sat" and entered "sat the cat", all three words are marked
@@ -596,6 +597,7 @@ Partial Public Class frmSentencePractice
             rtfSentence.SelectAll()
             rtfSentence.SelectionColor = Color.Black
             rtfSentence.SelectionFont = objCurrentFont
+            mCurrentSentence = rtfSentence.Rtf
             rtfSentence.SelectionLength = 0
             rtfSentence.Select()
 
@@ -682,10 +684,10 @@ Partial Public Class frmSentencePractice
                     ' Every word becomes one row of the summary grid and adds to either the
                     ' correct or the incorrect count.
                     For Each objWords In mWords
-                        objWordSummaryRow = objWordSummary.WordSummary.NewWordSummaryRow
+                        objWordSummaryRow = objWordSummary.WordSummaryTable.NewWordSummaryRow
                         objWordSummaryRow.Word = objWords.Word
                         objWordSummaryRow.Result = objWords.Correct
-                        objWordSummary.WordSummary.AddWordSummaryRow(objWordSummaryRow)
+                        objWordSummary.WordSummaryTable.AddWordSummaryRow(objWordSummaryRow)
                         If objWords.Correct = True Then
                             intCorrectWords = intCorrectWords + 1
                         Else
@@ -700,8 +702,8 @@ Partial Public Class frmSentencePractice
                     Me.lblIncorrectWordPercent.Text = Format(intIncorrectWords / (intCorrectWords + intIncorrectWords), "##0.00%")
 
                     If Not IsNothing(objWordSummary) Then
-                        Me.dgWordSummary.DataSource = objWordSummary.WordSummary
-                        Common.FormatWordSummaryGrid(Me.dgWordSummary, objWordSummary.WordSummary.TableName, True)
+                        Me.dgWordSummary.DataSource = objWordSummary.WordSummaryTable
+                        Common.FormatWordSummaryGrid(Me.dgWordSummary, objWordSummary.WordSummaryTable.TableName, True)
                     End If
                 End If
 
