@@ -38,6 +38,7 @@ Public Class frmMain
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
     Friend WithEvents mnuRandomKeyLesson As System.Windows.Forms.MenuItem
     Friend WithEvents mnuReviewFingerPositions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHomeRowLesson As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
@@ -62,6 +63,7 @@ Public Class frmMain
         Me.mnuLessons = New System.Windows.Forms.MenuItem
         Me.mnuRandomKeyLesson = New System.Windows.Forms.MenuItem
         Me.mnuReviewFingerPositions = New System.Windows.Forms.MenuItem
+        Me.mnuHomeRowLesson = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
@@ -106,27 +108,32 @@ Public Class frmMain
         'mnuLessons
         '
         Me.mnuLessons.Index = 1
-        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
+        Me.mnuLessons.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuHomeRowLesson, Me.mnuRandomKeyLesson, Me.mnuSentencePractice, Me.mnuParagraphLesson, Me.mnuReviewFingerPositions})
         Me.mnuLessons.Text = "&Lessons"
+        '
+        'mnuHomeRowLesson
+        '
+        Me.mnuHomeRowLesson.Index = 0
+        Me.mnuHomeRowLesson.Text = "Lesson 1 - Home Row"
         '
         'mnuRandomKeyLesson
         '
-        Me.mnuRandomKeyLesson.Index = 0
+        Me.mnuRandomKeyLesson.Index = 1
         Me.mnuRandomKeyLesson.Text = "Lesson 2 - Random Keys"
         '
         'mnuSentencePractice
         '
-        Me.mnuSentencePractice.Index = 1
+        Me.mnuSentencePractice.Index = 2
         Me.mnuSentencePractice.Text = "Lesson 3 - Sentence Practice"
         '
         'mnuParagraphLesson
         '
-        Me.mnuParagraphLesson.Index = 2
+        Me.mnuParagraphLesson.Index = 3
         Me.mnuParagraphLesson.Text = "Lesson 4 - Paragraph Lesson"
         '
         'mnuReviewFingerPositions
         '
-        Me.mnuReviewFingerPositions.Index = 3
+        Me.mnuReviewFingerPositions.Index = 4
         Me.mnuReviewFingerPositions.Text = "Review Finger Positioning"
         '
         'mnuResults
@@ -246,8 +253,12 @@ Public Class frmMain
         frm.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuSavedPracticeResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSavedPracticeResults.Click
-        OpenChild(New frmSavedPracticeResults)
+    Private Sub mnuRandomKeyLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuRandomKeyLesson.Click
+        OpenChild(New frmRandomKeyLesson)
+    End Sub
+
+    Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
+        OpenChild(New frmReviewFingerPositions)
     End Sub
 
     Private Sub mnuSentencePractice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSentencePractice.Click
@@ -270,12 +281,12 @@ Public Class frmMain
         OpenChild(frm)
     End Sub
 
-    Private Sub mnuRandomKeyLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuRandomKeyLesson.Click
-        OpenChild(New frmRandomKeyLesson)
+    Private Sub mnuHomeRowLesson_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuHomeRowLesson.Click
+        OpenChild(New frmHomeRowLesson)
     End Sub
 
-    Private Sub mnuReviewFingerPositions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuReviewFingerPositions.Click
-        OpenChild(New frmReviewFingerPositions)
+    Private Sub mnuSavedPracticeResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSavedPracticeResults.Click
+        OpenChild(New frmSavedPracticeResults)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
