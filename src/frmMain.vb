@@ -38,6 +38,7 @@ Public Class frmMain
     Friend WithEvents mnuLessons As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSkyDivers As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
     Public WithEvents StatusBar As CustomStatusBar
@@ -55,6 +56,7 @@ Public Class frmMain
         Me.mnuLessons = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
+        Me.mnuSkyDivers = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
         Me.StatusBar = New CustomStatusBar
@@ -102,7 +104,13 @@ Public Class frmMain
         'mnuGames
         '
         Me.mnuGames.Index = 3
+        Me.mnuGames.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSkyDivers})
         Me.mnuGames.Text = "&Games"
+        '
+        'mnuSkyDivers
+        '
+        Me.mnuSkyDivers.Index = 0
+        Me.mnuSkyDivers.Text = "&Sky Divers"
         '
         'mnuTools
         '
@@ -192,6 +200,10 @@ Public Class frmMain
         Dim frm As New frmProfile
         frm.MDIForm(Me)
         frm.ShowDialog(Me)
+    End Sub
+
+    Private Sub mnuSkyDivers_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSkyDivers.Click
+        OpenChild(New frmGame_SkyDivers)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
