@@ -607,6 +607,8 @@ Public Class frmGame_SkyDivers
 
             lblLevelBlink.SendToBack()
 
+            SetResultLabels()
+
             ' These labels stay blank until SetResultLabels has run once, and CInt of an empty
             ' string throws.
             If lblTotalRight.Text = "" Then
@@ -619,8 +621,9 @@ Public Class frmGame_SkyDivers
                 lblTotalPercent.Text = 0
             End If
 
-            ' Totals are read from the labels as SetResultLabels last refreshed them, not from the
-            ' counters. MdiParent must be frmMain, so this form has to be opened as its MDI child.
+            ' Totals are read from the labels, refreshed above from the counters so that divers
+            ' landing after level 4 ended count. MdiParent must be frmMain, so this form has to be
+            ' opened as its MDI child.
             WriteResults(CInt(lblTotalRight.Text), CInt(lblTotalWrong.Text), CInt(lblTotalPercent.Text), CType(MdiParent, frmMain).UserName)
 
             ' Per-level counts are left as they are, so the statistics panel keeps showing the
@@ -888,7 +891,7 @@ Public Class frmGame_SkyDivers
     ''' <summary>
     ''' The first False flag picks the level and its speeds. Level 1 moves every 4 ms with a spawn
     ''' every 1700 ms, level 2 every 2 ms with 1750 ms, and levels 3 and 4 every 1 ms with 1750 and
-    ''' 1800 ms. All True changes nothing. The parameters hide the fields of the same names, so
+    ''' 1800 ms. All True marks level 4 finished. The parameters hide the fields of the same names, so
     ''' those fields are neither read nor set here.
     ''' </summary>
     Private Sub SetLevelStars(ByVal blnLevel1Finished As Boolean, ByVal blnLevel2Finished As Boolean, ByVal blnLevel3Finished As Boolean, ByVal blnLevel4Finished As Boolean)
@@ -916,6 +919,8 @@ Public Class frmGame_SkyDivers
             tmrSpawnDiver.Interval = 1800
             picLevel4_Current.BringToFront()
             picLevel3_Finished.BringToFront()
+        Else
+            picLevel4_Finished.BringToFront()
         End If
     End Sub
 

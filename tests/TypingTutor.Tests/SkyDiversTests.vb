@@ -129,6 +129,8 @@ Public Class SkyDiversTests
         Assert.Equal("Cy", row.ProfileName)
         Assert.True(row.TotalWords > 20)
         Assert.Equal(row.TotalWrong, row.TotalWords)
+        ' Every miss up to Stop counts, also those since the statistics were last refreshed.
+        Assert.Equal(CInt(Ctl("lblFailedDives").Text), row.TotalWrong)
         Assert.Equal(0, row.TotalPercent)
         Assert.Equal("Ann 100 Bob 9 Cy 0", String.Join(" ", Ctl("lblTopScore1_Profile").Text, Ctl("lblTopScore1_Percent").Text, _
             Ctl("lblTopScore2_Profile").Text, Ctl("lblTopScore2_Percent").Text, Ctl("lblTopScore3_Profile").Text, Ctl("lblTopScore3_Percent").Text))
