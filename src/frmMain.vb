@@ -41,6 +41,7 @@ Public Class frmMain
     Friend WithEvents mnuHomeRowLesson As System.Windows.Forms.MenuItem
     Friend WithEvents mnuResults As System.Windows.Forms.MenuItem
     Friend WithEvents mnuGames As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSkyDivers As System.Windows.Forms.MenuItem
     Friend WithEvents mnuTools As System.Windows.Forms.MenuItem
     Friend WithEvents mnuWindow As System.Windows.Forms.MenuItem
     Friend WithEvents mnuSavedPracticeResults As System.Windows.Forms.MenuItem
@@ -66,6 +67,7 @@ Public Class frmMain
         Me.mnuHomeRowLesson = New System.Windows.Forms.MenuItem
         Me.mnuResults = New System.Windows.Forms.MenuItem
         Me.mnuGames = New System.Windows.Forms.MenuItem
+        Me.mnuSkyDivers = New System.Windows.Forms.MenuItem
         Me.mnuTools = New System.Windows.Forms.MenuItem
         Me.mnuWindow = New System.Windows.Forms.MenuItem
         Me.mnuSavedPracticeResults = New System.Windows.Forms.MenuItem
@@ -150,7 +152,13 @@ Public Class frmMain
         'mnuGames
         '
         Me.mnuGames.Index = 3
+        Me.mnuGames.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuSkyDivers})
         Me.mnuGames.Text = "&Games"
+        '
+        'mnuSkyDivers
+        '
+        Me.mnuSkyDivers.Index = 0
+        Me.mnuSkyDivers.Text = "&Sky Divers"
         '
         'mnuTools
         '
@@ -287,6 +295,10 @@ Public Class frmMain
 
     Private Sub mnuSavedPracticeResults_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSavedPracticeResults.Click
         OpenChild(New frmSavedPracticeResults)
+    End Sub
+
+    Private Sub mnuSkyDivers_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuSkyDivers.Click
+        OpenChild(New frmGame_SkyDivers)
     End Sub
 
     Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
