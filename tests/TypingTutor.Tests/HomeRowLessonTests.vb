@@ -107,23 +107,11 @@ Public Class HomeRowLessonTests
             End Using
             frm.tbHomeRow.SelectedIndex = 1
 
-            Dim tmrProfile As New Timer With {.Interval = 100}
-            AddHandler tmrProfile.Tick, Sub()
-                                            For Each dlg As Form In Application.OpenForms
-                                                If TypeOf dlg Is frmProfile Then
-                                                    CType(dlg, frmProfile).txtProfileName.Text = "Tester"
-                                                    CType(dlg, frmProfile).cmdOK.PerformClick()
-                                                    Exit For
-                                                End If
-                                            Next
-                                        End Sub
-            tmrProfile.Start()
-            Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            Using objAnswer As New MessageBoxAnswerer(DialogResult.OK), objProfile As New ProfileFiller("Tester")
                 frm.cmdSave.PerformClick()
                 Assert.StartsWith("You have not set a profile", objAnswer.Messages.First)
                 Assert.Equal("Results saved successfully!", objAnswer.Messages.Last)
             End Using
-            tmrProfile.Dispose()
 
             Assert.Equal("Tester", main.UserName)
             Assert.True(frm.lblPracticeSaved.Visible)

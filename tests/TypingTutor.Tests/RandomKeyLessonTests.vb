@@ -93,27 +93,6 @@ Public Class RandomKeyLessonTests
         main.Close()
     End Sub
 
-    ''' <summary>
-    ''' Fills frmProfile as a user would when the save opens it: a new profile "Ann", then OK.
-    ''' </summary>
-    Private Class ProfileFiller
-        Implements IDisposable
-
-        Private WithEvents mTimer As New Timer With {.Interval = 50, .Enabled = True}
-
-        Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
-            For Each frm As frmProfile In Application.OpenForms.OfType(Of frmProfile).Where(Function(f) f.Visible).ToArray
-                frm.optNewUser.Checked = True
-                frm.txtProfileName.Text = "Ann"
-                frm.cmdOK.PerformClick()
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            mTimer.Dispose()
-        End Sub
-    End Class
-
     <Fact()>
     Public Sub SaveAsksForAProfileThenWritesAndAppends()
         ResetFile(RESULTS)
@@ -125,7 +104,7 @@ Public Class RandomKeyLessonTests
             PressKey(frm.gbKeyboard, CType(frm.LastAscii, Keys))
             PressKey(frm.gbKeyboard, Keys.Space)
             StopDrill(frm)
-            Using objAnswer As New MessageBoxAnswerer(DialogResult.OK), objProfile As New ProfileFiller
+            Using objAnswer As New MessageBoxAnswerer(DialogResult.OK), objProfile As New ProfileFiller("Ann")
                 frm.cmdSave.PerformClick()
                 Assert.Equal(If(intRun = 1, 2, 1), objAnswer.Messages.Count)
                 Assert.Equal("Results saved successfully!", objAnswer.Messages.Last)

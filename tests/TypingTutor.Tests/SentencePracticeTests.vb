@@ -119,23 +119,11 @@ Public Class SentencePracticeTests
         Dim frm As frmSentencePractice = OpenLesson("")
         TypeSentence(frm, 2, "Practice a littel every day and your speed will grow.").Dispose()
 
-        Dim tmrProfile As New Timer With {.Interval = 100}
-        AddHandler tmrProfile.Tick, Sub()
-                                        For Each dlg As Form In Application.OpenForms
-                                            If TypeOf dlg Is frmProfile Then
-                                                CType(dlg, frmProfile).txtProfileName.Text = "Ann"
-                                                CType(dlg, frmProfile).cmdOK.PerformClick()
-                                                Exit For
-                                            End If
-                                        Next
-                                    End Sub
-        tmrProfile.Start()
-        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK), objProfile As New ProfileFiller("Ann")
             frm.cmdSave.PerformClick()
             Assert.StartsWith("You have not set a profile", objAnswer.Messages.First)
             Assert.Equal("Results saved successfully!", objAnswer.Messages.Last)
         End Using
-        tmrProfile.Dispose()
 
         Assert.True(frm.lblPracticeSaved.Visible)
         Assert.False(frm.cmdSave.Enabled)

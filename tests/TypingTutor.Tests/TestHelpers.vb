@@ -76,3 +76,30 @@ Public Class MessageBoxAnswerer
     End Sub
 
 End Class
+
+''' <summary>
+''' Fills frmProfile as a user would when a save opens it: a new profile of the given name, then OK.
+''' </summary>
+Public Class ProfileFiller
+    Implements IDisposable
+
+    Private WithEvents mTimer As New Timer With {.Interval = 50, .Enabled = True}
+    Private mstrName As String
+
+    Public Sub New(ByVal name As String)
+        mstrName = name
+    End Sub
+
+    Private Sub mTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mTimer.Tick
+        For Each frm As frmProfile In Application.OpenForms.OfType(Of frmProfile).Where(Function(f) f.Visible).ToArray
+            frm.optNewUser.Checked = True
+            frm.txtProfileName.Text = mstrName
+            frm.cmdOK.PerformClick()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        mTimer.Dispose()
+    End Sub
+
+End Class
