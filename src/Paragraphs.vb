@@ -17,56 +17,16 @@ Public Class Paragraphs
 
     ''' <summary>
     ''' Returns the entered paragraph as RTF in the given font, each word (split on spaces) blue when it
-    ''' is the expected word at the same place and red when not, as Sentences.MarkSentence does. From the
-    ''' practice screen the expected paragraph is RTF, from the saved results plain text. Sets WPM by
-    ''' Calculate_WPM from the characters typed, those that differ from the expected ones and the seconds.
+    ''' is the expected word at the same place and red when not, through Sentences.MarkSentence. From the
+    ''' practice screen the expected paragraph is RTF, from the saved results plain text. Sets WPM as
+    ''' MarkSentence does.
     ''' </summary>
     Public Function MarkParagraph(ByVal strEntered As String, ByVal strExpected As String, ByVal fntText As Font, ByVal dblSeconds As Double, ByVal blnFromPracticeScreen As Boolean) As String
-        Dim rtfMarked As New RichTextBox
-        Dim astrExpected() As String
-        Dim astrEntered() As String
-        Dim intPos, intErrors As Integer
+        Dim objSentences As New Sentences
 
-        Try
-            If blnFromPracticeScreen Then
-                rtfMarked.Rtf = strExpected
-                strExpected = rtfMarked.Text
-            End If
-            ' The rich text box keeps line ends as a single LF, so the positions below count the same.
-            ' Under Mono the text read back from RTF also ends in a line feed.
-            strEntered = Replace(CStr(strEntered), vbCrLf, vbLf)
-            strExpected = Replace(CStr(strExpected), vbCrLf, vbLf).TrimEnd(ControlChars.Lf)
-            astrExpected = Split(strExpected, " ")
-            astrEntered = Split(strEntered, " ")
-
-            rtfMarked.Text = strEntered
-            rtfMarked.SelectAll()
-            rtfMarked.SelectionFont = fntText
-
-            For i As Integer = 0 To UBound(astrEntered)
-                rtfMarked.Select(intPos, astrEntered(i).Length)
-                If i <= UBound(astrExpected) AndAlso astrEntered(i) = astrExpected(i) Then
-                    rtfMarked.SelectionColor = Color.FromArgb(0, 0, 192)
-                Else
-                    rtfMarked.SelectionColor = Color.FromArgb(192, 0, 0)
-                End If
-                intPos += astrEntered(i).Length + 1
-            Next
-
-            For i As Integer = 0 To strEntered.Length - 1
-                If i >= strExpected.Length OrElse strEntered.Chars(i) <> strExpected.Chars(i) Then intErrors += 1
-            Next
-            If dblSeconds > 0 Then
-                mWPM = Calculate_WPM(strEntered.Length, intErrors, dblSeconds)
-            Else
-                mWPM = 0
-            End If
-
-            Return rtfMarked.Rtf
-
-        Finally
-            rtfMarked.Dispose()
-        End Try
+        ' The rich text box keeps line ends as a single LF, so the positions count the same.
+        MarkParagraph = objSentences.MarkSentence(Replace(CStr(strEntered), vbCrLf, vbLf), Replace(CStr(strExpected), vbCrLf, vbLf), fntText, dblSeconds, blnFromPracticeScreen)
+        mWPM = objSentences.WPM
     End Function
 
     ''' <summary>

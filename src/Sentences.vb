@@ -6,7 +6,7 @@ Public Class Sentences
     Private mWPM As Integer
 
     ''' <summary>
-    ''' The words per minute worked out by the last MarkSentence.
+    ''' The words per minute worked out by the last MarkSentence (0 when it had no time).
     ''' </summary>
     Public ReadOnly Property WPM() As Integer
         Get
@@ -33,7 +33,11 @@ Public Class Sentences
             For intPos As Integer = 0 To EnteredSentence.Length - 1
                 If intPos >= ExpectedSentence.Length OrElse EnteredSentence.Chars(intPos) <> ExpectedSentence.Chars(intPos) Then intErrors += 1
             Next
-            mWPM = Calculate_WPM(EnteredSentence.Length, intErrors, TotalSeconds)
+            If TotalSeconds > 0 Then
+                mWPM = Calculate_WPM(EnteredSentence.Length, intErrors, TotalSeconds)
+            Else
+                mWPM = 0
+            End If
 
             rtfMarked.Text = EnteredSentence
             rtfMarked.SelectAll()
