@@ -111,7 +111,7 @@ Partial Class frmChangeParagraphs
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(17, 10)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(128, 16)
+        Me.Label2.Size = New System.Drawing.Size(128, 17)
         Me.Label2.TabIndex = 10
         Me.Label2.Text = "Paragraph Number:"
         '

@@ -751,7 +751,7 @@ Partial Class frmGame_SkyDivers
         Me.Label5.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(104, 3)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(24, 15)
+        Me.Label5.Size = New System.Drawing.Size(24, 16)
         Me.Label5.TabIndex = 155
         Me.Label5.Text = "%"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -90,7 +90,7 @@ Partial Class frmProfile
         Me.lblWPMQuestion.ForeColor = System.Drawing.Color.Black
         Me.lblWPMQuestion.Location = New System.Drawing.Point(24, 147)
         Me.lblWPMQuestion.Name = "lblWPMQuestion"
-        Me.lblWPMQuestion.Size = New System.Drawing.Size(244, 28)
+        Me.lblWPMQuestion.Size = New System.Drawing.Size(244, 30)
         Me.lblWPMQuestion.TabIndex = 20
         Me.lblWPMQuestion.Text = "How many Words Per Minute (WPM) would you like to eventually type?"
         '
@@ -135,7 +135,7 @@ Partial Class frmProfile
         Me.optNewUser.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.optNewUser.Location = New System.Drawing.Point(8, 71)
         Me.optNewUser.Name = "optNewUser"
-        Me.optNewUser.Size = New System.Drawing.Size(100, 16)
+        Me.optNewUser.Size = New System.Drawing.Size(100, 17)
         Me.optNewUser.TabIndex = 2
         Me.optNewUser.Text = "New User"
         '

@@ -1059,7 +1059,7 @@ Partial Public Class frmRandomKeyLesson
         Me.Label4.ForeColor = System.Drawing.Color.White
         Me.Label4.Location = New System.Drawing.Point(242, 2)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(397, 16)
+        Me.Label4.Size = New System.Drawing.Size(397, 17)
         Me.Label4.TabIndex = 141
         Me.Label4.Text = "General Typing Tip"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1072,7 +1072,7 @@ Partial Public Class frmRandomKeyLesson
         Me.Label3.ForeColor = System.Drawing.Color.White
         Me.Label3.Location = New System.Drawing.Point(4, 2)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(234, 16)
+        Me.Label3.Size = New System.Drawing.Size(234, 17)
         Me.Label3.TabIndex = 139
         Me.Label3.Text = "Options"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1178,7 +1178,7 @@ Partial Public Class frmRandomKeyLesson
         Me.lblElapsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblElapsed.Location = New System.Drawing.Point(192, 293)
         Me.lblElapsed.Name = "lblElapsed"
-        Me.lblElapsed.Size = New System.Drawing.Size(88, 16)
+        Me.lblElapsed.Size = New System.Drawing.Size(88, 17)
         Me.lblElapsed.TabIndex = 91
         Me.lblElapsed.Text = "Elapsed Time:"
         Me.lblElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1199,7 +1199,7 @@ Partial Public Class frmRandomKeyLesson
         Me.lblTimeElapsed.ForeColor = System.Drawing.Color.Navy
         Me.lblTimeElapsed.Location = New System.Drawing.Point(282, 293)
         Me.lblTimeElapsed.Name = "lblTimeElapsed"
-        Me.lblTimeElapsed.Size = New System.Drawing.Size(160, 16)
+        Me.lblTimeElapsed.Size = New System.Drawing.Size(160, 17)
         Me.lblTimeElapsed.TabIndex = 89
         Me.lblTimeElapsed.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1220,7 +1220,7 @@ Partial Public Class frmRandomKeyLesson
         '
         Me.cboFocus.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboFocus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cboFocus.ItemHeight = 13
+        Me.cboFocus.ItemHeight = 14
         Me.cboFocus.Items.AddRange(New Object() {"Top Row", "Middle Row", "Bottom Row", "Letters", "Letters & Numbers", "Numbers", "All Keys"})
         Me.cboFocus.Location = New System.Drawing.Point(102, 42)
         Me.cboFocus.Name = "cboFocus"
@@ -1474,7 +1474,7 @@ Partial Public Class frmRandomKeyLesson
         Me.lblPracticeSaved.ForeColor = System.Drawing.Color.Red
         Me.lblPracticeSaved.Location = New System.Drawing.Point(346, 380)
         Me.lblPracticeSaved.Name = "lblPracticeSaved"
-        Me.lblPracticeSaved.Size = New System.Drawing.Size(112, 16)
+        Me.lblPracticeSaved.Size = New System.Drawing.Size(112, 17)
         Me.lblPracticeSaved.TabIndex = 89
         Me.lblPracticeSaved.Text = "Practice Saved!"
         Me.lblPracticeSaved.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -1766,7 +1766,7 @@ Partial Public Class frmSavedPracticeResults
         Me.Label43.ForeColor = System.Drawing.Color.White
         Me.Label43.Location = New System.Drawing.Point(4, 111)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(407, 16)
+        Me.Label43.Size = New System.Drawing.Size(407, 17)
         Me.Label43.TabIndex = 145
         Me.Label43.Text = "Entered Paragraph"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1840,7 +1840,7 @@ Partial Public Class frmSavedPracticeResults
         Me.lblLoading.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.lblLoading.Location = New System.Drawing.Point(4, 414)
         Me.lblLoading.Name = "lblLoading"
-        Me.lblLoading.Size = New System.Drawing.Size(536, 16)
+        Me.lblLoading.Size = New System.Drawing.Size(536, 18)
         Me.lblLoading.TabIndex = 104
         Me.lblLoading.Text = "Please wait ..."
         Me.lblLoading.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

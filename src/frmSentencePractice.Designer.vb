@@ -1516,7 +1516,7 @@ Partial Class frmSentencePractice
 		Me.Label2.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.Label2.Location = New System.Drawing.Point(7, 110)
 		Me.Label2.Name = "Label2"
-		Me.Label2.Size = New System.Drawing.Size(145, 17)
+		Me.Label2.Size = New System.Drawing.Size(145, 18)
 		Me.Label2.TabIndex = 116
 		Me.Label2.Text = "Entered Sentence"
 		'
