@@ -213,7 +213,7 @@ Module Common
 
                 ' Letter key codes equal the upper-case character codes, so adding 32 gives lower
                 ' case: 65 gives "A" with Shift and "a" (97) without.
-                Case Else
+                Case 65 To 90
 
                     If ShiftKey Then
 
@@ -224,6 +224,12 @@ Module Common
                         Return CStr(Chr(intAscii + 32))
 
                     End If
+
+                ' Any other key, such as Backspace, an arrow or a keypad digit, gives its key name,
+                ' for example "Back" or "NumPad1".
+                Case Else
+
+                    Return CType(intAscii, Windows.Forms.Keys).ToString
 
             End Select
 
@@ -424,7 +430,8 @@ Module Common
             Throw ex
         Finally
 
-            If Not IsNothing(objDatagridGridTableStyleTemp) Then
+            ' Only a style that was not added is disposed; an added one stays in use by the grid.
+            If Not IsNothing(objDatagridGridTableStyleTemp) And blnTableStyle Then
                 objDatagridGridTableStyleTemp.Dispose()
             End If
 
@@ -475,7 +482,8 @@ Module Common
             Throw ex
         Finally
 
-            If Not IsNothing(objDatagridGridTableStyleTemp) Then
+            ' Only a style that was not added is disposed; an added one stays in use by the grid.
+            If Not IsNothing(objDatagridGridTableStyleTemp) And blnTableStyle Then
                 objDatagridGridTableStyleTemp.Dispose()
             End If
 

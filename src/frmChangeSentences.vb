@@ -148,9 +148,10 @@ Public Class frmChangeSentences
                 If TypeOf dgEditSentence.DataSource Is SentenceCollection.SentenceCollectionDataTable Then
                     dt = CType(dgEditSentence.DataSource, SentenceCollection.SentenceCollectionDataTable)
                 End If
-                ' RemoveAt drops the row from the table outright, so the file written below holds
-                ' only the remaining rows.
-                dt.Rows.RemoveAt(dgEditSentence.CurrentRowIndex)
+                ' The grid shows the table's default view, which a click on a column header sorts,
+                ' so the row is found through that view. Remove drops it from the table outright,
+                ' so the file written below holds only the remaining rows.
+                dt.Rows.Remove(dt.DefaultView(dgEditSentence.CurrentRowIndex).Row)
                 dsSentence = New SentenceCollection
                 dsSentence.Merge(dt)
                 dsSentence.WriteXml(strPath)
@@ -198,7 +199,8 @@ Public Class frmChangeSentences
         Catch ex As Exception
             Throw ex
         Finally
-            If IsNothing(newTableStyle) = False Then
+            ' Only a style that was not added is disposed; an added one stays in use by the grid.
+            If IsNothing(newTableStyle) = False And blnTableExist Then
                 newTableStyle.Dispose()
             End If
         End Try

@@ -10,7 +10,7 @@ Imports TypingTutor.SkyDiverResults
 Imports System.IO
 
 Public Class frmGame_SkyDivers
-    Public Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal Name As String, ByVal Flags As Long) As Long
+    Public Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal Name As String, ByVal Flags As Integer) As Integer
 
     Private Const SND_ASYNC = &H1
 
@@ -311,7 +311,8 @@ Public Class frmGame_SkyDivers
         End Try
     End Sub
     ''' <summary>
-    ''' Takes each diver out of mobjDivers and removes both of its picture boxes from picSky.
+    ''' Takes each diver out of mobjDivers, removes both of its picture boxes from picSky and disposes
+    ''' them with their regions.
     ''' Nothing means no diver finished.
     ''' </summary>
     Private Sub ClearFinishedObjects(ByVal objDiversToRemove As Divers.SkyDivers)
@@ -322,6 +323,10 @@ Public Class frmGame_SkyDivers
                     mobjDivers.Remove(objSkyDiver)
                     picSky.Controls.Remove(objSkyDiver.Diver_PictureBox)
                     picSky.Controls.Remove(objSkyDiver.DiverParachute_PictureBox)
+                    objSkyDiver.Diver_PictureBox.Region.Dispose()
+                    objSkyDiver.Diver_PictureBox.Dispose()
+                    objSkyDiver.DiverParachute_PictureBox.Region.Dispose()
+                    objSkyDiver.DiverParachute_PictureBox.Dispose()
                 Next
             End If
 
@@ -415,6 +420,9 @@ Public Class frmGame_SkyDivers
 
             'Draw the text
             objGraphics.DrawString("Point of No Return", objFont, objBrush, 202, mobjSkyBitmap.Height - (110 + picDiver.Height))
+            objBrush.Dispose()
+            objFont.Dispose()
+            objGraphics.Dispose()
 
         Catch ex As Exception
             Throw ex
@@ -503,6 +511,7 @@ Public Class frmGame_SkyDivers
 
             ' Spawning is not started here. tmrBetweenLevels shows the level title for four ticks
             ' and then starts tmrSpawnDiver and ElapsedTime.
+            mblnBetweenLevels = True
             tmrBetweenLevels.Start()
 
             picLevel1_Current.BringToFront()
@@ -813,6 +822,7 @@ Public Class frmGame_SkyDivers
                     If blnLevel4Finished = True Then
                         mblnStopGame = True
                     Else
+                        mblnBetweenLevels = True
                         tmrBetweenLevels.Start()
                         Select Case mintLevel
                             Case 1
@@ -959,8 +969,8 @@ Public Class frmGame_SkyDivers
 
     ''' <summary>
     ''' Losing focus pauses every timer. The mblnStopGame check keeps this silent once a game has
-    ''' ended. Yes restarts spawning and the level clock, and restarts tmrBetweenLevels only if a
-    ''' level change was under way.
+    ''' ended. Yes restarts tmrBetweenLevels if a level change was under way, and otherwise spawning
+    ''' and the level clock.
     ''' </summary>
     Private Sub txtEntry_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEntry.LostFocus
         Try
@@ -975,11 +985,12 @@ Public Class frmGame_SkyDivers
             If mblnStopGame = False Then
                 intResult = CInt(MsgBox("The game has been paused." & vbCrLf & vbCrLf & "Would you like to continue?", MsgBoxStyle.YesNo, "Paused"))
                 If intResult = CInt(MsgBoxResult.Yes) Then
-                    ElapsedTime.Start()
-                    tmrSpawnDiver.Start()
                     tmrFly.Start()
                     If mblnBetweenLevels = True Then
                         tmrBetweenLevels.Start()
+                    Else
+                        ElapsedTime.Start()
+                        tmrSpawnDiver.Start()
                     End If
                 Else
                     mblnStopGame = True
@@ -996,7 +1007,7 @@ Public Class frmGame_SkyDivers
     ''' <summary>
     ''' Each one-second tick waits until the sky is empty, then counts four ticks of blinking title.
     ''' A level therefore starts about four seconds after the last diver lands. mblnBetweenLevels is
-    ''' set on every tick so a pause can restart this timer.
+    ''' set when the countdown starts and on every tick, so a pause can restart this timer.
     ''' </summary>
     Private Sub tmrBetweenLevels_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrBetweenLevels.Tick
         Try

@@ -379,8 +379,8 @@ Public Class frmParagraphLesson
         Dim intWPM As Integer
 
         Try
-            ' One tick per second (Interval 1000). Only the first 660 seconds have a text branch,
-            ' so later ticks leave the last text in place while the speed keeps updating.
+            ' One tick per second (Interval 1000). From 660 seconds the minutes and seconds are
+            ' worked out from the count.
             mElapsedTime += 1
 
             If mElapsedTime < 60 Then
@@ -494,6 +494,12 @@ Public Class frmParagraphLesson
 
                 End If
 
+            ElseIf mElapsedTime Mod 60 = 0 Then
+                lblTimeElapsed.Text = CStr(mElapsedTime \ 60) & " Minutes"
+
+            Else
+                lblTimeElapsed.Text = CStr(mElapsedTime \ 60) & " Minutes, " & CStr(mElapsedTime Mod 60) & " seconds"
+
             End If
 
 
@@ -501,7 +507,7 @@ Public Class frmParagraphLesson
             intWPM = Calculate_WPM(mTotalChars, mErrorCount, Now.Subtract(mParagraphStart).TotalSeconds)
 
             If intWPM > 0 Then
-                If intWPM <= lblWPM_BackProgress.Width Then
+                If intWPM <= 125 Then
                     ' Same 125 WPM scale as the target marker. Example: 50 WPM on a 152 wide bar
                     ' gives 50 / 125 * 152 = 60.8, a width of 61.
                     lblWPM_TopProgress.Width = CInt((intWPM / 125 * lblWPM_BackProgress.Width))
@@ -579,7 +585,7 @@ Public Class frmParagraphLesson
                 intWPM = Calculate_WPM(mTotalChars, mErrorCount, Now.Subtract(mParagraphStart).TotalSeconds)
 
                 If intWPM > 0 Then
-                    If intWPM <= lblWPM_BackProgress.Width Then
+                    If intWPM <= 125 Then
                         ' Same 125 WPM scale as in ElapsedTime_Tick.
                         lblWPM_TopProgress.Width = CInt((intWPM / 125 * lblWPM_BackProgress.Width))
                     Else
@@ -1085,8 +1091,10 @@ Public Class frmParagraphLesson
                     objWord.Word = CStr(strTempWord)
 
                     'Check to see if word exists in entered sentence
+                    ' A space is put in front of the entry, so the first word matches at its start
+                    ' but not as the end of another word.
                     If intWordCount = 0 Then
-                        If InStr(strEnteredSentence, strTempWord & Chr(32)) > 0 Then
+                        If InStr(Chr(32) & strEnteredSentence, Chr(32) & strTempWord & Chr(32)) > 0 Then
                             objWord.Correct = True
                         End If
 
@@ -1115,7 +1123,9 @@ Public Class frmParagraphLesson
 
                     objWord.Word = strTempWord
 
-                    If InStr(strEnteredSentence, Chr(32) & strTempWord) > 0 Then
+                    ' With the space in front of the entry, the only word of a one-word paragraph
+                    ' matches too.
+                    If InStr(Chr(32) & strEnteredSentence, Chr(32) & strTempWord) > 0 Then
                         objWord.Correct = True
 
                     End If

@@ -28,8 +28,12 @@ Public Class frmProfile
             ' --- Evaluate if the user wishes to select the new user profile or an existing user profile
             If optNewUser.Checked Then
 
+                ' An empty name keeps the dialog open, as Write_NewUser writes nothing for it.
+                If txtProfileName.Text = "" Then
+                    bolCancel = True
+                    MsgBox("Please enter a name for the new user.")
                 ' --- Determine if the selected profile already exists
-                If Not IsNothing(mobjUserProfiles) Then
+                ElseIf Not IsNothing(mobjUserProfiles) Then
                     Dim adrUserData() As DataRow
                     ' Apostrophes are doubled so the name stays inside the quoted Select literal,
                     ' e.g. O'Neil becomes 'O''Neil'.
@@ -58,12 +62,16 @@ Public Class frmProfile
                 ' mobjUserProfiles is loaded whenever this option can be chosen, because
                 ' Load_Users disables it when the file is missing.
                 adrUserData = mobjUserProfiles.UserProfile.Select("UserName='" & cboExistingUser.Text.Replace("'", "''") & "'")
-                ' If several rows share the name, the last one wins. If none match, the profile
-                ' stays Nothing and the target is 0.
+                ' If several rows share the name, the last one wins. If none match, as when no name
+                ' was picked, the dialog stays open.
                 For Each row As UserProfile.UserProfileRow In adrUserData
                     strUserProfile = row.UserName
                     intTargetWPM = row.TargetWPM
                 Next
+                If adrUserData.Length = 0 Then
+                    bolCancel = True
+                    MsgBox("Please select a user.")
+                End If
             End If
 
             ' The session globals are only assigned once a profile has been chosen or created.
@@ -101,6 +109,7 @@ Public Class frmProfile
                     optExistingUser.Checked = True
                 Else
                     optNewUser.Checked = True
+                    lblTargetWPM.Text = tbTargetWPM.Value.ToString & " WPM"
                 End If
 
             Else

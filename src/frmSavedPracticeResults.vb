@@ -3439,7 +3439,7 @@ Partial Public Class frmSavedPracticeResults
                                     lblWPM.Text = mSentences.WPM.ToString & " WPM"
 
                                     If mSentences.WPM > 0 Then
-                                        If mSentences.WPM <= lblWPM_BackProgress.Width Then
+                                        If mSentences.WPM <= 125 Then
                                             ' The fill is a share of a 125 WPM full scale. With 50
                                             ' WPM and a back bar 250 wide, the width is 50 / 125 *
                                             ' 250 = 100.
@@ -4058,7 +4058,7 @@ Partial Public Class frmSavedPracticeResults
                         End If
 
                         If dgSavedParagraphs(dgSavedParagraphs.CurrentRowIndex, 5) > 0 Then
-                            If (intWPM <= lblWPMParagraph_BackProgress.Width) Then
+                            If (intWPM <= 125) Then
                                 ' The bar is scaled so that 125 WPM fills the back bar, e.g. 50
                                 ' WPM on a 250 px bar gives 100 px.
                                 lblWPMParagraph_TopProgress.Width = CInt(intWPM / 125 * lblWPMParagraph_BackProgress.Width)

@@ -212,21 +212,20 @@ Partial Public Class frmSentencePractice
             strExpectedText = objTempRichBox.Text
             ' Under Mono the text read back from RTF ends in a line feed, which is no part of the last word.
             intCharCount = strExpectedText.TrimEnd(ControlChars.Cr, ControlChars.Lf).Length
-            ' Splits the plain text on single spaces. A word counts as correct if it appears
-            ' anywhere in the entered sentence, not only at the same position. For example, with
-            ' expected "the cat sat" and entered "sat the cat", all three words are marked
-            ' correct.
+            ' Splits the plain text on spaces, skipping the empty words that a space at the end or
+            ' two in a row would give. A word counts as correct if it appears anywhere in the
+            ' entered sentence, not only at the same position. For example, with expected "the
+            ' cat sat" and entered "sat the cat", all three words are marked correct.
             For intLoop = 1 To intCharCount
                 If Mid$(strExpectedText, intLoop, 1) <> " " Then
                     strCurrentWord = strCurrentWord & Mid$(strExpectedText, intLoop, 1)
-                Else
+                ElseIf strCurrentWord <> "" Then
                     objWord = New ManageWords.Word
                     objWord.Word = strCurrentWord
-                    ' The first word has no space before it, so only a trailing space is required.
-                    ' "the " matches when the entry begins with "the ", but it also matches "bathe
-                    ' " further along.
+                    ' The first word has no space before it in the entry, so a space is put in
+                    ' front of the entry. "the " then matches at its start, but not inside "bathe ".
                     If intWordCount = 0 Then
-                        If InStr(strEnteredSentence, strCurrentWord & " ") > 0 Then
+                        If InStr(" " & strEnteredSentence, " " & strCurrentWord & " ") > 0 Then
                             objWord.Correct = True
                         End If
                     Else
@@ -243,15 +242,13 @@ Partial Public Class frmSentencePractice
                 End If
                 ' The last character closes the final word. The closing word only needs a leading
                 ' space, because the entry has no trailing space after it. If the text ends in a
-                ' space, the Else block and this block both run on that character, so an entry
-                ' with an empty word is added as well. Two spaces in a row also produce an empty
-                ' word.
-                If intLoop = intCharCount Then
+                ' space, the word was already closed above.
+                If intLoop = intCharCount And strCurrentWord <> "" Then
                     objWord = New ManageWords.Word
                     objWord.Word = strCurrentWord
-                    ' A one-word sentence reaches here with no space in front of it, so the
-                    ' entered text must contain a space before the word to count as correct.
-                    If InStr(strEnteredSentence, " " & strCurrentWord) > 0 Then
+                    ' A space is put in front of the entry, so the only word of a one-word
+                    ' sentence matches at its start.
+                    If InStr(" " & strEnteredSentence, " " & strCurrentWord) > 0 Then
                         objWord.Correct = True
                     End If
                     objWord.Sentence = strExpectedText
@@ -325,8 +322,8 @@ Partial Public Class frmSentencePractice
     Private Sub ElapsedTime_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ElapsedTime.Tick
         Try
             mElapsedTime = mElapsedTime + 1
-            ' The tick interval is 1000 ms, so mElapsedTime counts seconds. At 359 seconds or more
-            ' no branch matches, and the label keeps its last text.
+            ' The tick interval is 1000 ms, so mElapsedTime counts seconds. From 360 seconds the
+            ' minutes and seconds are worked out from the count.
             If mElapsedTime < 60 Then
                 lblTimeElapsed.Text = CStr(mElapsedTime) & " seconds"
             ElseIf mElapsedTime >= 60 And mElapsedTime < (2 * 60) Then
@@ -359,6 +356,10 @@ Partial Public Class frmSentencePractice
                 Else
                     lblTimeElapsed.Text = "5 Minutes, " & (mElapsedTime - (5 * 60)) & " seconds"
                 End If
+            ElseIf mElapsedTime Mod 60 = 0 Then
+                lblTimeElapsed.Text = (mElapsedTime \ 60) & " Minutes"
+            Else
+                lblTimeElapsed.Text = (mElapsedTime \ 60) & " Minutes, " & (mElapsedTime Mod 60) & " seconds"
             End If
 
             Dim intWordsPerMinute As Integer
@@ -366,7 +367,7 @@ Partial Public Class frmSentencePractice
             ' count, so a late or skipped tick does not change the rate.
             intWordsPerMinute = Common.Calculate_WPM(mTotalChars, mErrorCount, Now.Subtract(mSentenceStart).TotalSeconds)
             If intWordsPerMinute > 0 Then
-                If intWordsPerMinute <= lblWPM_BackProgress.Width Then
+                If intWordsPerMinute <= 125 Then
                     ' The bar uses 125 WPM as full width. At 50 WPM on a 250-pixel bar, the bar is
                     ' 50/125*250 = 100 pixels wide. Assigning the result to Width rounds it to a
                     ' whole pixel.

@@ -65,13 +65,28 @@ Public Class ProfileTests
     End Sub
 
     <Fact()>
-    Public Sub AnEmptyNewNameWritesNothing()
+    Public Sub AnEmptyNameIsRefusedAndTheProfileKept()
         ResetFile(PROFILES)
         Dim main As frmMain = NewMainWindow("")
         Dim frm As frmProfile = OpenProfile(main)
         frm.txtProfileName.Text = ""
-        frm.cmdOK.PerformClick()
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            frm.cmdOK.PerformClick()
+            Assert.Equal("Please enter a name for the new user.", objAnswer.Messages.Single)
+        End Using
         Assert.False(File.Exists(DataPath(PROFILES)))
+        frm.txtProfileName.Text = "Ann"
+        frm.cmdOK.PerformClick()
+
+        ' The list of existing users opens with no name picked.
+        frm = OpenProfile(main)
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.OK)
+            frm.cmdOK.PerformClick()
+            Assert.Equal("Please select a user.", objAnswer.Messages.Single)
+        End Using
+        Assert.False(frm.IsDisposed)
+        Assert.Equal("Ann", main.UserName)
+        frm.Close()
         main.Close()
     End Sub
 

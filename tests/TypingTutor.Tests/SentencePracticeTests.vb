@@ -80,8 +80,15 @@ Public Class SentencePracticeTests
     Public Sub StopPartWay_CountsTheExpectedSentenceAgainstWhatWasTyped()
         Dim frm As frmSentencePractice = OpenLesson("Ann")
         Using TypeSentence(frm, 2, "Practice a")
+            ' Six minutes of the practice clock.
+            Dim onTick As Reflection.MethodInfo = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For intTick As Integer = 1 To 361
+                onTick.Invoke(frm.ElapsedTime, New Object() {EventArgs.Empty})
+            Next
+            Assert.StartsWith("6 Minutes, ", frm.lblTimeElapsed.Text)
             frm.cmdStop.PerformClick()
         End Using
+        Assert.StartsWith("6 Minutes, ", frm.lblTotalTime.Text)
 
         Assert.StartsWith(Sentence2, frm.rtfExpected.Text)
         Assert.Equal("1", frm.lblCorrectWords.Text)
@@ -155,7 +162,16 @@ Public Class SentencePracticeTests
             dg(dg.CurrentCell) = "Home row keys are where your fingers rest."
             dg.BindingContext(dg.DataSource).EndCurrentEdit()
             frmEdit.cmdSave.PerformClick()
-            dg.CurrentCell = New DataGridCell(0, 0)
+            ' A click on the column header sorts the grid, so the first sentence is shown last.
+            Dim intY As Integer
+            Do Until dg.HitTest(60, intY).Type = DataGrid.HitTestType.ColumnHeader
+                intY += 1
+            Loop
+            For Each strMethod As String In {"OnMouseDown", "OnMouseUp"}
+                GetType(DataGrid).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 60, intY, 0)})
+            Next
+            Assert.Equal("The quick brown fox jumps over the lazy dog.", dg(2, 0))
+            dg.CurrentCell = New DataGridCell(2, 0)
             frmEdit.cmdDelete.PerformClick()
             Assert.Equal({"Changes saved!", "Are you sure you want to delete the following sentence?" & vbCrLf & vbCrLf &
                           "The quick brown fox jumps over the lazy dog.", "Sentence deleted!"}, objAnswer.Messages)

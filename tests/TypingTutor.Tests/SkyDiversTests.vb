@@ -71,6 +71,12 @@ Public Class SkyDiversTests
         Assert.Equal(2, strWord.Length)
 
         Dim onKeyUp As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' Keypad and function keys, whose codes are those of lower-case letters, type nothing.
+        For Each ch As Char In strWord
+            onKeyUp.Invoke(Ctl("txtEntry"), New Object() {New KeyEventArgs(CType(Asc(Char.ToLower(ch)), Keys))})
+        Next
+        Pump(200)
+        Assert.Equal("0", Ctl("lblSuccessfulDives").Text)
         For Each ch As Char In strWord
             onKeyUp.Invoke(Ctl("txtEntry"), New Object() {New KeyEventArgs(CType(Asc(ch), Keys))})
         Next
@@ -135,6 +141,24 @@ Public Class SkyDiversTests
         Assert.Equal("Ann 100 Bob 9 Cy 0", String.Join(" ", Ctl("lblTopScore1_Profile").Text, Ctl("lblTopScore1_Percent").Text, _
             Ctl("lblTopScore2_Profile").Text, Ctl("lblTopScore2_Percent").Text, Ctl("lblTopScore3_Profile").Text, Ctl("lblTopScore3_Percent").Text))
         Assert.Single(mBoxes)
+    End Sub
+
+    <Fact()>
+    Public Sub ContinuingAfterAPauseInTheCountdown_StartsTheLevelAfterIt()
+        OpenGame("Ann")
+        CType(Ctl("cmdStartGame"), Button).PerformClick()
+        Pump(1500)
+        mDismiss.Stop()
+        Using objAnswer As New MessageBoxAnswerer(DialogResult.Yes)
+            GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl("txtEntry"), New Object() {EventArgs.Empty})
+            Assert.StartsWith("The game has been paused.", objAnswer.Messages.First)
+        End Using
+        mDismiss.Start()
+        ' The countdown goes on, so no diver comes before the level starts.
+        Pump(2500)
+        Assert.Equal("Attempted Dives: 0", Ctl("lblTotalDives").Text)
+        PumpUntil(Function() Ctl("rtfCurrentWord").Text <> "", 10)
+        Assert.Empty(mBoxes)
     End Sub
 
     ''' <summary>
