@@ -260,7 +260,7 @@ Module Common
 
                 ' Doubling single quotes keeps the value inside the quoted filter literal; a key
                 ' of ' is sent as Key=''''.
-                drFingerRows = objFingerPostions.i.Select("Key='" & Replace(pAsciiValue, "'", "''") & "'")
+                drFingerRows = objFingerPostions.FingerPositions.Select("Key='" & Replace(pAsciiValue, "'", "''") & "'")
 
                 Dim strFingerPosition As String = ""
 

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The paragraphs to practise (Paragraphs\ParagraphCollection.xml), each with its difficulty. The
-''' table shares the dataset's name, so it is reached as g.
+''' The paragraphs to practise (Paragraphs\ParagraphCollection.xml), each with its difficulty; the
+''' table is reached as Paragraphs.
 ''' </summary>
 <Serializable(), _
  System.ComponentModel.DesignerCategoryAttribute("code"), _
@@ -20,7 +20,7 @@ Public Class ParagraphCollection
         MyBase.Tables.Add(Me.tableParagraphCollection)
     End Sub
 
-    Public ReadOnly Property g() As ParagraphCollectionDataTable
+    Public ReadOnly Property Paragraphs() As ParagraphCollectionDataTable
         Get
             Return Me.tableParagraphCollection
         End Get

@@ -16,7 +16,7 @@ Public Class SavedParagraphPracticeDisplay
         MyBase.Tables.Add(Me.tableSavedParagraphPracticeDisplay)
     End Sub
 
-    Public ReadOnly Property f() As SavedParagraphPracticeDisplayDataTable
+    Public ReadOnly Property SavedParagraphPracticeDisplay() As SavedParagraphPracticeDisplayDataTable
         Get
             Return Me.tableSavedParagraphPracticeDisplay
         End Get

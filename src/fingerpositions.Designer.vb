@@ -72,7 +72,7 @@ Public Class FingerPositions
 
     <System.ComponentModel.Browsable(False), _
     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)> _
-    Public ReadOnly Property i() As FingerPositionsDataTable
+    Public ReadOnly Property FingerPositions() As FingerPositionsDataTable
         Get
             Return Me.tableFingerPositions
         End Get

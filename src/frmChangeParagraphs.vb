@@ -35,21 +35,21 @@ Public Class frmChangeParagraphs
                     If IsNothing(mobjParagraphs) = True Then
                         mobjParagraphs = New ParagraphCollection
                     End If
-                    oData = mobjParagraphs.g.NewParagraphCollectionRow
+                    oData = mobjParagraphs.Paragraphs.NewParagraphCollectionRow
                     oData.Paragraph = txtParagraph.Text
                     updateParagraphs = New Paragraphs
                     ' The difficulty is recalculated from the same text on every save, so the
                     ' stored score matches the stored paragraph.
                     oData.Difficulty = updateParagraphs.CalculateDifficulty(txtParagraph.Text)
                     updateParagraphs = Nothing
-                    mobjParagraphs.g.AddParagraphCollectionRow(oData)
+                    mobjParagraphs.Paragraphs.AddParagraphCollectionRow(oData)
                 Else
                     If IsNothing(mobjParagraphs) = False Then
                         If upParagraphNumber.Value = 0 Then
-                            oData = DirectCast(mobjParagraphs.g.Rows(System.Convert.ToInt32(upParagraphNumber.Value)), ParagraphCollection.ParagraphCollectionRow)
+                            oData = DirectCast(mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value)), ParagraphCollection.ParagraphCollectionRow)
                         Else
                             ' The spinner counts from 1 and rows from 0, so value 3 edits row 2.
-                            oData = DirectCast(mobjParagraphs.g.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)), ParagraphCollection.ParagraphCollectionRow)
+                            oData = DirectCast(mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)), ParagraphCollection.ParagraphCollectionRow)
                         End If
                         oData.Paragraph = txtParagraph.Text
                         updateParagraphs = New Paragraphs
@@ -59,12 +59,12 @@ Public Class frmChangeParagraphs
                         If IsNothing(mobjParagraphs) = True Then
                             mobjParagraphs = New ParagraphCollection
                         End If
-                        oData = mobjParagraphs.g.NewParagraphCollectionRow
+                        oData = mobjParagraphs.Paragraphs.NewParagraphCollectionRow
                         oData.Paragraph = txtParagraph.Text
                         updateParagraphs = New Paragraphs
                         oData.Difficulty = updateParagraphs.CalculateDifficulty(txtParagraph.Text)
                         updateParagraphs = Nothing
-                        mobjParagraphs.g.AddParagraphCollectionRow(oData)
+                        mobjParagraphs.Paragraphs.AddParagraphCollectionRow(oData)
                     End If
                 End If
                 ' The file is written first and then reloaded, so the spinner range and row
@@ -112,13 +112,13 @@ Public Class frmChangeParagraphs
                 ' with the file's rows.
                 mobjParagraphs.ReadXml(strFile)
                 If Not IsNothing(mobjParagraphs) Then
-                    If mobjParagraphs.g.Rows.Count > 0 Then
+                    If mobjParagraphs.Paragraphs.Rows.Count > 0 Then
                         upParagraphNumber.Enabled = True
                         ' The maximum equals the row count, so the spinner value minus one is
                         ' always a valid row index. Lowering it below the current value pulls the
                         ' value down and raises ValueChanged.
-                        upParagraphNumber.Maximum = mobjParagraphs.g.Rows.Count
-                        objRow = DirectCast(mobjParagraphs.g.Rows(0), ParagraphCollection.ParagraphCollectionRow)
+                        upParagraphNumber.Maximum = mobjParagraphs.Paragraphs.Rows.Count
+                        objRow = DirectCast(mobjParagraphs.Paragraphs.Rows(0), ParagraphCollection.ParagraphCollectionRow)
                         txtParagraph.Text = objRow.Paragraph
                         cmdNewParagraph.Enabled = True
                         cmdDelete.Enabled = True
@@ -178,8 +178,8 @@ Public Class frmChangeParagraphs
         Dim objRow As ParagraphCollection.ParagraphCollectionRow
         Try
             If IsNothing(mobjParagraphs) = False Then
-                If mobjParagraphs.g.Rows.Count > 0 Then
-                    objRow = DirectCast(mobjParagraphs.g.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)), ParagraphCollection.ParagraphCollectionRow)
+                If mobjParagraphs.Paragraphs.Rows.Count > 0 Then
+                    objRow = DirectCast(mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)), ParagraphCollection.ParagraphCollectionRow)
                     txtParagraph.Text = objRow.Paragraph
                 Else
                     txtParagraph.Text = ""
@@ -195,12 +195,12 @@ Public Class frmChangeParagraphs
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         Try
             Dim strFile As String = Application.StartupPath & "\Paragraphs\ParagraphCollection.xml"
-            If IsNothing(mobjParagraphs.g.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1))) = False Then
+            If IsNothing(mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1))) = False Then
                 If MsgBox("Are you sure you want to delete this paragraph?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    mobjParagraphs.g.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)).Delete()
+                    mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)).Delete()
                     ' When no rows are left the file is removed, so the next load disables
                     ' browsing and deleting.
-                    If mobjParagraphs.g.Rows.Count > 0 Then
+                    If mobjParagraphs.Paragraphs.Rows.Count > 0 Then
                         mobjParagraphs.WriteXml(strFile)
                     Else
                         File.Delete(strFile)

@@ -161,12 +161,12 @@ Public Class frmParagraphLesson
                 'Check to see if dataset contains data
                 If Not IsNothing(mobjParagraphs) Then
 
-                    If mobjParagraphs.g.Rows.Count > 0 Then
+                    If mobjParagraphs.Paragraphs.Rows.Count > 0 Then
                         udParagraphNumber.Enabled = True
                         ' Minimum is 1, so value n shows row n - 1. Example: 4 paragraphs give
                         ' values 1 to 4 and rows 0 to 3.
-                        udParagraphNumber.Maximum = CType(mobjParagraphs.g.Rows.Count, Decimal)
-                        objParagraph = CType(mobjParagraphs.g.Rows(udParagraphNumber.Value - 1), ParagraphCollection.ParagraphCollectionRow)
+                        udParagraphNumber.Maximum = CType(mobjParagraphs.Paragraphs.Rows.Count, Decimal)
+                        objParagraph = CType(mobjParagraphs.Paragraphs.Rows(udParagraphNumber.Value - 1), ParagraphCollection.ParagraphCollectionRow)
                         rtfParagraph.Text = objParagraph.Paragraph
                         cmdStart.Enabled = True
 
@@ -212,9 +212,9 @@ Public Class frmParagraphLesson
             If Not IsNothing(mobjParagraphs) Then
 
                 'Make sure we have enough paragraphs
-                If udParagraphNumber.Value <= mobjParagraphs.g.Rows.Count Then
+                If udParagraphNumber.Value <= mobjParagraphs.Paragraphs.Rows.Count Then
                     ' Value is a 1-based Decimal, hence the minus one.
-                    rtfParagraph.Text = mobjParagraphs.g.Rows(udParagraphNumber.Value - 1).Item("Paragraph").ToString
+                    rtfParagraph.Text = mobjParagraphs.Paragraphs.Rows(udParagraphNumber.Value - 1).Item("Paragraph").ToString
 
                     'If the user scrolls past the last paragraph we get an IndexOutOfBoundsException when
                     'the cursor tries to select text that doesn't exist.

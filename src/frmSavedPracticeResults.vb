@@ -3973,7 +3973,7 @@ Partial Public Class frmSavedPracticeResults
                     drChild = drProfile.GetChildRows("Profile_Practice")
 
                     For Each pr In drChild
-                        dr = dt.f.NewSavedParagraphPracticeDisplayRow
+                        dr = dt.SavedParagraphPracticeDisplay.NewSavedParagraphPracticeDisplayRow
                         ' This exact format string is the key that LoadParagraph matches in its
                         ' own Format call, so both must stay identical or no practice will ever be
                         ' found.
@@ -3985,21 +3985,21 @@ Partial Public Class frmSavedPracticeResults
                         ' give 45.
                         dr.TotalWords = CType(pr.IncorrectWordCount, Integer) + CType(pr.CorrectWordCount, Integer)
                         dr.WPM = pr.WPM
-                        dt.f.AddSavedParagraphPracticeDisplayRow(dr)
+                        dt.SavedParagraphPracticeDisplay.AddSavedParagraphPracticeDisplayRow(dr)
                     Next
                 Next
 
                 If Not IsNothing(dt) Then
-                    dgSavedParagraphs.DataSource = dt.f
+                    dgSavedParagraphs.DataSource = dt.SavedParagraphPracticeDisplay
 
                     'Format grid
-                    FormatParagraphSavedPracticesGrid(dt.f.TableName)
+                    FormatParagraphSavedPracticesGrid(dt.SavedParagraphPracticeDisplay.TableName)
 
-                    ManageGraph.WriteParagraphGraphData(picParagraphGraph, 272, 184, Pens.Gray, Pens.Red, dt.f)
+                    ManageGraph.WriteParagraphGraphData(picParagraphGraph, 272, 184, Pens.Gray, Pens.Red, dt.SavedParagraphPracticeDisplay)
 
 
                     dgSavedParagraphs.CaptionText = "Saved Practices - " & _
-                        "(" & CType(dt.f.Rows.Count, String) & " " & _
+                        "(" & CType(dt.SavedParagraphPracticeDisplay.Rows.Count, String) & " " & _
                         "practices have been saved)"
 
                     'Select the first row to begin with

@@ -25,10 +25,10 @@ Public Class ParagraphLessonTests
     Private Sub WriteParagraphs(ByVal ParamArray texts() As String)
         Dim objParagraphs As New ParagraphCollection
         For Each strText As String In texts
-            Dim objRow As ParagraphCollection.ParagraphCollectionRow = objParagraphs.g.NewParagraphCollectionRow
+            Dim objRow As ParagraphCollection.ParagraphCollectionRow = objParagraphs.Paragraphs.NewParagraphCollectionRow
             objRow.Paragraph = strText
             objRow.Difficulty = CONST_PARAGRAPH_EASY
-            objParagraphs.g.AddParagraphCollectionRow(objRow)
+            objParagraphs.Paragraphs.AddParagraphCollectionRow(objRow)
         Next
         Directory.CreateDirectory(DataPath("Paragraphs"))
         objParagraphs.WriteXml(DataPath(COLLECTION))
@@ -170,7 +170,7 @@ Public Class ParagraphLessonTests
             Assert.Equal("Changes saved!", objAnswer.Messages.Last)
             Assert.Equal(3, frm.upParagraphNumber.Maximum)
 
-            Dim objRow As ParagraphCollection.ParagraphCollectionRow = ReadParagraphs.g.Rows(2)
+            Dim objRow As ParagraphCollection.ParagraphCollectionRow = ReadParagraphs.Paragraphs.Rows(2)
             Assert.Equal(NEW_TEXT, objRow.Paragraph)
             Assert.Equal(CONST_PARAGRAPH_HARD, objRow.Difficulty)
 
@@ -183,7 +183,7 @@ Public Class ParagraphLessonTests
             frm.cmdDelete.PerformClick()
             Assert.Equal("Paragraph deleted!", objAnswer.Messages.Last)
         End Using
-        Assert.Equal({"The sun was warm and the sky was blue.", Paragraph2}, ReadParagraphs.g.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Paragraph"))).ToArray)
+        Assert.Equal({"The sun was warm and the sky was blue.", Paragraph2}, ReadParagraphs.Paragraphs.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Paragraph"))).ToArray)
         Assert.Equal(2, frm.upParagraphNumber.Maximum)
     End Sub
 
