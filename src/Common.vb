@@ -93,30 +93,30 @@ Module Common
 
             Select Case intAscii
 
-                Case 9
+                Case CONST_TAB
                     Return "TAB"
 
-                Case 13
+                Case CONST_ENTER
                     Return "Enter"
 
-                Case 16
+                Case CONST_SHIFT
                     Return "Shift"
 
-                Case 17
+                Case CONST_CTRL
                     Return "Control"
 
-                Case 18
+                Case CONST_ALT
                     Return "Alt"
 
-                Case 20
+                Case CONST_CAPS
                     Return "Caps Lock"
 
-                Case 32
+                Case CONST_SPACE
                     Return "Space Bar"
 
-                Case 48 To 57
+                Case CONST_NUMERIC_ZERO To CONST_NUMERIC_NINE
 
-                    If intAscii = 49 Then 'One
+                    If intAscii = CONST_NUMERIC_ONE Then 'One
 
                         If ShiftKey = True Then
 
@@ -128,86 +128,86 @@ Module Common
 
                         End If
 
-                    ElseIf intAscii = 50 Then 'Two
+                    ElseIf intAscii = CONST_NUMERIC_TWO Then 'Two
 
                         Return "2"
 
-                    ElseIf intAscii = 51 Then 'Three
+                    ElseIf intAscii = CONST_NUMERIC_THREE Then 'Three
 
                         Return "3"
 
-                    ElseIf intAscii = 52 Then 'Four
+                    ElseIf intAscii = CONST_NUMERIC_FOUR Then 'Four
 
                         Return "4"
 
-                    ElseIf intAscii = 53 Then 'Five
+                    ElseIf intAscii = CONST_NUMERIC_FIVE Then 'Five
 
                         Return "5"
 
-                    ElseIf intAscii = 54 Then 'Six
+                    ElseIf intAscii = CONST_NUMERIC_SIX Then 'Six
 
                         Return "6"
 
-                    ElseIf intAscii = 55 Then 'Seven
+                    ElseIf intAscii = CONST_NUMERIC_SEVEN Then 'Seven
 
                         Return "7"
 
-                    ElseIf intAscii = 56 Then 'Eight
+                    ElseIf intAscii = CONST_NUMERIC_EIGHT Then 'Eight
 
                         Return "8"
 
-                    ElseIf intAscii = 57 Then 'Nine
+                    ElseIf intAscii = CONST_NUMERIC_NINE Then 'Nine
 
                         Return "9"
 
-                    ElseIf intAscii = 48 Then 'Zero
+                    ElseIf intAscii = CONST_NUMERIC_ZERO Then 'Zero
 
                         Return "0"
 
                     End If
 
 
-                Case 186
+                Case CONST_SEMICOLON
 
                     Return ";" ' semi-colon
 
-                Case 187
+                Case CONST_EQUAL
 
                     Return "=" ' equal sign
 
-                Case 189
+                Case CONST_DASH
 
                     Return "-" ' hyphen
 
-                Case 192
+                Case CONST_LEFT_APOSTROPHE
 
                     Return "`" ' grave accent
 
-                Case 219
+                Case CONST_LEFT_SQUARE_BRACKET
 
                     Return "[" ' Open Bracket
 
-                Case 221
+                Case CONST_RIGHT_SQUARE_BRACKET
 
                     Return "]" 'close bracket
 
-                Case 222
+                Case CONST_APOSTROPHE
 
                     Return "'" 'Single Quote
 
-                Case 191
+                Case CONST_FORWARDSLASH
 
                     Return "/" ' Forward slash
 
-                Case 220
+                Case CONST_BACKSLASH
 
                     Return "\" ' Back Slash
 
-                Case 190
+                Case CONST_PERIOD
 
                     Return "." ' period
 
-                Case 188
+                Case CONST_COMMA
 
                     Return "," 'comma
 

@@ -164,8 +164,8 @@ Public Class frmGame_SkyDivers
 
                                 If File.Exists((Application.StartupPath & "\SkyDiveSounds\Splat.wav")) Then
                                     Dim strFile As String = Application.StartupPath & "\SkyDiveSounds\Splat.wav"
-                                    ' Flag 1 is SND_ASYNC, so playback does not hold up the tick.
-                                    sndPlaySound(strFile, 1)
+                                    ' SND_ASYNC, so playback does not hold up the tick.
+                                    sndPlaySound(strFile, SND_ASYNC)
                                 End If
                             End If
                         Else

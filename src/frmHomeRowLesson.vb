@@ -1173,8 +1173,8 @@ Partial Public Class frmHomeRowLesson
                     orPractice.IncorrectCount = lblIncorrect.Text
                     orPractice.CorrectPercent = lblPercentageCorrect.Text
                     orPractice.IncorrectPercent = lblPercentageIncorrect.Text
-                    orPractice.Type = "Home Row Lesson"
-                    orPractice.Focus = "Home Row"
+                    orPractice.Type = CONST_HOMEROW_TYPE
+                    orPractice.Focus = CONST_FOCUS_HOMEROW
                     orPractice.SetParentRow(orProfile)
                     ods.Practice.AddPracticeRow(orPractice)
 

@@ -770,25 +770,25 @@ Partial Public Class frmRandomKeyLesson
             Dim lblKey As Label
 
             Select Case Me.cboFocus.SelectedIndex
-                Case 0 'TopRow
+                Case AsciiValidator.PracticeFocus.TopRow
                     eFocus = AsciiValidator.PracticeFocus.TopRow
 
-                Case 1 'MiddleRow
+                Case AsciiValidator.PracticeFocus.MiddleRow
                     eFocus = AsciiValidator.PracticeFocus.MiddleRow
 
-                Case 2 'BottomRow
+                Case AsciiValidator.PracticeFocus.BottomRow
                     eFocus = AsciiValidator.PracticeFocus.BottomRow
 
-                Case 3 'Letters
+                Case AsciiValidator.PracticeFocus.Letters
                     eFocus = AsciiValidator.PracticeFocus.Letters
 
-                Case 4 'LettersNumbers
+                Case AsciiValidator.PracticeFocus.LettersNumbers
                     eFocus = AsciiValidator.PracticeFocus.LettersNumbers
 
-                Case 5 'Numbers
+                Case AsciiValidator.PracticeFocus.Numbers
                     eFocus = AsciiValidator.PracticeFocus.Numbers
 
-                Case 6 'All
+                Case AsciiValidator.PracticeFocus.All
                     eFocus = AsciiValidator.PracticeFocus.All
 
             End Select
@@ -821,7 +821,7 @@ Partial Public Class frmRandomKeyLesson
 
                         End If
 
-                        If Me.cboFocus.SelectedIndex = 6 Then 'All
+                        If Me.cboFocus.SelectedIndex = AsciiValidator.PracticeFocus.All Then
                             lblKey.BackColor = Color.Yellow
                         Else
                             ' strKeyValue must be numeric for CInt. The All focus skips this check
@@ -1175,7 +1175,7 @@ Partial Public Class frmRandomKeyLesson
                         objPractice.CorrectPercent = Me.lblPercentageCorrect.Text
                         objPractice.IncorrectPercent = Me.lblPercentageIncorrect.Text
 
-                        objPractice.Type = "Random Key Lesson"
+                        objPractice.Type = CONST_RANDOM_TYPE
                         objPractice.Focus = Me.cboFocus.Text
 
                         ' Rows are added parent first: profile, then practice, then each entry.

@@ -2028,7 +2028,7 @@ Partial Public Class frmSavedPracticeResults
                     For Each practice In child
                         ' Home-row, random-key and other practices share one Practice table, so
                         ' the exact Type string decides which rows this grid lists.
-                        If practice.Type = "Home Row Lesson" Then
+                        If practice.Type = CONST_HOMEROW_TYPE Then
                             dsr = ds.SavedPractice.NewSavedPracticeRow
 
                             ' Full month name, day without padding, two spaces, then a 12-hour
@@ -2090,7 +2090,7 @@ Partial Public Class frmSavedPracticeResults
                         ' This uses the same steps as Load_HomeRowSavedPractices, but keeps only
                         ' "Random Key Lesson" practices and fills the random-key grid, graph and
                         ' labels.
-                        If practice.Type = "Random Key Lesson" Then
+                        If practice.Type = CONST_RANDOM_TYPE Then
                             dsr = ds.SavedPractice.NewSavedPracticeRow
 
                             dsr.PracticeTime = Format(practice.PracticeDateTime, "MMMM d, yyyy  hh:mm:ss tt")
@@ -3818,9 +3818,9 @@ Partial Public Class frmSavedPracticeResults
 
                         ' These type strings must match the saved values exactly. Any other type
                         ' enables no tab.
-                        If pRow.Type = "Home Row Lesson" Then
+                        If pRow.Type = CONST_HOMEROW_TYPE Then
                             TabControl.TabPages(0).Enabled = True
-                        ElseIf pRow.Type = "Random Key Lesson" Then
+                        ElseIf pRow.Type = CONST_RANDOM_TYPE Then
                             TabControl.TabPages(1).Enabled = True
                         End If
 

@@ -265,7 +265,7 @@ Partial Public Class frmSentencePractice
         Try
             If mTestingInProgress Then
                 ' Key value 8 is Backspace. It does not light a key on the on-screen keyboard.
-                If e.KeyValue <> 8 Then
+                If e.KeyValue <> Keys.Back Then
                     Call Set_KeyboardColors(False, e.KeyValue)
                 Else
                     e.Handled = False
