@@ -51,7 +51,7 @@ Module Common
             End If
 
             Dim objSingleForm As New ManageForms.SingleForm
-            objSingleForm.FormName = frm.Name.ToString
+            objSingleForm.FormName = frm.Name
             mFormsCollection.Add(objSingleForm)
 
         Catch ex As Exception
@@ -217,11 +217,11 @@ Module Common
 
                     If ShiftKey Then
 
-                        Return CStr(Chr(intAscii))
+                        Return Chr(intAscii)
 
                     Else
 
-                        Return CStr(Chr(intAscii + 32))
+                        Return Chr(intAscii + 32)
 
                     End If
 
@@ -262,17 +262,13 @@ Module Common
                 ' of ' is sent as Key=''''.
                 drFingerRows = objFingerPostions.FingerPositions.Select("Key='" & Replace(pAsciiValue, "'", "''") & "'")
 
-                Dim strFingerPosition As String = ""
-
                 ' With no matching row, or a Finger value not listed below, the image is left
                 ' unchanged; when several rows match, the last recognised one wins.
                 For Each objFingerPositionsRow In drFingerRows
 
-                    strFingerPosition = objFingerPositionsRow.Finger
-
                     ' The image list must hold at least 13 images in this order: Left1-5 at 0-4,
                     ' Right1-5 at 5-9, Left1Right5 at 10, Left5Right1 at 11, Left2Right4 at 12.
-                    Select Case strFingerPosition
+                    Select Case objFingerPositionsRow.Finger
 
                         Case "Left1"
 

@@ -25,7 +25,7 @@ Public Class Paragraphs
         Dim objSentences As New Sentences
 
         ' The rich text box keeps line ends as a single LF, so the positions count the same.
-        MarkParagraph = objSentences.MarkSentence(Replace(CStr(strEntered), vbCrLf, vbLf), Replace(CStr(strExpected), vbCrLf, vbLf), fntText, dblSeconds, blnFromPracticeScreen)
+        MarkParagraph = objSentences.MarkSentence(Replace(strEntered, vbCrLf, vbLf), Replace(strExpected, vbCrLf, vbLf), fntText, dblSeconds, blnFromPracticeScreen)
         mWPM = objSentences.WPM
     End Function
 

@@ -451,8 +451,7 @@ Public Class frmGame_SkyDivers
 
                 objDiver.Diver_XPosition = intXPosition
                 objDiver.Diver_YPosition = Y_Start
-                Dim strNewWord As String = GenerateWord()
-                objDiver.Word = strNewWord
+                objDiver.Word = GenerateWord()
 
                 objDiver.Diver_PictureBox = New Windows.Forms.PictureBox
                 objDiver.Diver_PictureBox.Width = mobjDiver.Width
@@ -739,7 +738,6 @@ Public Class frmGame_SkyDivers
             ' top scores. The whole file is read, one row is appended and the file is written
             ' back. The Results folder has to exist for WriteXml.
             If TotalRight + TotalWrong > 20 Then
-                Dim strFileToWriteTo As String
                 Dim objSkyDiverResults As SkyDiverResults
                 Dim objRow As SkyDiverResultsRow
 
@@ -758,8 +756,7 @@ Public Class frmGame_SkyDivers
 
                 objSkyDiverResults.SkyDiverResults.AddSkyDiverResultsRow(objRow)
 
-                strFileToWriteTo = Application.StartupPath & "\Results\SkyDiver.xml"
-                objSkyDiverResults.WriteXml(strFileToWriteTo)
+                objSkyDiverResults.WriteXml(Application.StartupPath & "\Results\SkyDiver.xml")
 
             End If
 
@@ -1150,8 +1147,7 @@ Public Class frmGame_SkyDivers
                     Loop
 
                     If intRandom >= 0 Then
-                        Dim row As WordsRow = CType(Info(intRandom), WordsRow)
-                        GenerateWord = row.Word
+                        GenerateWord = CType(Info(intRandom), WordsRow).Word
                     End If
 
                     mintLastWordPosition = intRandom

@@ -200,8 +200,6 @@ Partial Public Class frmHomeRowLesson
         Try
             intAscii = LoadAscii()
 
-            Dim strChar As String = Chr(intAscii)
-
             ' Draws again while the new code equals the last one, so the same key is never asked
             ' twice in a row. This also keeps the highlight and reset branches below from matching
             ' the same label.
@@ -308,10 +306,7 @@ Partial Public Class frmHomeRowLesson
             PopulateResults()
 
             If IsNothing(mCharacterResults) = False Then
-                Dim objResult As Microsoft.VisualBasic.MsgBoxResult
-                objResult = MsgBox("Your finished!" & vbCrLf & vbCrLf & "Would you like to see your results?", Microsoft.VisualBasic.MsgBoxStyle.YesNo)
-
-                If objResult = Microsoft.VisualBasic.MsgBoxResult.Yes Then
+                If MsgBox("Your finished!" & vbCrLf & vbCrLf & "Would you like to see your results?", Microsoft.VisualBasic.MsgBoxStyle.YesNo) = Microsoft.VisualBasic.MsgBoxResult.Yes Then
                     tbHomeRow.SelectedIndex = 1
                 End If
             Else
@@ -339,8 +334,7 @@ Partial Public Class frmHomeRowLesson
     ''' </summary>
     Private Sub UpdateCharacterPercentages(ByVal ExpectedChar As String, ByVal Correct As Boolean)
         Try
-            Dim character_string As String = ExpectedChar.ToUpper
-            Select Case character_string
+            Select Case ExpectedChar.ToUpper
                 Case "A"
                     mobjCharPercentages.A_Count = mobjCharPercentages.A_Count + 1
                     If Correct Then
@@ -670,17 +664,12 @@ Partial Public Class frmHomeRowLesson
             ' 45 correct and 5 incorrect give 45 / 50 = 0.9, shown as "90.00%", and 5 / 50 shown
             ' as "10.00%".
             If intTotalCorrect + intTotalIncorrect > 0 Then
-                lblPercentageCorrect.Text = Format(CDbl(intTotalCorrect) / CDbl(intTotalCorrect + intTotalIncorrect), "##0.00%")
-                lblPercentageIncorrect.Text = Format(CDbl(intTotalIncorrect) / CDbl(intTotalCorrect + intTotalIncorrect), "##0.00%")
+                lblPercentageCorrect.Text = Format(intTotalCorrect / (intTotalCorrect + intTotalIncorrect), "##0.00%")
+                lblPercentageIncorrect.Text = Format(intTotalIncorrect / (intTotalCorrect + intTotalIncorrect), "##0.00%")
             End If
 
             ' Marks every added row as unchanged before the table is bound to the grid.
             objCharResults.AcceptChanges()
-
-            Dim objDataview As DataView
-            Dim objCharacterResultsTable As New DataTable("CharacterResults")
-
-            objDataview = New DataView(objCharacterResultsTable)
 
             FormatGrid(objCharResults)
         Catch exp As Exception

@@ -165,7 +165,7 @@ Public Class frmParagraphLesson
                         udParagraphNumber.Enabled = True
                         ' Minimum is 1, so value n shows row n - 1. Example: 4 paragraphs give
                         ' values 1 to 4 and rows 0 to 3.
-                        udParagraphNumber.Maximum = CType(mobjParagraphs.Paragraphs.Rows.Count, Decimal)
+                        udParagraphNumber.Maximum = mobjParagraphs.Paragraphs.Rows.Count
                         objParagraph = CType(mobjParagraphs.Paragraphs.Rows(udParagraphNumber.Value - 1), ParagraphCollection.ParagraphCollectionRow)
                         rtfParagraph.Text = objParagraph.Paragraph
                         cmdStart.Enabled = True
@@ -1088,7 +1088,7 @@ Public Class frmParagraphLesson
                         strTempWord = "(Space)"
                     End If
 
-                    objWord.Word = CStr(strTempWord)
+                    objWord.Word = strTempWord
 
                     'Check to see if word exists in entered sentence
                     ' A space is put in front of the entry, so the first word matches at its start

@@ -137,13 +137,11 @@ Partial Public Class frmRandomKeyLesson
         Dim ObjControl As Control
         Dim ObjLabel As Label
         Dim objEnableLabel As Label
-        Dim IEncodeChar As String
         Dim intAsciiCode As Integer
 
         Try
             'Get Random Character
             intAsciiCode = LoadAscii()
-            IEncodeChar = Chr(intAsciiCode)
 
             'Check that the previous ascii character isnt the same
             Do While intAsciiCode = LastAscii
@@ -490,8 +488,6 @@ Partial Public Class frmRandomKeyLesson
         Dim intCountCorrect, intCount, intCountIncorrect As Long
         Dim objCharacterResults As CharacterResults
         Dim objNewRow As CharacterResults.CharacterResultsRow
-        Dim objTable As DataTable
-        Dim objView As DataView
 
         Try
             'Initialize Result Object
@@ -550,12 +546,6 @@ Partial Public Class frmRandomKeyLesson
 
             ' Marks all added rows as unchanged before the result set is passed to FormatGrid.
             objCharacterResults.AcceptChanges()
-
-            '<ShowResultsInGrid> 'Simple Data Grid Binding
-            'Create Data Table
-            objTable = New DataTable("CharacterResults")
-            'Create Data View
-            objView = New DataView(objTable)
 
             'Format Grid Here
             FormatGrid(objCharacterResults)
@@ -919,7 +909,7 @@ Partial Public Class frmRandomKeyLesson
 
         Try
             'Set the form's icon.
-            Me.Icon = CType(Me.ParentForm, System.Windows.Forms.Form).Icon
+            Me.Icon = Me.ParentForm.Icon
             ' Hide some of the labels and pictureboxes
             Me.lblStatus.Visible = False
             Me.picCorrect.Visible = False

@@ -2639,7 +2639,6 @@ Partial Public Class frmSavedPracticeResults
 
         Dim blnExists As Boolean
         Dim objTheGridStyle As DataGridTableStyle
-        Dim objE As Exception
 
         Try
             ' The data source is set before the style is added. When a style whose MappingName
@@ -2700,8 +2699,7 @@ Partial Public Class frmSavedPracticeResults
 
         Catch ex As Exception
             ' Any failure goes back to the caller instead of being handled here.
-            objE = ex
-            Throw objE
+            Throw ex
         End Try
 
     End Sub
@@ -2712,7 +2710,6 @@ Partial Public Class frmSavedPracticeResults
     ''' </summary>
     Private Sub UpdateCharacterPercentages(ByVal ExpectedChar As String, ByVal Correct As Boolean)
 
-        Dim objE As Exception
 
         Try
 
@@ -3172,8 +3169,7 @@ Partial Public Class frmSavedPracticeResults
             End Select
 
         Catch ex As Exception
-            objE = ex
-            Throw objE
+            Throw ex
         End Try
 
     End Sub
@@ -3204,7 +3200,7 @@ Partial Public Class frmSavedPracticeResults
                 ' left over from a longer list from reading past the last row.
                 If dtSavedPractice.Rows.Count > 0 _
                     AndAlso _
-                    dgSavedPractices.CurrentRowIndex < CType(dgSavedPractices.DataSource, SavedPracticeDisplay.SavedPracticeDataTable).Rows.Count Then
+                    dgSavedPractices.CurrentRowIndex < dtSavedPractice.Rows.Count Then
 
                     ' CStr fails on a DBNull cell. The error is reported in the message box, and
                     ' any labels already filled keep their new text.
@@ -3264,7 +3260,7 @@ Partial Public Class frmSavedPracticeResults
                 ' its last row.
                 If dtSavedPractice.Rows.Count > 0 _
                     AndAlso _
-                    dgRandomSavedPractices.CurrentRowIndex < CType(dgRandomSavedPractices.DataSource, SavedPracticeDisplay.SavedPracticeDataTable).Rows.Count Then
+                    dgRandomSavedPractices.CurrentRowIndex < dtSavedPractice.Rows.Count Then
 
                     Me.lblTotalTime_Random.Text = CStr(dgRandomSavedPractices(dgRandomSavedPractices.CurrentRowIndex, 2))
                     ' Focus is written to lblFocus, the same label SelectPractice fills, so it
@@ -3329,7 +3325,7 @@ Partial Public Class frmSavedPracticeResults
 
                     ' The current row index is checked against the row count before the row is
                     ' read, so an index left over from an earlier binding is not used.
-                    If dgSentenceSavedPractices.CurrentRowIndex < CType(dgSentenceSavedPractices.DataSource, SavedSentencePracticeDisplay.SavedSentencePracticeDataTable).Rows.Count Then
+                    If dgSentenceSavedPractices.CurrentRowIndex < dtSavedPractices.Rows.Count Then
 
                         lblSentencePracticeTime.Text = dgSentenceSavedPractices.Item(dgSentenceSavedPractices.CurrentRowIndex, 0)
 
@@ -3434,7 +3430,7 @@ Partial Public Class frmSavedPracticeResults
 
                                     ' Setting Rtf replaces the plain Text set just above with the
                                     ' marked-up version of the entered sentence.
-                                    rtfEntered.Rtf = mSentences.MarkSentence(sRow.EnteredSentence, sRow.ExpectedSentence, rtfEntered.Font, CType(sRow.TotalSeconds, Double), False)
+                                    rtfEntered.Rtf = mSentences.MarkSentence(sRow.EnteredSentence, sRow.ExpectedSentence, rtfEntered.Font, sRow.TotalSeconds, False)
 
                                     lblWPM.Text = mSentences.WPM.ToString & " WPM"
 
@@ -3979,8 +3975,8 @@ Partial Public Class frmSavedPracticeResults
                         ' found.
                         dr.PracticeTime = Format(pr.PracticeDateTime, "MMMM d, yyyy  hh:mm:ss tt")
                         dr.TotalTime = pr.TotalTime
-                        dr.TotalWordsCorrect = CLng(pr.CorrectWordCount)
-                        dr.TotalWordsIncorrect = CLng(pr.IncorrectWordCount)
+                        dr.TotalWordsCorrect = pr.CorrectWordCount
+                        dr.TotalWordsIncorrect = pr.IncorrectWordCount
                         ' TotalWords is the sum of both counts, e.g. 40 correct and 5 incorrect
                         ' give 45.
                         dr.TotalWords = CType(pr.IncorrectWordCount, Integer) + CType(pr.CorrectWordCount, Integer)
@@ -4029,7 +4025,7 @@ Partial Public Class frmSavedPracticeResults
                 rtfEnteredResults_Paragraph.Enabled = True
                 rtfExpectedResults_Paragraph.Enabled = True
                 If dt.Rows.Count > 0 Then
-                    If dgSavedParagraphs.CurrentRowIndex < CType(dgSavedParagraphs.DataSource, TypingTutor.SavedParagraphPracticeDisplay.SavedParagraphPracticeDisplayDataTable).Rows.Count Then
+                    If dgSavedParagraphs.CurrentRowIndex < dt.Rows.Count Then
                         ' Cell indexes assume the display table's column order: 0 is the practice
                         ' time, 1 the total time, 2 correct words, 3 incorrect words and 5 the
                         ' WPM.
