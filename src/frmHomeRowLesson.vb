@@ -125,7 +125,7 @@ Partial Public Class frmHomeRowLesson
     ''' counters at 0, the strings and objects at Nothing.
     ''' </summary>
     Dim mEndTime As Date
-    Dim mlngTimeSettingInSeconds As Long
+    Dim mlngTimeSettingInMilliseconds As Long
 
     Dim mLastAscii As Integer
 
@@ -194,7 +194,7 @@ Partial Public Class frmHomeRowLesson
     ''' </summary>
     Private Sub LoadCharacters()
         Dim intAscii As Integer
-        Dim lblL As Label
+        Dim lblKey As Label
         Dim curControl As Control
 
         Try
@@ -215,24 +215,24 @@ Partial Public Class frmHomeRowLesson
             For Each curControl In gbKeyboard.Controls
                 If TypeOf (curControl) Is Label Then
                     If curControl.Name = "l" & intAscii.ToString Then
-                        lblL = CType(curControl, Label)
-                        lblL.ForeColor = Color.Red
-                        lblL.BorderStyle = BorderStyle.Fixed3D
+                        lblKey = CType(curControl, Label)
+                        lblKey.ForeColor = Color.Red
+                        lblKey.BorderStyle = BorderStyle.Fixed3D
                     Else
                         If curControl.Name = "l" & intAscii.ToString & "a" Then
-                            lblL = CType(curControl, Label)
-                            lblL.ForeColor = Color.Red
-                            lblL.BorderStyle = BorderStyle.Fixed3D
+                            lblKey = CType(curControl, Label)
+                            lblKey.ForeColor = Color.Red
+                            lblKey.BorderStyle = BorderStyle.Fixed3D
                         Else
                             If curControl.Name = "l" & LastAscii.ToString Then
-                                Dim lblL2 As Label = CType(curControl, Label)
-                                lblL2.ForeColor = Color.Black
-                                lblL2.BorderStyle = BorderStyle.FixedSingle
+                                Dim lblPreviousKey As Label = CType(curControl, Label)
+                                lblPreviousKey.ForeColor = Color.Black
+                                lblPreviousKey.BorderStyle = BorderStyle.FixedSingle
                             Else
                                 If curControl.Name = "l" & LastAscii.ToString & "a" Then
-                                    Dim lblL2 As Label = CType(curControl, Label)
-                                    lblL2.ForeColor = Color.Black
-                                    lblL2.BorderStyle = BorderStyle.FixedSingle
+                                    Dim lblPreviousKey As Label = CType(curControl, Label)
+                                    lblPreviousKey.ForeColor = Color.Black
+                                    lblPreviousKey.BorderStyle = BorderStyle.FixedSingle
                                 End If
                             End If
                         End If
@@ -620,35 +620,35 @@ Partial Public Class frmHomeRowLesson
 
         Try
             Dim objCharResults As New CharacterResults
-            Dim objCharacterResults As CharacterResults.CharacterResultsRow
+            Dim objNewRow As CharacterResults.CharacterResultsRow
             mobjCharPercentages = New CharacterPercentages
 
             ' A Long index, converted with CInt for each list access.
-            Dim intTotal As New Long
+            Dim lngIndex As New Long
 
-            Do While intTotal < mCharacterResults.Count
-                objCharacterResults = objCharResults.CharacterResults.NewCharacterResultsRow
-                objCharacterResults.EnteredCharacter = CStr(mCharacterResults(CInt(intTotal)).EnteredCharacter)
-                objCharacterResults.ExpectedCharacter = CStr(mCharacterResults(CInt(intTotal)).ExpectedCharacter)
+            Do While lngIndex < mCharacterResults.Count
+                objNewRow = objCharResults.CharacterResults.NewCharacterResultsRow
+                objNewRow.EnteredCharacter = CStr(mCharacterResults(CInt(lngIndex)).EnteredCharacter)
+                objNewRow.ExpectedCharacter = CStr(mCharacterResults(CInt(lngIndex)).ExpectedCharacter)
                 ' Each entry is scored once. Its row, its per-key count and one of the two totals
                 ' are all updated together, so the totals always add up to the number of rows.
-                If mCharacterResults(CInt(intTotal)).EnteredCharacter = mCharacterResults(CInt(intTotal)).ExpectedCharacter Then
-                    objCharacterResults.Result = True
+                If mCharacterResults(CInt(lngIndex)).EnteredCharacter = mCharacterResults(CInt(lngIndex)).ExpectedCharacter Then
+                    objNewRow.Result = True
 
-                    UpdateCharacterPercentages(CStr(mCharacterResults(CInt(intTotal)).ExpectedCharacter), True)
+                    UpdateCharacterPercentages(CStr(mCharacterResults(CInt(lngIndex)).ExpectedCharacter), True)
 
                     intTotalCorrect = intTotalCorrect + 1
                 Else
-                    objCharacterResults.Result = False
+                    objNewRow.Result = False
 
-                    UpdateCharacterPercentages(CStr(mCharacterResults(CInt(intTotal)).ExpectedCharacter), False)
+                    UpdateCharacterPercentages(CStr(mCharacterResults(CInt(lngIndex)).ExpectedCharacter), False)
 
                     intTotalIncorrect = intTotalIncorrect + 1
                 End If
 
-                objCharResults.CharacterResults.AddCharacterResultsRow(objCharacterResults)
+                objCharResults.CharacterResults.AddCharacterResultsRow(objNewRow)
 
-                intTotal += 1
+                lngIndex += 1
             Loop
 
             ' Hands the finished counts to the key statistics display after the loop, so it never
@@ -973,7 +973,7 @@ Partial Public Class frmHomeRowLesson
             mCharacterResults = New CharacterTutorResults.CharacterResults()
 
             'Remember that the combobox index starts at zero!
-            mlngTimeSettingInSeconds = (cboPracticeTime.SelectedIndex + 1) * 60 * 1000
+            mlngTimeSettingInMilliseconds = (cboPracticeTime.SelectedIndex + 1) * 60 * 1000
 
             'For every minute, we add one (1000 miliseconds) in the ElapsedTime timer
             DirectCast(MdiParent, TypingTutor.frmMain).StatusBar.progressBar.Maximum = (cboPracticeTime.SelectedIndex + 1) * 60
@@ -984,10 +984,9 @@ Partial Public Class frmHomeRowLesson
             'Initialize our collection
             LoadCharacters()
 
-            ' The interval is in milliseconds despite the field name. For the third practice
-            ' length, (2 + 1) * 60 * 1000 = 180000, so this timer ticks once after three
-            ' minutes.
-            TimeElapsed.Interval = mlngTimeSettingInSeconds
+            ' The interval is in milliseconds. For the third practice length, (2 + 1) * 60 * 1000 =
+            ' 180000, so this timer ticks once after three minutes.
+            TimeElapsed.Interval = mlngTimeSettingInMilliseconds
             TimeElapsed.Start()
 
             ElapsedTime.Interval = 1000

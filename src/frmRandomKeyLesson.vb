@@ -80,7 +80,7 @@ Partial Public Class frmRandomKeyLesson
     ''' </summary>
     Private mCharacterResults As CharacterTutorResults.CharacterResults
     Private mobjCharPercentages As CharacterPercentages
-    Private mlngTimeSettingInSeconds As Long
+    Private mlngTimeSettingInMilliseconds As Long
     Private mElapsedTime As Long
     Private mLastAscii As Integer
     Private mCorrect As String
@@ -192,17 +192,17 @@ Partial Public Class frmRandomKeyLesson
     ''' </summary>
     Private Function LoadAscii() As Integer
         'Declarations
-        Dim ArrayCharacters As AsciiValidator
-        Dim intResult As Boolean
+        Dim objValidator As AsciiValidator
+        Dim blnValidCharacter As Boolean
         Dim intAsciiCode As Integer
 
         Try
-            ArrayCharacters = New AsciiValidator
+            objValidator = New AsciiValidator
             ' This is rejection sampling. Each branch draws from a range wider than the allowed
             ' set, and AsciiValidator.Validate decides what to keep. If SelectedIndex matches no
             ' PracticeFocus case, no new code is drawn and the same value is validated again on
             ' every pass.
-            Do Until intResult = True
+            Do Until blnValidCharacter = True
                 Select Case cboFocus.SelectedIndex
                     Case AsciiValidator.PracticeFocus.TopRow
                         'Choose A Random Character
@@ -230,9 +230,9 @@ Partial Public Class frmRandomKeyLesson
                 End Select
 
                 'Validate that the Character is Valid
-                intResult = ArrayCharacters.Validate(intAsciiCode, cboFocus.SelectedIndex)
+                blnValidCharacter = objValidator.Validate(intAsciiCode, cboFocus.SelectedIndex)
             Loop
-            ArrayCharacters = Nothing
+            objValidator = Nothing
         Catch ex As Exception
             Throw ex
         End Try
@@ -582,31 +582,31 @@ Partial Public Class frmRandomKeyLesson
             ' second style with the same MappingName cannot be added to TableStyles.
             If mblnGridStyleSet = False Then
 
-                Dim mtsHScroll As DataGridTableStyle = New DataGridTableStyle()
-                mtsHScroll.MappingName = pCharacterResults.CharacterResults.TableName
+                Dim objGridStyle As DataGridTableStyle = New DataGridTableStyle()
+                objGridStyle.MappingName = pCharacterResults.CharacterResults.TableName
 
-                dgCharacterResults.TableStyles.Add(mtsHScroll)
+                dgCharacterResults.TableStyles.Add(objGridStyle)
 
-                mtsHScroll.SelectionBackColor = Color.Yellow
-                mtsHScroll.SelectionForeColor = Color.Black
-                mtsHScroll.AlternatingBackColor = Color.LightYellow
+                objGridStyle.SelectionBackColor = Color.Yellow
+                objGridStyle.SelectionForeColor = Color.Black
+                objGridStyle.AlternatingBackColor = Color.LightYellow
 
-                mtsHScroll.ReadOnly = True
+                objGridStyle.ReadOnly = True
 
                 ' Column styles are indexed only after Add. Add fills them from the bound table,
                 ' so DataSource must already be set and its table must have at least three
                 ' columns.
-                mtsHScroll.GridColumnStyles(0).HeaderText = "Entered Key"
-                mtsHScroll.GridColumnStyles(0).Width = 86
+                objGridStyle.GridColumnStyles(0).HeaderText = "Entered Key"
+                objGridStyle.GridColumnStyles(0).Width = 86
 
-                mtsHScroll.GridColumnStyles(1).HeaderText = "Expected Key"
-                mtsHScroll.GridColumnStyles(1).Width = 86
+                objGridStyle.GridColumnStyles(1).HeaderText = "Expected Key"
+                objGridStyle.GridColumnStyles(1).Width = 86
 
-                mtsHScroll.GridColumnStyles(2).HeaderText = "Result"
-                mtsHScroll.GridColumnStyles(2).Width = 50
+                objGridStyle.GridColumnStyles(2).HeaderText = "Result"
+                objGridStyle.GridColumnStyles(2).Width = 50
 
-                If Not IsNothing(mtsHScroll) Then
-                    mtsHScroll.Dispose()
+                If Not IsNothing(objGridStyle) Then
+                    objGridStyle.Dispose()
                 End If
 
                 mblnGridStyleSet = True
@@ -722,7 +722,7 @@ Partial Public Class frmRandomKeyLesson
 
 #Region " Form Event(s) "
 
-    Private Sub frmHomeRowLesson_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmRandomKeyLesson_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Try
             'Stop the timers
@@ -905,7 +905,7 @@ Partial Public Class frmRandomKeyLesson
         Me.rtfInstructions.SelectionColor = Color.Red
     End Sub
 
-    Private Sub frmHomeRowLesson_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRandomKeyLesson_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             'Set the form's icon.
@@ -1009,10 +1009,9 @@ Partial Public Class frmRandomKeyLesson
             'Set the results class
             mCharacterResults = New CharacterTutorResults.CharacterResults()
 
-            ' Despite its name, mlngTimeSettingInSeconds holds milliseconds, because
-            ' TimeElapsed.Interval takes milliseconds. For example, SelectedIndex 2 gives (2 + 1)
-            ' * 60 * 1000 = 180000.
-            mlngTimeSettingInSeconds = ((Me.cboPracticeTime.SelectedIndex + 1) * 60) * 1000 'convert the minutes into milliseconds
+            ' Held in milliseconds, because TimeElapsed.Interval takes milliseconds. For example,
+            ' SelectedIndex 2 gives (2 + 1) * 60 * 1000 = 180000.
+            mlngTimeSettingInMilliseconds = ((Me.cboPracticeTime.SelectedIndex + 1) * 60) * 1000 'convert the minutes into milliseconds
 
             ' The bar maximum is the session length in seconds, because ElapsedTime adds one to
             ' the value each second. For example, SelectedIndex 0 gives a maximum of 60.
@@ -1023,7 +1022,7 @@ Partial Public Class frmRandomKeyLesson
             Me.LoadCharacters()
 
             'Start the timers
-            Me.TimeElapsed.Interval = CInt(mlngTimeSettingInSeconds)
+            Me.TimeElapsed.Interval = CInt(mlngTimeSettingInMilliseconds)
             Me.TimeElapsed.Start()
 
             Me.ElapsedTime.Interval = 1000
@@ -1067,13 +1066,13 @@ Partial Public Class frmRandomKeyLesson
                     'No profile exists. Ask for a specific profile, create a new one, or save with a guest profile
                     objProfile = New frmProfile
 
-                    Dim blnCancel As Boolean = True
+                    Dim blnContinue As Boolean = True
                     Dim blnPrompted As Boolean
 
                     ' The loop runs until a profile other than Guest is set or the user answers
                     ' No. The No prompt appears only for an empty name, so with Guest the dialog
                     ' repeats until another profile is chosen.
-                    While blnCancel = True And (DirectCast(Me.MdiParent, frmMain).UserName = "" Or DirectCast(Me.MdiParent, frmMain).UserName = "Guest")
+                    While blnContinue = True And (DirectCast(Me.MdiParent, frmMain).UserName = "" Or DirectCast(Me.MdiParent, frmMain).UserName = "Guest")
 
                         If Not blnPrompted Then
                             MsgBox("You have not set a profile for this practice." & ControlChars.CrLf & ControlChars.CrLf & _
@@ -1090,7 +1089,7 @@ Partial Public Class frmRandomKeyLesson
                             'give user an option to leave the settings screen
                             If MsgBox("You have still not set a profile." & ControlChars.CrLf & ControlChars.CrLf & _
                                         "Would you like to try setting a profile?", MsgBoxStyle.YesNo, "No Profile") = MsgBoxResult.No Then
-                                blnCancel = False
+                                blnContinue = False
                             End If
 
                         End If
