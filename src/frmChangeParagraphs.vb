@@ -24,7 +24,7 @@ Public Class frmChangeParagraphs
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim oData As ParagraphCollection.ParagraphCollectionRow
-        Dim updateParagraphs As Paragraphs
+        Dim objParagraphs As Paragraphs
         Try
             ' Empty text is refused, so no empty paragraph is ever stored.
             If txtParagraph.Text.Length > 0 Then
@@ -37,11 +37,11 @@ Public Class frmChangeParagraphs
                     End If
                     oData = mobjParagraphs.Paragraphs.NewParagraphCollectionRow
                     oData.Paragraph = txtParagraph.Text
-                    updateParagraphs = New Paragraphs
+                    objParagraphs = New Paragraphs
                     ' The difficulty is recalculated from the same text on every save, so the
                     ' stored score matches the stored paragraph.
-                    oData.Difficulty = updateParagraphs.CalculateDifficulty(txtParagraph.Text)
-                    updateParagraphs = Nothing
+                    oData.Difficulty = objParagraphs.CalculateDifficulty(txtParagraph.Text)
+                    objParagraphs = Nothing
                     mobjParagraphs.Paragraphs.AddParagraphCollectionRow(oData)
                 Else
                     If IsNothing(mobjParagraphs) = False Then
@@ -52,18 +52,18 @@ Public Class frmChangeParagraphs
                             oData = DirectCast(mobjParagraphs.Paragraphs.Rows(System.Convert.ToInt32(upParagraphNumber.Value - 1)), ParagraphCollection.ParagraphCollectionRow)
                         End If
                         oData.Paragraph = txtParagraph.Text
-                        updateParagraphs = New Paragraphs
-                        oData.Difficulty = updateParagraphs.CalculateDifficulty(txtParagraph.Text)
-                        updateParagraphs = Nothing
+                        objParagraphs = New Paragraphs
+                        oData.Difficulty = objParagraphs.CalculateDifficulty(txtParagraph.Text)
+                        objParagraphs = Nothing
                     Else
                         If IsNothing(mobjParagraphs) = True Then
                             mobjParagraphs = New ParagraphCollection
                         End If
                         oData = mobjParagraphs.Paragraphs.NewParagraphCollectionRow
                         oData.Paragraph = txtParagraph.Text
-                        updateParagraphs = New Paragraphs
-                        oData.Difficulty = updateParagraphs.CalculateDifficulty(txtParagraph.Text)
-                        updateParagraphs = Nothing
+                        objParagraphs = New Paragraphs
+                        oData.Difficulty = objParagraphs.CalculateDifficulty(txtParagraph.Text)
+                        objParagraphs = Nothing
                         mobjParagraphs.Paragraphs.AddParagraphCollectionRow(oData)
                     End If
                 End If

@@ -32,11 +32,11 @@ Public Class frmChangeSentences
             Dim strPath As String = Application.StartupPath & "\Sentences\SentenceCollection.xml"
             ' The grid is bound to the table itself, not to the dataset, so the bound source is
             ' cast back to the table type here.
-            Dim ds As SentenceCollection.SentenceCollectionDataTable = CType(dgEditSentence.DataSource, SentenceCollection.SentenceCollectionDataTable)
+            Dim dtSentences As SentenceCollection.SentenceCollectionDataTable = CType(dgEditSentence.DataSource, SentenceCollection.SentenceCollectionDataTable)
             Dim dsSentence As New SentenceCollection
             ' Merging into a fresh SentenceCollection lets WriteXml write the whole collection,
             ' including edits made in the grid.
-            dsSentence.Merge(ds)
+            dsSentence.Merge(dtSentences)
             dsSentence.WriteXml(strPath)
             ' Reloading rebinds the grid to the rows just written, so it shows what is on disk.
             LoadSentencesFromFile()

@@ -782,7 +782,7 @@ Public Class frmParagraphLesson
 
     Private Sub tbParagraph_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbParagraph.SelectedIndexChanged
         Dim i As Integer
-        Dim sngTotalTime As Double
+        Dim dblTotalSeconds As Double
         Dim intCorrect As Integer
         Dim intIncorrect As Integer
         Dim objTime As System.TimeSpan
@@ -817,7 +817,7 @@ Public Class frmParagraphLesson
                             objTime = mParagraphResults(i).EndTime.Subtract(mParagraphResults(i).StartTime)
 
                             'Add to running total
-                            sngTotalTime += objTime.TotalSeconds
+                            dblTotalSeconds += objTime.TotalSeconds
 
                             'Count them
                             CountWordResults(strExpectedParagraph, strEnteredParagraph)
@@ -860,7 +860,7 @@ Public Class frmParagraphLesson
                         ' off. Example: 250 characters, 3 incorrect words and 60 seconds give (50
                         ' - 3) * 60 / 60 = 47. strEnteredParagraph holds the text of the last
                         ' result counted.
-                        .lblWPM.Text = CStr(CInt(((strEnteredParagraph.Length / 5) - intIncorrect) * (60 / sngTotalTime)))
+                        .lblWPM.Text = CStr(CInt(((strEnteredParagraph.Length / 5) - intIncorrect) * (60 / dblTotalSeconds)))
 
                         ' With no words both percentages divide 0 by 0, which as Double gives NaN
                         ' rather than an exception.
@@ -929,8 +929,8 @@ Public Class frmParagraphLesson
         Dim objResult As ParagraphTutorResults.ParagraphResult
         Dim objParagraphs As Paragraphs
         Dim objWord As ManageWords.Word
-        Dim sngExpectedCorrect As Double
-        Dim sngExpectedIncorrect As Double
+        Dim dblCorrectWords As Double
+        Dim dblIncorrectWords As Double
         Dim strHours As String
         Dim strMinutes As String
         Dim strSeconds As String
@@ -1010,20 +1010,20 @@ Public Class frmParagraphLesson
                     'Get the expected word for our given sentence
                     If objWord.Sentence = rtfExpectedResults.Text Then
                         If objWord.Correct Then
-                            sngExpectedCorrect += 1
+                            dblCorrectWords += 1
                         Else
-                            sngExpectedIncorrect += 1
+                            dblIncorrectWords += 1
                         End If
 
                     End If
 
                 Next
 
-                lblCorrectWords.Text = CStr(sngExpectedCorrect)
-                lblIncorrectWords.Text = CStr(sngExpectedIncorrect)
+                lblCorrectWords.Text = CStr(dblCorrectWords)
+                lblIncorrectWords.Text = CStr(dblIncorrectWords)
                 ' Also divides 0 by 0 when no word matched the shown paragraph, giving NaN.
-                lblCorrectWordPercent.Text = Format(sngExpectedCorrect / (sngExpectedCorrect + sngExpectedIncorrect), "##0.00%")
-                lblIncorrectWordPercent.Text = Format(sngExpectedIncorrect / (sngExpectedCorrect + sngExpectedIncorrect), "##0.00%")
+                lblCorrectWordPercent.Text = Format(dblCorrectWords / (dblCorrectWords + dblIncorrectWords), "##0.00%")
+                lblIncorrectWordPercent.Text = Format(dblIncorrectWords / (dblCorrectWords + dblIncorrectWords), "##0.00%")
 
             End If
 
@@ -1041,16 +1041,16 @@ Public Class frmParagraphLesson
     ''' is recorded as "(Space)". A word counts as correct if it occurs anywhere in the entered text
     ''' with a space after it (first word), on both sides (middle words) or before it (last word);
     ''' its position is not checked. Example: expected "the cat sat" with entered "sat the cat"
-    ''' marks "the" correct and "cat" and "sat" wrong.
+    ''' marks "the" and "sat" correct and "cat" wrong.
     ''' </summary>
-    Private Sub CountWordResults(ByVal strExpectedSentence As String, ByVal strEnteredSentence As String)
+    Private Sub CountWordResults(ByVal strExpectedParagraph As String, ByVal strEnteredParagraph As String)
 
         Dim i As Integer
         Dim intLen As Integer
         Dim intWordCount As Integer
         Dim objTempParagraph As RichTextBox
         Dim strTempWord As String
-        Dim strEnteredText As String
+        Dim strExpectedText As String
         Dim objWord As ManageWords.Word
 
         Try
@@ -1064,21 +1064,21 @@ Public Class frmParagraphLesson
 
             ' Loading the RTF into a RichTextBox and reading Text turns the stored RTF into plain
             ' characters. The box is disposed in Finally.
-            objTempParagraph.Rtf = strExpectedSentence
+            objTempParagraph.Rtf = strExpectedParagraph
 
             'Get the string
-            strEnteredText = objTempParagraph.Text
+            strExpectedText = objTempParagraph.Text
 
             ' Under Mono the text read back from RTF ends in a line feed, which is no part of the last word.
-            intLen = Len(strEnteredText.TrimEnd(ControlChars.Cr, ControlChars.Lf))
+            intLen = Len(strExpectedText.TrimEnd(ControlChars.Cr, ControlChars.Lf))
 
             i = 1
 
             Do While i <= intLen
 
                 'Get the next word
-                If Mid(strEnteredText, i, 1) <> " " Then
-                    strTempWord &= Mid(strEnteredText, i, 1)
+                If Mid(strExpectedText, i, 1) <> " " Then
+                    strTempWord &= Mid(strExpectedText, i, 1)
 
                 Else
 
@@ -1094,12 +1094,12 @@ Public Class frmParagraphLesson
                     ' A space is put in front of the entry, so the first word matches at its start
                     ' but not as the end of another word.
                     If intWordCount = 0 Then
-                        If InStr(Chr(32) & strEnteredSentence, Chr(32) & strTempWord & Chr(32)) > 0 Then
+                        If InStr(Chr(32) & strEnteredParagraph, Chr(32) & strTempWord & Chr(32)) > 0 Then
                             objWord.Correct = True
                         End If
 
                     Else
-                        If InStr(strEnteredSentence, Chr(32) & strTempWord & Chr(32)) > 0 Then
+                        If InStr(strEnteredParagraph, Chr(32) & strTempWord & Chr(32)) > 0 Then
                             objWord.Correct = True
                         End If
 
@@ -1107,7 +1107,7 @@ Public Class frmParagraphLesson
 
                     intWordCount += 1
 
-                    objWord.Sentence = strEnteredText
+                    objWord.Sentence = strExpectedText
 
                     mWords.Add(objWord)
 
@@ -1125,12 +1125,12 @@ Public Class frmParagraphLesson
 
                     ' With the space in front of the entry, the only word of a one-word paragraph
                     ' matches too.
-                    If InStr(Chr(32) & strEnteredSentence, Chr(32) & strTempWord) > 0 Then
+                    If InStr(Chr(32) & strEnteredParagraph, Chr(32) & strTempWord) > 0 Then
                         objWord.Correct = True
 
                     End If
 
-                    objWord.Sentence = strEnteredText
+                    objWord.Sentence = strExpectedText
 
                     mWords.Add(objWord)
 
@@ -1156,9 +1156,9 @@ Public Class frmParagraphLesson
 
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
-        Dim blnDisplay As Boolean
-        Dim blnChanged As Boolean
-        Dim frmTemp As frmProfile
+        Dim blnContinue As Boolean
+        Dim blnProfileMessage As Boolean
+        Dim frmProfileDialog As frmProfile
 
         Try
 
@@ -1167,23 +1167,23 @@ Public Class frmParagraphLesson
                 If MdiParent.Name = "frmMain" Then
 
                     'Call frmProfile to get settings
-                    frmTemp = New frmProfile
-                    blnDisplay = True
+                    frmProfileDialog = New frmProfile
+                    blnContinue = True
                     ' "Guest" and an empty name both count as no profile. The profile screen is
                     ' shown again until a real name is set or the learner declines, and the first
-                    ' notice appears only once, through blnChanged.
-                    Do While blnDisplay And (CType(MdiParent, frmMain).UserName = "" Or _
+                    ' notice appears only once, through blnProfileMessage.
+                    Do While blnContinue And (CType(MdiParent, frmMain).UserName = "" Or _
                                              CType(MdiParent, frmMain).UserName = "Guest")
-                        If Not blnChanged Then
+                        If Not blnProfileMessage Then
                             MsgBox("You have not set a profile for this practice." & _
                                    ControlChars.CrLf & ControlChars.CrLf & "Please select and existing " & _
                                    "profile or create a new profile using the following screen.", _
                                    MsgBoxStyle.Information)
                         End If
 
-                        blnChanged = True
-                        frmTemp.MDIForm(MdiParent)
-                        frmTemp.ShowDialog(Me)
+                        blnProfileMessage = True
+                        frmProfileDialog.MDIForm(MdiParent)
+                        frmProfileDialog.ShowDialog(Me)
 
                         'If user doesn't want to set profile then exit
                         If CType(MdiParent, frmMain).UserName = "Guest" Or _
@@ -1192,7 +1192,7 @@ Public Class frmParagraphLesson
                                       ControlChars.CrLf & ControlChars.CrLf & _
                                       "Would you like to try setting a profile?", _
                                       MsgBoxStyle.YesNo, "No Profile") = MsgBoxResult.No Then
-                                blnDisplay = False
+                                blnContinue = False
                             End If
                         End If
                     Loop
@@ -1212,8 +1212,8 @@ Public Class frmParagraphLesson
             Exit Sub
 
         Finally
-            If Not IsNothing(frmTemp) Then
-                frmTemp.Dispose()
+            If Not IsNothing(frmProfileDialog) Then
+                frmProfileDialog.Dispose()
             End If
 
         End Try

@@ -215,7 +215,7 @@ Partial Public Class frmSentencePractice
             ' Splits the plain text on spaces, skipping the empty words that a space at the end or
             ' two in a row would give. A word counts as correct if it appears anywhere in the
             ' entered sentence, not only at the same position. For example, with expected "the
-            ' cat sat" and entered "sat the cat", all three words are marked correct.
+            ' cat sat" and entered "sat the cat", "the" and "sat" are marked correct and "cat" wrong.
             For intLoop = 1 To intCharCount
                 If Mid$(strExpectedText, intLoop, 1) <> " " Then
                     strCurrentWord = strCurrentWord & Mid$(strExpectedText, intLoop, 1)
@@ -656,7 +656,7 @@ Partial Public Class frmSentencePractice
             Dim objSpan As TimeSpan
             Dim intCorrectWords As Integer
             Dim intIncorrectWords As Integer
-            Dim objWords As ManageWords.Word
+            Dim objWord As ManageWords.Word
             Dim objWordSummary As WordSummary
             Dim objWordSummaryRow As WordSummary.WordSummaryRow
             ' The practice tab stays disabled while the results are built, and is enabled again at
@@ -684,12 +684,12 @@ Partial Public Class frmSentencePractice
                     objWordSummary = New WordSummary
                     ' Every word becomes one row of the summary grid and adds to either the
                     ' correct or the incorrect count.
-                    For Each objWords In mWords
+                    For Each objWord In mWords
                         objWordSummaryRow = objWordSummary.WordSummaryTable.NewWordSummaryRow
-                        objWordSummaryRow.Word = objWords.Word
-                        objWordSummaryRow.Result = objWords.Correct
+                        objWordSummaryRow.Word = objWord.Word
+                        objWordSummaryRow.Result = objWord.Correct
                         objWordSummary.WordSummaryTable.AddWordSummaryRow(objWordSummaryRow)
-                        If objWords.Correct = True Then
+                        If objWord.Correct = True Then
                             intCorrectWords = intCorrectWords + 1
                         Else
                             intIncorrectWords = intIncorrectWords + 1

@@ -83,7 +83,7 @@ Partial Public Class frmSentencePractice
         End Try
     End Sub
     Private Sub cmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSave.Click
-        Dim blnValidProfile As Boolean
+        Dim blnContinue As Boolean
         Dim blnProfileMessage = False
         Dim frmProfileDialog As frmProfile
 
@@ -96,10 +96,10 @@ Partial Public Class frmSentencePractice
 
                     frmProfileDialog = New frmProfile
 
-                    blnValidProfile = True
+                    blnContinue = True
                     ' This loop repeats until a real profile, not blank and not Guest, is chosen
-                    ' or the user declines. blnValidProfile here means "keep asking".
-                    While blnValidProfile And (CType(MdiParent, frmMain).UserName = "" Or CType(MdiParent, frmMain).UserName = "Guest")
+                    ' or the user declines.
+                    While blnContinue And (CType(MdiParent, frmMain).UserName = "" Or CType(MdiParent, frmMain).UserName = "Guest")
                         ' The explanation is shown only before the first attempt.
                         If Not blnProfileMessage Then
                             MsgBox("You have not set a profile for this practice." & vbCrLf & vbCrLf & "Please select and existing profile or create a new profile using the following screen.", MsgBoxStyle.Information)
@@ -112,7 +112,7 @@ Partial Public Class frmSentencePractice
 
                         If CType(MdiParent, frmMain).UserName = "Guest" Or CType(MdiParent, frmMain).UserName = "" Then
                             If MsgBox("You have still not set a profile." & vbCrLf & vbCrLf & "Would you like to try setting a profile?", MsgBoxStyle.YesNo, "No Profile") = MsgBoxResult.No Then
-                                blnValidProfile = False
+                                blnContinue = False
                             End If
                         End If
                     End While
@@ -139,7 +139,7 @@ Partial Public Class frmSentencePractice
         Dim newRow_Words As SaveResults_Sentence.WordsRow
         Dim dataset_SaveResults As SaveResults_Sentence
 
-        Dim rtfSentence As RichTextBox
+        Dim objTempRichBox As RichTextBox
 
         Try
 
@@ -182,12 +182,12 @@ Partial Public Class frmSentencePractice
 
                     ' A temporary RichTextBox turns the stored RTF into plain text. That text is
                     ' saved and is used to match words.
-                    rtfSentence = New RichTextBox
-                    rtfSentence.Rtf = oSentenceResult.ExpectedSentence
+                    objTempRichBox = New RichTextBox
+                    objTempRichBox.Rtf = oSentenceResult.ExpectedSentence
 
                     With newRow_Sentence
                         .EnteredSentence = oSentenceResult.EnteredSentence
-                        .ExpectedSentence = rtfSentence.Text
+                        .ExpectedSentence = objTempRichBox.Text
                         .SentenceTime = oSentenceResult.EndTime.Subtract(oSentenceResult.StartTime).ToString
                         .TotalSeconds = oSentenceResult.EndTime.Subtract(oSentenceResult.StartTime).TotalSeconds
                         .SetParentRow(newRow_Practice)
@@ -196,7 +196,7 @@ Partial Public Class frmSentencePractice
                     dataset_SaveResults.Sentences.AddSentencesRow(newRow_Sentence)
 
                     For Each Word As ManageWords.Word In mWords
-                        If rtfSentence.Text = Word.Sentence Then
+                        If objTempRichBox.Text = Word.Sentence Then
                             newRow_Words = dataset_SaveResults.Words.NewWordsRow
 
                             With newRow_Words
@@ -209,8 +209,8 @@ Partial Public Class frmSentencePractice
                         End If
                     Next
 
-                    rtfSentence.Dispose()
-                    rtfSentence = Nothing
+                    objTempRichBox.Dispose()
+                    objTempRichBox = Nothing
                 Next
 
                 dataset_SaveResults.WriteXml(Application.StartupPath & "\Results\TutorResults_Sentence.xml")
@@ -244,10 +244,10 @@ Partial Public Class frmSentencePractice
     Private Sub cmdChangeSentences_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdChangeSentences.Click
 
         Try
-            Dim newSentences As New frmChangeSentences
+            Dim objChangeSentences As New frmChangeSentences
 
-            newSentences.FromMDI = False
-            newSentences.ShowDialog()
+            objChangeSentences.FromMDI = False
+            objChangeSentences.ShowDialog()
 
             ' Sentences are reloaded after the dialog closes, whatever the user did in it.
             LoadSentencesFromFile()
@@ -295,7 +295,7 @@ Partial Public Class frmSentencePractice
 
     Private Sub txtEnteredSentence_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEnteredSentence.TextChanged
         Dim intWPM As Integer
-        Dim frmSentenceResult As SentenceTutorResults.SentenceResult
+        Dim objSentenceResult As SentenceTutorResults.SentenceResult
         Dim sLastKey As String
 
         Try
@@ -369,17 +369,17 @@ Partial Public Class frmSentencePractice
                 ' When the position reaches the end of the sentence, the result is recorded.
                 ' ExpectedSentence is kept as RTF with its right and wrong colouring.
                 If mTypingPos = rtfSentence.Text.Length Then
-                    frmSentenceResult = New SentenceTutorResults.SentenceResult
+                    objSentenceResult = New SentenceTutorResults.SentenceResult
 
-                    frmSentenceResult.StartTime = mSentenceStart
-                    frmSentenceResult.EndTime = Now
-                    frmSentenceResult.EnteredSentence = txtEnteredSentence.Text
-                    frmSentenceResult.ExpectedSentence = rtfSentence.Rtf
+                    objSentenceResult.StartTime = mSentenceStart
+                    objSentenceResult.EndTime = Now
+                    objSentenceResult.EnteredSentence = txtEnteredSentence.Text
+                    objSentenceResult.ExpectedSentence = rtfSentence.Rtf
 
                     ' The results list is created on the first finished sentence, so it stays
                     ' Nothing until one is completed.
                     If IsNothing(mSentenceResults) Then mSentenceResults = New SentenceTutorResults.SentenceResults
-                    mSentenceResults.Add(frmSentenceResult)
+                    mSentenceResults.Add(objSentenceResult)
 
                     Call FinishTest()
                 Else
