@@ -2006,7 +2006,7 @@ Partial Public Class frmSavedPracticeResults
 
                 Dim dr() As System.Data.DataRow
                 Dim child() As System.Data.DataRow
-                Dim c As SavedResults.ProfileRow
+                Dim prfRow As SavedResults.ProfileRow
 
                 Dim practice As SavedResults.PracticeRow
                 Dim ds As SavedPracticeDisplay
@@ -2023,8 +2023,8 @@ Partial Public Class frmSavedPracticeResults
                 If dr.Length > 0 Then
                     ds = New SavedPracticeDisplay
                 End If
-                For Each c In dr
-                    child = c.GetChildRows("Profile_Practice")
+                For Each prfRow In dr
+                    child = prfRow.GetChildRows("Profile_Practice")
                     For Each practice In child
                         ' Home-row, random-key and other practices share one Practice table, so
                         ' the exact Type string decides which rows this grid lists.
@@ -2074,7 +2074,7 @@ Partial Public Class frmSavedPracticeResults
 
                 Dim dr() As System.Data.DataRow
                 Dim child() As System.Data.DataRow
-                Dim c As SavedResults.ProfileRow
+                Dim prfRow As SavedResults.ProfileRow
 
                 Dim practice As SavedResults.PracticeRow
                 Dim ds As SavedPracticeDisplay
@@ -2084,8 +2084,8 @@ Partial Public Class frmSavedPracticeResults
                 If dr.Length > 0 Then
                     ds = New SavedPracticeDisplay
                 End If
-                For Each c In dr
-                    child = c.GetChildRows("Profile_Practice")
+                For Each prfRow In dr
+                    child = prfRow.GetChildRows("Profile_Practice")
                     For Each practice In child
                         ' This uses the same steps as Load_HomeRowSavedPractices, but keeps only
                         ' "Random Key Lesson" practices and fills the random-key grid, graph and
@@ -2125,20 +2125,20 @@ Partial Public Class frmSavedPracticeResults
 
             Dim dr() As System.Data.DataRow
             Dim child() As System.Data.DataRow
-            Dim c As SaveResults_Sentence.ProfileRow
+            Dim prfRow As SaveResults_Sentence.ProfileRow
 
             Dim practice As SaveResults_Sentence.PracticeRow
             Dim ds As SavedSentencePracticeDisplay
             Dim dsr As SavedSentencePracticeDisplay.SavedSentencePracticeRow
 
-            Dim obj As Sentences
+            Dim objSentences As Sentences
             Dim objResults As SaveResults_Sentence
-            obj = New Sentences
-            objResults = obj.Load_SavedProfileSentences
+            objSentences = New Sentences
+            objResults = objSentences.Load_SavedProfileSentences
 
             ' Only the returned dataset is used after this point, so the Sentences instance is
             ' released.
-            obj = Nothing
+            objSentences = Nothing
 
             ' Load_SavedProfileSentences can return Nothing. In that case the sentence grid is
             ' left as it was.
@@ -2147,8 +2147,8 @@ Partial Public Class frmSavedPracticeResults
                 If dr.Length > 0 Then
                     ds = New SavedSentencePracticeDisplay
                 End If
-                For Each c In dr
-                    child = c.GetChildRows("Profile_Practice")
+                For Each prfRow In dr
+                    child = prfRow.GetChildRows("Profile_Practice")
                     For Each practice In child
                         ' No Type filter is applied here. Every sentence practice saved for the
                         ' profile is listed.
@@ -3377,20 +3377,20 @@ Partial Public Class frmSavedPracticeResults
         Dim dsSavedResults_Sentance As SaveResults_Sentence
         Dim sRow As SaveResults_Sentence.SentencesRow
         Dim drSentence_Results() As DataRow
-        Dim mSentences As Sentences
+        Dim objSentences As Sentences
         Dim wRow As SaveResults_Sentence.WordsRow
         Dim drWord_Results() As DataRow
-        Dim mWordSummary As WordSummary
-        Dim wwsrow As WordSummary.WordSummaryRow
+        Dim objWordSummary As WordSummary
+        Dim wsRow As WordSummary.WordSummaryRow
         Dim CorrectWords As Integer
         Dim IncorrectWords As Integer
         Dim iLine As Integer
 
         Try
 
-            mSentences = New Sentences
+            objSentences = New Sentences
 
-            dsSavedResults_Sentance = mSentences.Load_SavedProfileSentences
+            dsSavedResults_Sentance = objSentences.Load_SavedProfileSentences
 
             If Not IsNothing(dsSavedResults_Sentance) Then
 
@@ -3415,7 +3415,7 @@ Partial Public Class frmSavedPracticeResults
 
                             ' One word summary is built for the matched session, and all of its
                             ' sentences add rows to it.
-                            mWordSummary = New WordSummary
+                            objWordSummary = New WordSummary
 
                             For Each sRow In drSentence_Results
 
@@ -3430,16 +3430,16 @@ Partial Public Class frmSavedPracticeResults
 
                                     ' Setting Rtf replaces the plain Text set just above with the
                                     ' marked-up version of the entered sentence.
-                                    rtfEntered.Rtf = mSentences.MarkSentence(sRow.EnteredSentence, sRow.ExpectedSentence, rtfEntered.Font, sRow.TotalSeconds, False)
+                                    rtfEntered.Rtf = objSentences.MarkSentence(sRow.EnteredSentence, sRow.ExpectedSentence, rtfEntered.Font, sRow.TotalSeconds, False)
 
-                                    lblWPM.Text = mSentences.WPM.ToString & " WPM"
+                                    lblWPM.Text = objSentences.WPM.ToString & " WPM"
 
-                                    If mSentences.WPM > 0 Then
-                                        If mSentences.WPM <= 125 Then
+                                    If objSentences.WPM > 0 Then
+                                        If objSentences.WPM <= 125 Then
                                             ' The fill is a share of a 125 WPM full scale. With 50
                                             ' WPM and a back bar 250 wide, the width is 50 / 125 *
                                             ' 250 = 100.
-                                            lblWPM_TopProgress.Width = ((mSentences.WPM / 125) * lblWPM_BackProgress.Width)
+                                            lblWPM_TopProgress.Width = ((objSentences.WPM / 125) * lblWPM_BackProgress.Width)
                                         Else
                                             lblWPM_TopProgress.Width = lblWPM_BackProgress.Width                           'Display is limited to the maximum size
                                         End If
@@ -3450,7 +3450,7 @@ Partial Public Class frmSavedPracticeResults
                                     ' A target of zero or less means no target is set, so the
                                     ' achieved badge stays hidden.
                                     If gintTargetWPM > 0 Then
-                                        If mSentences.WPM >= gintTargetWPM Then
+                                        If objSentences.WPM >= gintTargetWPM Then
                                             picAchievedWPM_Sentence.Visible = True
                                         Else
                                             picAchievedWPM_Sentence.Visible = False
@@ -3486,10 +3486,10 @@ Partial Public Class frmSavedPracticeResults
 
                                 For Each wRow In drWord_Results
 
-                                    wwsrow = mWordSummary.WordSummaryTable.NewWordSummaryRow
-                                    wwsrow.Word = wRow.ExpectedWord
-                                    wwsrow.Result = wRow.Correct
-                                    mWordSummary.WordSummaryTable.AddWordSummaryRow(wwsrow)
+                                    wsRow = objWordSummary.WordSummaryTable.NewWordSummaryRow
+                                    wsRow.Word = wRow.ExpectedWord
+                                    wsRow.Result = wRow.Correct
+                                    objWordSummary.WordSummaryTable.AddWordSummaryRow(wsRow)
 
                                     If wRow.Correct = True Then
                                         CorrectWords += 1
@@ -3501,8 +3501,8 @@ Partial Public Class frmSavedPracticeResults
 
                                 ' The grid is bound again after each sentence. The last binding
                                 ' holds the word rows of all sentences read so far.
-                                dgWordSummary.DataSource = mWordSummary.WordSummaryTable
-                                Call Common.FormatWordSummaryGrid(dgWordSummary, mWordSummary.WordSummaryTable.TableName, False)
+                                dgWordSummary.DataSource = objWordSummary.WordSummaryTable
+                                Call Common.FormatWordSummaryGrid(dgWordSummary, objWordSummary.WordSummaryTable.TableName, False)
 
                                 lblSentenceCorrectWords.Text = CorrectWords
                                 lblSentenceIncorrectWords.Text = IncorrectWords
@@ -3522,7 +3522,7 @@ Partial Public Class frmSavedPracticeResults
 
             End If
 
-            mSentences = Nothing
+            objSentences = Nothing
 
         Catch Ex As Exception
             Throw Ex
@@ -3532,8 +3532,8 @@ Partial Public Class frmSavedPracticeResults
             If Not IsNothing(dsSavedResults_Sentance) Then
                 dsSavedResults_Sentance.Dispose()
             End If
-            If Not IsNothing(mWordSummary) Then
-                mWordSummary.Dispose()
+            If Not IsNothing(objWordSummary) Then
+                objWordSummary.Dispose()
             End If
         End Try
 
@@ -3941,7 +3941,7 @@ Partial Public Class frmSavedPracticeResults
     ''' </summary>
     Private Sub Load_ParagraphSavedPractices()
         Dim dr As TypingTutor.SavedParagraphPracticeDisplay.SavedParagraphPracticeDisplayRow
-        Dim dt As TypingTutor.SavedParagraphPracticeDisplay
+        Dim ds As TypingTutor.SavedParagraphPracticeDisplay
         Dim oPar As Paragraphs = Nothing
         Dim sr As SavedResults_Paragraph = Nothing
         Dim pr As SavedResults_Paragraph.PracticeRow
@@ -3959,17 +3959,17 @@ Partial Public Class frmSavedPracticeResults
                 ' the Select filter expression.
                 drUser = sr.Profile.Select("ProfileName='" & Replace(mProfileName, "'", "''") & "'")
 
-                ' The display table is only created when a matching profile exists; otherwise dt
+                ' The display table is only created when a matching profile exists; otherwise ds
                 ' stays Nothing and the grid and graph are left untouched below.
                 If drUser.Length > 0 Then
-                    dt = New TypingTutor.SavedParagraphPracticeDisplay
+                    ds = New TypingTutor.SavedParagraphPracticeDisplay
                 End If
 
                 For Each drProfile In drUser
                     drChild = drProfile.GetChildRows("Profile_Practice")
 
                     For Each pr In drChild
-                        dr = dt.SavedParagraphPracticeDisplay.NewSavedParagraphPracticeDisplayRow
+                        dr = ds.SavedParagraphPracticeDisplay.NewSavedParagraphPracticeDisplayRow
                         ' This exact format string is the key that LoadParagraph matches in its
                         ' own Format call, so both must stay identical or no practice will ever be
                         ' found.
@@ -3981,21 +3981,21 @@ Partial Public Class frmSavedPracticeResults
                         ' give 45.
                         dr.TotalWords = CType(pr.IncorrectWordCount, Integer) + CType(pr.CorrectWordCount, Integer)
                         dr.WPM = pr.WPM
-                        dt.SavedParagraphPracticeDisplay.AddSavedParagraphPracticeDisplayRow(dr)
+                        ds.SavedParagraphPracticeDisplay.AddSavedParagraphPracticeDisplayRow(dr)
                     Next
                 Next
 
-                If Not IsNothing(dt) Then
-                    dgSavedParagraphs.DataSource = dt.SavedParagraphPracticeDisplay
+                If Not IsNothing(ds) Then
+                    dgSavedParagraphs.DataSource = ds.SavedParagraphPracticeDisplay
 
                     'Format grid
-                    FormatParagraphSavedPracticesGrid(dt.SavedParagraphPracticeDisplay.TableName)
+                    FormatParagraphSavedPracticesGrid(ds.SavedParagraphPracticeDisplay.TableName)
 
-                    ManageGraph.WriteParagraphGraphData(picParagraphGraph, 272, 184, Pens.Gray, Pens.Red, dt.SavedParagraphPracticeDisplay)
+                    ManageGraph.WriteParagraphGraphData(picParagraphGraph, 272, 184, Pens.Gray, Pens.Red, ds.SavedParagraphPracticeDisplay)
 
 
                     dgSavedParagraphs.CaptionText = "Saved Practices - " & _
-                        "(" & CType(dt.SavedParagraphPracticeDisplay.Rows.Count, String) & " " & _
+                        "(" & CType(ds.SavedParagraphPracticeDisplay.Rows.Count, String) & " " & _
                         "practices have been saved)"
 
                     'Select the first row to begin with
