@@ -537,8 +537,8 @@ Module Common
         ' nothing visible.
         reg.MakeEmpty()
 
-        Dim bg_rect As New Rectangle
-        Dim in_bg As Boolean = False
+        Dim run_rect As New Rectangle
+        Dim in_run As Boolean = False
         Dim x As Integer
         Dim y As Integer
 
@@ -546,16 +546,16 @@ Module Common
 
             For x = 0 To bm.Width - 1
 
-                ' in_bg is True while scanning a run of pixels that differ from bg_color.
-                If Not in_bg Then
+                ' in_run is True while scanning a run of pixels that differ from bg_color.
+                If Not in_run Then
 
                     If Not bm.GetPixel(x, y).Equals(bg_color) Then
 
-                        in_bg = True
+                        in_run = True
 
-                        bg_rect.X = x
-                        bg_rect.Y = y
-                        bg_rect.Height = 1
+                        run_rect.X = x
+                        run_rect.Y = y
+                        run_rect.Height = 1
 
                     End If
 
@@ -563,12 +563,12 @@ Module Common
 
                     If bm.GetPixel(x, y).Equals(bg_color) Then
 
-                        in_bg = False
+                        in_run = False
 
                         ' The run ends just before x: a run starting at 3 that meets background at
                         ' 7 is 4 wide, covering pixels 3 to 6.
-                        bg_rect.Width = x - bg_rect.X
-                        reg.Union(bg_rect)
+                        run_rect.Width = x - run_rect.X
+                        reg.Union(run_rect)
 
                     End If
 
@@ -578,11 +578,11 @@ Module Common
 
             ' A run that reaches the right edge is closed here, and the flag is reset so the next
             ' row starts outside a run.
-            If in_bg Then
+            If in_run Then
 
-                in_bg = False
-                bg_rect.Width = bm.Width - bg_rect.X
-                reg.Union(bg_rect)
+                in_run = False
+                run_rect.Width = bm.Width - run_rect.X
+                reg.Union(run_rect)
 
             End If
 

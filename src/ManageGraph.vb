@@ -33,7 +33,7 @@ Public Module ManageGraph
     ''' the corner.
     ''' </summary>
     Private Sub DrawGraph(ByVal pic As PictureBox, ByVal w As Integer, ByVal h As Integer, ByVal GridPen As Pen, ByVal LinePen As Pen, ByVal values As ArrayList, ByVal Max As Double, ByVal Unit As String)
-        Const M As Single = 4
+        Const MARGIN As Single = 4
         Dim bmp As New Bitmap(pic.ClientSize.Width, pic.ClientSize.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         Dim pts(values.Count - 1) As PointF
@@ -44,12 +44,12 @@ Public Module ManageGraph
         Next
         g.ScaleTransform(CSng(bmp.Width / w), CSng(bmp.Height / h))
         For i = 0 To 10
-            g.DrawLine(GridPen, M, M + i * (h - 2 * M) / 10, w - M, M + i * (h - 2 * M) / 10)
-            g.DrawLine(GridPen, M + i * (w - 2 * M) / 10, M, M + i * (w - 2 * M) / 10, h - M)
+            g.DrawLine(GridPen, MARGIN, MARGIN + i * (h - 2 * MARGIN) / 10, w - MARGIN, MARGIN + i * (h - 2 * MARGIN) / 10)
+            g.DrawLine(GridPen, MARGIN + i * (w - 2 * MARGIN) / 10, MARGIN, MARGIN + i * (w - 2 * MARGIN) / 10, h - MARGIN)
         Next
         For i = 0 To values.Count - 1
-            pts(i) = New PointF(CSng(M + IIf(values.Count = 1, (w - 2 * M) / 2, i * (w - 2 * M) / Math.Max(values.Count - 1, 1))), _
-                                CSng(h - M - values(i) / Max * (h - 2 * M)))
+            pts(i) = New PointF(CSng(MARGIN + IIf(values.Count = 1, (w - 2 * MARGIN) / 2, i * (w - 2 * MARGIN) / Math.Max(values.Count - 1, 1))), _
+                                CSng(h - MARGIN - values(i) / Max * (h - 2 * MARGIN)))
         Next
         If values.Count = 1 Then
             g.DrawEllipse(LinePen, pts(0).X - 2, pts(0).Y - 2, 4, 4)
@@ -57,7 +57,7 @@ Public Module ManageGraph
             g.DrawLines(LinePen, pts)
         End If
         g.ResetTransform()
-        g.DrawString(Max & Unit, pic.Font, Brushes.DimGray, M, M)
+        g.DrawString(Max & Unit, pic.Font, Brushes.DimGray, MARGIN, MARGIN)
         g.Dispose()
 
         If Not IsNothing(pic.Image) Then pic.Image.Dispose()

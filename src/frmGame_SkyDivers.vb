@@ -63,10 +63,10 @@ Public Class frmGame_SkyDivers
     ''' <summary>
     ''' Set as each 50-second level ends.
     ''' </summary>
-    Private blnLevel1Finished As Boolean
-    Private blnLevel2Finished As Boolean
-    Private blnLevel3Finished As Boolean
-    Private blnLevel4Finished As Boolean
+    Private mblnLevel1Finished As Boolean
+    Private mblnLevel2Finished As Boolean
+    Private mblnLevel3Finished As Boolean
+    Private mblnLevel4Finished As Boolean
     Private mblnBlink As Boolean
     ''' <summary>
     ''' True while tmrBetweenLevels is counting down, so resuming from a pause restarts it.
@@ -538,10 +538,10 @@ Public Class frmGame_SkyDivers
             mLevel3_Wrong = 0
             mLevel4_Wrong = 0
 
-            blnLevel1Finished = False
-            blnLevel2Finished = False
-            blnLevel3Finished = False
-            blnLevel4Finished = False
+            mblnLevel1Finished = False
+            mblnLevel2Finished = False
+            mblnLevel3Finished = False
+            mblnLevel4Finished = False
 
             mblnStopGame = False
             cmdStop.Enabled = True
@@ -607,7 +607,7 @@ Public Class frmGame_SkyDivers
                 End If
             End If
 
-            If blnLevel4Finished = True Then
+            If mblnLevel4Finished = True Then
                 SetLevelStars(True, True, True, True)
             End If
 
@@ -660,7 +660,7 @@ Public Class frmGame_SkyDivers
         Dim i As Integer
         Dim objSkyDiverResults As SkyDiverResults
         Dim objRow As SkyDiverResultsRow
-        Dim Info As DataRow()
+        Dim drScores As DataRow()
 
         Try
             objSkyDiverResults = New SkyDiverResults
@@ -669,8 +669,8 @@ Public Class frmGame_SkyDivers
                 objSkyDiverResults.ReadXml(Application.StartupPath & "\Results\SkyDiver.xml")
                 ToggleTopScoreControls(True)
 
-                Info = objSkyDiverResults.SkyDiverResults.Select("", "TotalPercent DESC, TotalWords DESC")
-                For Each objRow In Info
+                drScores = objSkyDiverResults.SkyDiverResults.Select("", "TotalPercent DESC, TotalWords DESC")
+                For Each objRow In drScores
                     If i >= 3 Then
                         Exit For
                     Else
@@ -798,16 +798,16 @@ Public Class frmGame_SkyDivers
                 'Change level
                 If mlngElapsedTime = 50 Then
                     If mintLevel = 1 Then
-                        blnLevel1Finished = True
+                        mblnLevel1Finished = True
                         mintLevel = 2
                     ElseIf mintLevel = 2 Then
-                        blnLevel2Finished = True
+                        mblnLevel2Finished = True
                         mintLevel = 3
                     ElseIf mintLevel = 3 Then
-                        blnLevel3Finished = True
+                        mblnLevel3Finished = True
                         mintLevel = 4
                     ElseIf mintLevel = 4 Then
-                        blnLevel4Finished = True
+                        mblnLevel4Finished = True
                         SetLevelStars(True, True, True, True)
                     End If
 
@@ -816,7 +816,7 @@ Public Class frmGame_SkyDivers
 
                     ' After level 4 no new level begins. mblnStopGame lets tmrFly land the
                     ' remaining divers and then call StopGame.
-                    If blnLevel4Finished = True Then
+                    If mblnLevel4Finished = True Then
                         mblnStopGame = True
                     Else
                         mblnBetweenLevels = True
@@ -898,8 +898,8 @@ Public Class frmGame_SkyDivers
     ''' <summary>
     ''' The first False flag picks the level and its speeds. Level 1 moves every 4 ms with a spawn
     ''' every 1700 ms, level 2 every 2 ms with 1750 ms, and levels 3 and 4 every 1 ms with 1750 and
-    ''' 1800 ms. All True marks level 4 finished. The parameters hide the fields of the same names, so
-    ''' those fields are neither read nor set here.
+    ''' 1800 ms. All True marks level 4 finished. The mblnLevelNFinished fields are neither read nor
+    ''' set here.
     ''' </summary>
     Private Sub SetLevelStars(ByVal blnLevel1Finished As Boolean, ByVal blnLevel2Finished As Boolean, ByVal blnLevel3Finished As Boolean, ByVal blnLevel4Finished As Boolean)
         ' Sets Stars for each Level
@@ -1128,26 +1128,26 @@ Public Class frmGame_SkyDivers
                 End Select
 
                 'Use the word dictionary to get words based on the level
-                Dim Info As DataRow() = mobjWords.Words.Select("Length=" & CStr(intLen))
+                Dim drWords As DataRow() = mobjWords.Words.Select("Length=" & CStr(intLen))
 
-                If Info.Length > 0 Then
+                If drWords.Length > 0 Then
                     'Get a random word within the array of words returned
 
                     Randomize()
 
-                    intRandom = CInt(0 + Int((Info.Length - 1 - 0 + 1) * Rnd()))  ' From 0 to Info.Length - 1
+                    intRandom = CInt(0 + Int((drWords.Length - 1 - 0 + 1) * Rnd()))  ' From 0 to drWords.Length - 1
 
                     ' Re-roll so the same index is not picked twice in a row. With one candidate
                     ' the repeat is allowed, otherwise the loop could never end.
                     ' mintLastWordPosition indexes whichever filtered list was used last, so
                     ' across a level change it may skip an unrelated word.
-                    Do While intRandom = mintLastWordPosition And Info.Length > 1
+                    Do While intRandom = mintLastWordPosition And drWords.Length > 1
                         Randomize()
-                        intRandom = CInt(0 + Int((Info.Length - 1 - 0 + 1) * Rnd())) ' From 0 to Info.Length - 1
+                        intRandom = CInt(0 + Int((drWords.Length - 1 - 0 + 1) * Rnd())) ' From 0 to drWords.Length - 1
                     Loop
 
                     If intRandom >= 0 Then
-                        GenerateWord = CType(Info(intRandom), WordsRow).Word
+                        GenerateWord = CType(drWords(intRandom), WordsRow).Word
                     End If
 
                     mintLastWordPosition = intRandom
