@@ -1,3 +1,4 @@
+Option Explicit On
 Imports System
 Imports System.Data.SqlClient
 Imports System.Drawing
@@ -8,6 +9,7 @@ Imports System.Drawing.Printing
 Imports <xmlns:vb="Microsoft.VisualBasic">
 Imports <xmlns:xsl="http://www.w3.org/1999/XSL/Transform">
 Imports System.Security.Cryptography
+Imports System.Xml.XPath
 
 Partial Public Class frmSentencePractice
     Inherits System.Windows.Forms.Form
