@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holds a Count and a Correct counter for each of 48 keys. The class only stores the numbers and
+''' Holds a Count and a Correct counter for each of 54 keys. The class only stores the numbers and
 ''' computes no percentage, so any ratio is left to the caller.
 ''' </summary>
 Public Class CharacterPercentages

@@ -35,9 +35,9 @@ Public Class frmGame_SkyDivers
     ''' Counts ElapsedTime ticks, one per second, within the current level. It is zeroed when a
     ''' level starts, and reaching 50 ends the level.
     ''' </summary>
-    Private mlngElapsedTime As Long 'Keeps track of seconds between diver spawns
-    Private X_Start As Integer 'Will be the x coordinate where the files start out at
-    Private Y_Start As Integer 'Will be the y coordinate where the files start out at
+    Private mlngElapsedTime As Long 'Seconds into the current level
+    Private X_Start As Integer 'Will be the x coordinate where the divers start out at
+    Private Y_Start As Integer 'Will be the y coordinate where the divers start out at
     Private X As Integer
     Private Y As Integer
     Private mintTotalDives As Integer

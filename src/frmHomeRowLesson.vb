@@ -975,7 +975,6 @@ Partial Public Class frmHomeRowLesson
             'Remember that the combobox index starts at zero!
             mlngTimeSettingInMilliseconds = (cboPracticeTime.SelectedIndex + 1) * 60 * 1000
 
-            'For every minute, we add one (1000 miliseconds) in the ElapsedTime timer
             DirectCast(MdiParent, TypingTutor.frmMain).StatusBar.progressBar.Maximum = (cboPracticeTime.SelectedIndex + 1) * 60
             ' The maximum was just set to the practice length in seconds, and ElapsedTime adds
             ' one per second. A three-minute practice fills the bar at 180.
@@ -1033,7 +1032,7 @@ Partial Public Class frmHomeRowLesson
             mCharacterResults.Add(oCharacterResult)
             oCharacterResult = Nothing
 
-            'Re-load the datagrid with new results
+            'Pick and highlight the next key
             LoadCharacters()
 
         Catch ex As Exception

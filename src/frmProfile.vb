@@ -6,7 +6,7 @@ Public Class frmProfile
 
     Private mobjUserProfiles As UserProfile
 
-    ' --- This form is displayed as an MDIChild form, so track the parent to enable ' --- approriate menus
+    ' --- The main window, whose UserName is set to the chosen profile
     Private mMDIForm As frmMain
     Public Sub MDIForm(ByRef frm As frmMain)
         mMDIForm = frm
@@ -19,7 +19,6 @@ Public Class frmProfile
     Private Sub SelectProfile()
 
         Try
-            ' --- Update the Settings menu item on the parent form
             Dim bolCancel As Boolean
             Dim strUserProfile As String
             Dim intTargetWPM As Integer

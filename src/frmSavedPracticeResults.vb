@@ -2308,11 +2308,11 @@ Partial Public Class frmSavedPracticeResults
             'Format the DataGrid Table Style
             'first, check to see if this has been done
             'if it has not been done, then do it.
-            'with DataGridFlicker, the datagrid resets itself every time the datasource is changed.
+            'with the DataGrid, the datagrid resets itself every time the datasource is changed.
             'if the table style has been made previously, then you can just change the datasource and all is smooth.
             'if this code is run every time the dataSource changes, then it create a new "MappingName" every time.
             'it throws an error by default if it tries to make a new style with an existing mappingname.
-            'first find out if the dgSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of pDataSet.Tables(0).TableName
+            'first find out if the dgSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of MappingTableName
             For Each ts In dgSavedPractices.TableStyles
                 If ts.MappingName = MappingTableName Then
                     blnTableExists = True
@@ -2375,11 +2375,11 @@ Partial Public Class frmSavedPracticeResults
             'Format the DataGrid Table Style
             'first, check to see if this has been done
             'if it has not been done, then do it.
-            'with DataGridFlicker, the datagrid resets itself every time the datasource is changed.
+            'with the DataGrid, the datagrid resets itself every time the datasource is changed.
             'if the table style has been made previously, then you can just change the datasource and all is smooth.
             'if this code is run every time the dataSource changes, then it create a new "MappingName" every time.
             'it throws an error by default if it tries to make a new style with an existing mappingname.
-            'first find out if the dgRandomSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of pDataSet.Tables(0).TableName
+            'first find out if the dgRandomSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of MappingTableName
             For Each ts In dgRandomSavedPractices.TableStyles
                 If ts.MappingName = MappingTableName Then
                     blnTableExists = True
@@ -2436,11 +2436,11 @@ Partial Public Class frmSavedPracticeResults
             'Format the DataGrid Table Style
             'first, check to see if this has been done
             'if it has not been done, then do it.
-            'with DataGridFlicker, the datagrid resets itself every time the datasource is changed.
+            'with the DataGrid, the datagrid resets itself every time the datasource is changed.
             'if the table style has been made previously, then you can just change the datasource and all is smooth.
             'if this code is run every time the dataSource changes, then it create a new "MappingName" every time.
             'it throws an error by default if it tries to make a new style with an existing mappingname.
-            'first find out if the dgSentenceSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of pDataSet.Tables(0).TableName
+            'first find out if the dgSentenceSavedPractices.TableStyles already has a DataGridTableStyle with a MappingName of MappingTableName
             For Each ts In dgSentenceSavedPractices.TableStyles
                 If ts.MappingName = MappingTableName Then
                     blnTableExists = True
@@ -2505,11 +2505,11 @@ Partial Public Class frmSavedPracticeResults
             'Format the DataGrid Table Style
             'first, check to see if this has been done
             'if it has not been done, then do it.
-            'with DataGridFlicker, the datagrid resets itself every time the datasource is changed.
+            'with the DataGrid, the datagrid resets itself every time the datasource is changed.
             'if the table style has been made previously, then you can just change the datasource and all is smooth.
             'if this code is run every time the dataSource changes, then it create a new "MappingName" every time.
             'it throws an error by default if it tries to make a new style with an existing mappingname.
-            'first find out if the dgSavedParagraphs.TableStyles already has a DataGridTableStyle with a MappingName of pDataSet.Tables(0).TableName
+            'first find out if the dgSavedParagraphs.TableStyles already has a DataGridTableStyle with a MappingName of MappingTableName
             For Each ts In dgSavedParagraphs.TableStyles
                 If ts.MappingName = MappingTableName Then
                     blnTableExists = True
@@ -2574,11 +2574,11 @@ Partial Public Class frmSavedPracticeResults
             'Format the DataGrid Table Style
             'first, check to see if this has been done
             'if it has not been done, then do it.
-            'with DataGridFlicker, the datagrid resets itself every time the datasource is changed.
+            'with the DataGrid, the datagrid resets itself every time the datasource is changed.
             'if the table style has been made previously, then you can just change the datasource and all is smooth.
             'if this code is run every time the dataSource changes, then it create a new "MappingName" every time.
             'it throws an error by default if it tries to make a new style with an existing mappingname.
-            'first find out if the dgCharacterResults.TableStyles already has a DataGridTableStyle with a MappingName of pDataSet.Tables(0).TableName
+            'first find out if the dgCharacterResults.TableStyles already has a DataGridTableStyle with a MappingName of pCharacterResults.CharacterResults.TableName
             For Each ts In dgCharacterResults.TableStyles
                 If ts.MappingName = pCharacterResults.CharacterResults.TableName Then
                     blnTableExists = True
@@ -2691,7 +2691,7 @@ Partial Public Class frmSavedPracticeResults
                     objTheGridStyle = Nothing
                 End If
 
-                ' -- Set the mblnGridStyleSet flag so it won't be called again. 
+                ' -- Record in mblnGridStyleSet that the style is set.
                 mblnGridStyleSet = True
 
             End If
