@@ -617,18 +617,6 @@ Public Class frmGame_SkyDivers
 
             SetResultLabels()
 
-            ' These labels stay blank until SetResultLabels has run once, and CInt of an empty
-            ' string throws.
-            If lblTotalRight.Text = "" Then
-                lblTotalRight.Text = 0
-            End If
-            If lblTotalWrong.Text = "" Then
-                lblTotalWrong.Text = 0
-            End If
-            If lblTotalPercent.Text = "" Then
-                lblTotalPercent.Text = 0
-            End If
-
             ' Totals are read from the labels, refreshed above from the counters so that divers
             ' landing after level 4 ended count. MdiParent must be frmMain, so this form has to be
             ' opened as its MDI child.
