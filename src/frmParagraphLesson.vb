@@ -1039,8 +1039,8 @@ Public Class frmParagraphLesson
     ''' <summary>
     ''' Splits the plain expected text on single spaces, and an empty piece from two spaces in a row
     ''' is recorded as "(Space)". A word counts as correct if it occurs anywhere in the entered text
-    ''' with a space after it (first word), on both sides (middle words) or before it (last word);
-    ''' its position is not checked. Example: expected "the cat sat" with entered "sat the cat"
+    ''' at a word start with a space after it (first word), with a space on both sides (middle words)
+    ''' or at a word start (last word); its position is not checked. Example: expected "the cat sat" with entered "sat the cat"
     ''' marks "the" and "sat" correct and "cat" wrong.
     ''' </summary>
     Private Sub CountWordResults(ByVal strExpectedParagraph As String, ByVal strEnteredParagraph As String)

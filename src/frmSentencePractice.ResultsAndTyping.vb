@@ -264,7 +264,7 @@ Partial Public Class frmSentencePractice
 
         Try
             If mTestingInProgress Then
-                ' Key value 8 is Backspace. It does not light a key on the on-screen keyboard.
+                ' Backspace does not light a key on the on-screen keyboard.
                 If e.KeyValue <> Keys.Back Then
                     Call Set_KeyboardColors(False, e.KeyValue)
                 Else
